@@ -1,0 +1,58 @@
+''' <summary>
+''' Drives the program's forms as a user would: clicks and keys go through the controls' own
+''' events, and the modal dialogs and message boxes that open meanwhile are answered in turn.
+''' </summary>
+Public Class Ui
+    Implements IDisposable
+
+    ''' <summary>The text of each message box answered, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly Replies As Queue(Of Object)
+    Private ReadOnly Answered As New HashSet(Of Form)
+    Private WithEvents Clock As New Timer With {.Interval = 20}
+
+    ''' <summary>Each reply is a DialogResult, or an Action(Of Form) that fills the dialog and closes it.</summary>
+    Public Sub New(ParamArray replies As Object())
+        Me.Replies = New Queue(Of Object)(replies)
+        Clock.Start()
+    End Sub
+
+    Private Sub Clock_Tick(sender As Object, e As EventArgs) Handles Clock.Tick
+        For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not F.Modal OrElse Answered.Contains(F) Then Continue For
+            Answered.Add(F)
+            Dim Text As FieldInfo = F.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Messages.Add(If(Text Is Nothing, F.Text, Text.GetValue(F)))
+            Dim Reply As Object = If(Replies.Count > 0, Replies.Dequeue(), DialogResult.OK)
+            If TypeOf Reply Is DialogResult Then F.DialogResult = Reply Else DirectCast(Reply, Action(Of Form))(F)
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Clock.Dispose()
+    End Sub
+
+    Private Shared Sub Raise(control As Control, name As String, args As EventArgs)
+        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {args})
+    End Sub
+
+    Public Shared Sub Click(control As Control)
+        Raise(control, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Public Shared Sub Key(control As Control, keyData As Keys)
+        Raise(control, "OnKeyDown", New KeyEventArgs(keyData))
+    End Sub
+
+    ''' <summary>Types the text one key at a time, as the keyboard would.</summary>
+    Public Shared Sub Type(control As Control, text As String)
+        For Each C As Char In text
+            Dim Args As New KeyPressEventArgs(C)
+            Raise(control, "OnKeyPress", Args)
+            If Not Args.Handled Then
+                Dim Box As TextBox = control
+                Box.SelectedText = C
+            End If
+        Next
+    End Sub
+End Class

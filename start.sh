@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# Installs what is missing (Mono, Xvfb; PostgreSQL through the stand-in's script), starts
+# Installs what is missing (Mono, Xvfb, a Tamil font; PostgreSQL through the stand-in's script), starts
 # PostgreSQL and the SQL Server stand-in, builds VelvoVex and runs it under Mono.
 # With --prepare it stops after the build (the tests use that).
 set -euo pipefail
@@ -7,6 +7,7 @@ cd "$(dirname "$0")"
 need=""
 command -v mono >/dev/null || need="$need mono-complete"
 command -v xvfb-run >/dev/null || need="$need xvfb xauth"
+[ -d /usr/share/fonts/truetype/lohit-tamil ] || need="$need fonts-lohit-taml"
 if [ -n "$need" ]; then
   apt-get update -qq
   DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null

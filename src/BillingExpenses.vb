@@ -306,7 +306,7 @@ Public Class BillingExpenses
             Case TExpenses.Name
                 ' This is a prefix match capped at 20 rows, with quotes doubled for the SQL
                 ' literal.
-                Me.CGrid.DataSource = Get_Datatable("select Top(20) ID,Name from GroupInfo Where Name Like '" & Me.TExpenses.Text.Replace("'", "''") & "%'")
+                Me.CGrid.DataSource = Get_Datatable("select Top(20) ID,Name from GroupInfo Where GroupInfo='EXPENSES' And Name Like '" & Me.TExpenses.Text.Replace("'", "''") & "%'")
         End Select
     End Sub
     Private Sub TCustomer_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TExpenses.KeyDown
@@ -365,7 +365,7 @@ Public Class BillingExpenses
 
                 Case TExpenses.Name
 
-                    Me.CGrid.DataSource = Get_Datatable("Select Top(20)  ID,Name from GroupInfo")
+                    Me.CGrid.DataSource = Get_Datatable("Select Top(20)  ID,Name from GroupInfo Where GroupInfo='EXPENSES'")
                     ' Hiding ID leaves Name in cell 1, which the arrow and Enter handling rely on.
                     Me.CGrid.Columns("ID").Visible = False
 

@@ -1,0 +1,235 @@
+Imports System.Data.SqlClient
+
+''' <summary>
+''' Issue 5: receipts (billingreceipt, Cash table, C-n) and expenses (BillingExpenses, Expenses
+''' table, E-n), opened from Mainform as a user opens them.
+''' </summary>
+<TestFixture>
+Public Class ReceiptExpenseTests
+
+    Private Shared Function Sql(text As String, ParamArray values As Object()) As Object
+        Using Con As New SqlConnection(General_Class.GetFilePath()), Cmd As New SqlCommand(text, Con)
+            For i As Integer = 0 To values.Length - 1
+                Cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Con.Open()
+            Return Cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Unique(prefix As String) As String
+        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
+    End Function
+
+    Private Shared Function NewCustomer(name As String, Optional balance As Decimal = 0) As Integer
+        Return Sql("Insert Into Customer(Parent,Name,City,Balance,Date) Values('Customer',@p0,'Salem',@p1,GETDATE()); Select Convert(Int,SCOPE_IDENTITY())", name, balance)
+    End Function
+
+    Private Shared Function NewGroup(kind As String, name As String) As Integer
+        Return Sql("Insert Into GroupInfo(GroupInfo,Name) Values(@p0,@p1); Select Convert(Int,SCOPE_IDENTITY())", kind, name)
+    End Function
+
+    Private Shared Function Receipts() As billingreceipt
+        Ui.Click(Main.BTNReceipt)
+        Return Main.MDITab.TabPages(Main.MDITab.TabPages.Count - 1).Form
+    End Function
+
+    Private Shared Function Expenses() As BillingExpenses
+        Ui.Click(Main.Label2)
+        Return Main.MDITab.TabPages(Main.MDITab.TabPages.Count - 1).Form
+    End Function
+
+    ''' <summary>Answers the DATESEARCH dialog that a date label opens with the given day.</summary>
+    Private Shared Sub PickDate(label As Label, day As Date)
+        Using New Ui(New Action(Of Form)(Sub(F)
+                                              CType(F, DATESEARCH).MCalender.SetDate(day)
+                                              F.DialogResult = DialogResult.OK
+                                          End Sub))
+            Ui.Click(label)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Enters a lookup box, types (the list filters), moves Down the given times and then Up once,
+    ''' takes the row with Enter, and returns the names the list showed after typing.
+    ''' </summary>
+    Private Shared Function Pick(box As TextBox, grid As DataGridView, text As String, Optional downs As Integer = 0) As List(Of String)
+        GetType(Control).GetMethod("OnEnter", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+        Ui.Type(box, text)
+        Dim Shown As List(Of String) = grid.Rows.Cast(Of DataGridViewRow).Select(Function(R) CStr(R.Cells(1).Value)).ToList()
+        For i As Integer = 1 To downs
+            Ui.Key(box, Keys.Down)
+        Next
+        If downs > 0 Then Ui.Key(box, Keys.Up)
+        Ui.Key(box, Keys.Enter)
+        Return Shown
+    End Function
+
+    ''' <summary>Clicks the Edit cell of the listed voucher and answers Yes.</summary>
+    Private Shared Sub EditRow(grid As DataGridView, vno As String)
+        Dim Row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow).First(Function(R) CStr(R.Cells("VNo").Value & "") = vno)
+        Using New Ui(DialogResult.Yes)
+            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns("Save").Index, Row.Index)})
+        End Using
+    End Sub
+
+    Private Shared Function Listed(grid As DataGridView) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(R) CStr(R.Cells("VNo").Value & "")).ToList()
+    End Function
+
+    ''' <summary>A control of the form by its designer name.</summary>
+    Private Shared Function C(form As Form, name As String) As Object
+        Return form.Controls.Find(name, True)(0)
+    End Function
+
+    Private Shared Function SaveWith(button As Label) As List(Of String)
+        Dim Answers As New Ui()
+        Using Answers
+            Ui.Click(button)
+        End Using
+        Return Answers.Messages
+    End Function
+
+    <Test>
+    Public Sub AReceiptIsSavedForTheCustomerPickedListedByDateRangeAndLowersTheBalance()
+        Dim Name As String = Unique("Rcpt")
+        NewCustomer(Name & "A")
+        Dim ID As Integer = NewCustomer(Name & "B", 1000)
+        NewCustomer(Name & "C")
+        Dim F As billingreceipt = Receipts()
+        Assert.That(Pick(F.TCustomer, F.CGrid, Name, 3), [Is].EqualTo({Name & "A", Name & "B", Name & "C"}))
+        Assert.That(F.TCustomer.Text, [Is].EqualTo(Name & "B"))
+        PickDate(F.LDate, Today.AddDays(-3))
+        Ui.Type(F.TReceipt, "250")
+        Ui.Type(F.TNotes, "by cash")
+        Assert.That(SaveWith(F.BTN_Save), [Is].Empty)
+
+        Dim VNo As String = Sql("Select VNo From Cash Where Customer=@p0 And Receipt=250 And Notes='by cash' And Date=@p1", ID, Today.AddDays(-3))
+        Assert.That(VNo, Does.Match("^C-\d+$"))
+        Assert.That(Listed(F.DGV), Has.No.Member(VNo))
+        PickDate(F.FDate, Today.AddDays(-4))
+        PickDate(F.TDate, Today.AddDays(-2))
+        Ui.Click(F.BTNSearch)
+        Assert.That(Listed(F.DGV), Has.Member(VNo))
+        Ui.Click(F.BTNRefresh)
+        Assert.That(Listed(F.DGV), Has.No.Member(VNo))
+        Assert.That(Sql("Select Balance From View_Ledger Where ID=@p0", ID), [Is].EqualTo(750))
+        Assert.That(Sql("Select Sum(Credit) From Ledger Where Customer=@p0", ID), [Is].EqualTo(250))
+    End Sub
+
+    <Test>
+    Public Sub AnExpenseIsSavedAgainstTheHeadPickedOnTheChosenDateAndListedForThatDate()
+        Dim Name As String = Unique("Exp")
+        Dim ID As Integer = NewGroup("EXPENSES", Name & "Diesel")
+        NewGroup("PLACES", Name & "Town")
+        Dim F As BillingExpenses = Expenses()
+        Assert.That(Pick(F.TExpenses, F.CGrid, Name), [Is].EqualTo({Name & "Diesel"}))
+        PickDate(F.LDate, Today.AddDays(-1))
+        Ui.Type(F.TReceipt, "480")
+        Ui.Type(F.TNotes, "lorry fuel")
+        Assert.That(SaveWith(F.BTN_Save), [Is].Empty)
+
+        Dim VNo As String = Sql("Select VNo From Expenses Where Expenses=@p0 And Amount=480 And Narrations='lorry fuel' And Date=@p1", ID, Today.AddDays(-1))
+        Assert.That(VNo, Does.Match("^E-\d+$"))
+        Assert.That(Listed(F.DGV), Has.No.Member(VNo))
+        PickDate(F.FDate, Today.AddDays(-1))
+        Ui.Click(F.BTNSearch)
+        Assert.That(Listed(F.DGV), Has.Member(VNo))
+        Ui.Click(F.BTNRefresh)
+        Assert.That(Listed(F.DGV), Has.No.Member(VNo))
+    End Sub
+
+    <Test>
+    Public Sub VouchersAreNumberedAfterTheHighestNumberNotTheHighestText()
+        For Each Form As Form In {Receipts(), Expenses()}
+            Dim Table As String = If(TypeOf Form Is billingreceipt, "Cash", "Expenses")
+            Dim Prefix As String = If(TypeOf Form Is billingreceipt, "C-", "E-")
+            Dim Top As Long = Sql("Select IsNull(Max(Convert(BigInt,Replace(VNo,@p0,''))),0) From " & Table, Prefix)
+            Dim X As Long = CLng(10 ^ (Top + 1).ToString().Length)
+            Sql("Insert Into " & Table & "(VNo,Date) Values(@p0,GETDATE()),(@p1,GETDATE())", Prefix & (9 * X), Prefix & (10 * X))
+            Dim Name As String = Unique("Num")
+            If TypeOf Form Is billingreceipt Then
+                NewCustomer(Name)
+                Pick(C(Form, "TCustomer"), C(Form, "CGrid"), Name)
+            Else
+                NewGroup("EXPENSES", Name)
+                Pick(C(Form, "TExpenses"), C(Form, "CGrid"), Name)
+            End If
+            Ui.Type(C(Form, "TReceipt"), "10")
+            Ui.Click(C(Form, "BTN_Save"))
+            Assert.That(Sql("Select Max(ID) From " & Table & " Where VNo=@p0", Prefix & (10 * X + 1)), [Is].Not.EqualTo(DBNull.Value))
+            Assert.That(C(Form, "LVNo").Text, [Is].EqualTo(Prefix & (10 * X + 2)))
+        Next
+    End Sub
+
+    <Test>
+    Public Sub ASaveWithoutNameOrAmountIsRefusedNamingWhatIsMissing()
+        Dim R As billingreceipt = Receipts()
+        Dim Count As Long = Sql("Select Count(*) From Cash")
+        Assert.That(SaveWith(R.BTN_Save), [Is].EqualTo({"Customer Receipt "}))
+        Dim Name As String = Unique("Miss")
+        NewCustomer(Name)
+        Pick(R.TCustomer, R.CGrid, Name)
+        Assert.That(SaveWith(R.BTN_Save), [Is].EqualTo({"Receipt "}))
+        R.TCustomer.Tag = 0
+        Ui.Type(R.TReceipt, "5")
+        Assert.That(SaveWith(R.BTN_Save), [Is].EqualTo({"Customer "}))
+        Assert.That(Sql("Select Count(*) From Cash"), [Is].EqualTo(Count))
+
+        Dim E As BillingExpenses = Expenses()
+        Count = Sql("Select Count(*) From Expenses")
+        Assert.That(SaveWith(E.BTN_Save), [Is].EqualTo({"Expenses Receipt "}))
+        Ui.Type(E.TReceipt, "5")
+        Assert.That(SaveWith(E.BTN_Save), [Is].EqualTo({"Expenses "}))
+        Assert.That(Sql("Select Count(*) From Expenses"), [Is].EqualTo(Count))
+    End Sub
+
+    <Test>
+    Public Sub EditLoadsAVoucherBackAndSavesOverItKeepingItsNumber()
+        Dim Name As String = Unique("Edit")
+        Dim Cust As Integer = NewCustomer(Name)
+        Dim Head As Integer = NewGroup("EXPENSES", Name)
+        For Each Form As Form In {Receipts(), Expenses()}
+            Dim Table As String = If(TypeOf Form Is billingreceipt, "Cash", "Expenses")
+            Dim Amount As String = If(TypeOf Form Is billingreceipt, "Receipt", "Amount")
+            Dim Ref As String = If(TypeOf Form Is billingreceipt, "Customer", "Expenses")
+            Dim Lookup As TextBox = If(TypeOf Form Is billingreceipt, C(Form, "TCustomer"), C(Form, "TExpenses"))
+            Pick(Lookup, C(Form, "CGrid"), Name)
+            Ui.Type(C(Form, "TReceipt"), "100")
+            Ui.Type(C(Form, "TNotes"), "first")
+            Ui.Click(C(Form, "BTN_Save"))
+            Dim ID As Integer = Sql("Select ID From " & Table & " Where " & Ref & "=@p0", If(Table = "Cash", Cust, Head))
+            Dim VNo As String = Sql("Select VNo From " & Table & " Where ID=@p0", ID)
+
+            EditRow(C(Form, "DGV"), VNo)
+            Assert.That(C(Form, "LVNo").Text, [Is].EqualTo(VNo))
+            Assert.That(Lookup.Text, [Is].EqualTo(Name))
+            Assert.That(C(Form, "TReceipt").Text, [Is].EqualTo("100.00"))
+            Assert.That(C(Form, "TNotes").Text, [Is].EqualTo("first"))
+            C(Form, "TReceipt").Text = ""
+            Ui.Type(C(Form, "TReceipt"), "175")
+            Ui.Click(C(Form, "BTN_Save"))
+            Assert.That(Sql("Select Count(*) From " & Table & " Where " & Ref & "=@p0", If(Table = "Cash", Cust, Head)), [Is].EqualTo(1))
+            Assert.That(Sql("Select VNo+':'+Convert(NVarchar(20),Convert(Int," & Amount & ")) From " & Table & " Where ID=@p0", ID), [Is].EqualTo(VNo & ":175"))
+        Next
+    End Sub
+
+    <Test>
+    Public Sub DeleteRemovesTheReceiptLoadedForEdit()
+        Dim Name As String = Unique("Del")
+        Dim Cust As Integer = NewCustomer(Name)
+        Dim F As billingreceipt = Receipts()
+        Pick(F.TCustomer, F.CGrid, Name)
+        Ui.Type(F.TReceipt, "60")
+        Ui.Click(F.BTN_Save)
+        Dim VNo As String = Sql("Select VNo From Cash Where Customer=@p0", Cust)
+        EditRow(F.DGV, VNo)
+        Using New Ui(DialogResult.Yes)
+            Ui.Click(F.BTN_Delete)
+        End Using
+        Assert.That(Sql("Select Count(*) From Cash Where Customer=@p0", Cust), [Is].EqualTo(0))
+        Assert.That(Listed(F.DGV), Has.No.Member(VNo))
+        Assert.That(F.LVNo.Tag, [Is].EqualTo(""))
+    End Sub
+
+End Class

@@ -28,7 +28,7 @@ Partial Public Class Billingform
                 D_Grid.Rows(i).Cells(NDate.Name).Tag = Format(Data.Rows(i)("Date"), "MM/dd/yyyy")
                 D_Grid.Rows(i).Cells(Type.Name).Value = Data.Rows(i)("Type")
                 D_Grid.Rows(i).Cells(GSTIN.Name).Value = Data.Rows(i)("GSTIN")
-                If D_Grid.Rows(i).Cells(Type.Name).Value.ToString.ToUpper = "CREDIT" Or D_Grid.Rows(i).Cells(Type.Name).Value.ToString.ToUpper = "TOPAY" Then
+                If D_Grid.Rows(i).Cells(Type.Name).Value.ToString.ToUpper = "CREDIT" Then
                     D_Grid.Rows(i).Cells(Customer.Name).Tag = Data.Rows(i)("Customer")
                     D_Grid.Rows(i).Cells(Customer.Name).Value = Data.Rows(i)("VCustomer")
                     D_Grid.Rows(i).Cells(MobileNo.Name).Value = Data.Rows(i)("MCustomer")

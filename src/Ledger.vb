@@ -25,11 +25,12 @@ Public Class Ledger
     Public Sub LoadData()
         Dim Dt As New DataTable
         ' The opening row nets every entry before Fromdate, plus undated entries, into one amount.
-        ' A positive amount shows as Debit and a negative one as Credit. Its Date is Null, so the
-        ' ascending sort puts it first.
+        ' A positive amount shows as Debit and a negative one as Credit; with no entry before
+        ' Fromdate the sum is Null and the balance 0. Its Date is Null, so the ascending sort puts
+        ' it first.
         Str = "With T as (SELECT Convert(NVarchar(20),Convert(Date,'" & Fromdate & "'),103) as VDate,Null " & _
                " as Date,Null as [Customer],'Opening Balance' as Narrations,(Case When Amount>0 Then Amount Else 0 end) as Debit," & _
-               "(Case When Amount<0 Then ABS(Amount) Else 0 end) as Credit,Amount as Balance From ( Select Sum(isnull(debit,0))-Sum(isnull(credit,0))" & _
+               "(Case When Amount<0 Then ABS(Amount) Else 0 end) as Credit,isnull(Amount,0) as Balance From ( Select Sum(isnull(debit,0))-Sum(isnull(credit,0))" & _
                " as Amount FROM [Ledger] Where (Date<'" & Fromdate & "' or Date Is Null)  and Customer='" & Replace(RefName, "'", "''") & "')K"
         ' Fromdate and Todate are spliced in as month-first text, so the server has to read them
         ' as MM/dd/yyyy. Style 103 turns VDate into dd/mm/yyyy for display only.
@@ -38,7 +39,7 @@ Public Class Ledger
         Dt = Get_Datatable(Str)
         DGV.Rows.Clear()
         Dim I As Integer
-        Dim Total As Integer = 0
+        Dim Total As Decimal = 0
         For I = 0 To Dt.Rows.Count - 1
             DGV.Rows.Add()
 

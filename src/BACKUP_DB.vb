@@ -10,13 +10,19 @@ Public Class BACKUP_DB
         If ProcessMode = "Save" Then
             ' One file per run: company_yyyyMMdd_HHmmss.bak in the chosen folder.
             FILELOCATION2.Text = System.IO.Path.Combine(FILELOCATION.Text, COMPANY_NAME.Text & "_" & Format(Now, "yyyyMMdd_HHmmss") & ".bak")
-            If Update_Information("BACKUP DATABASE [" & COMPANY_NAME.Text.Replace("]", "]]") & "] TO DISK='" & FILELOCATION2.Text.Replace("'", "''") & "'") Then
-                MsgBox("Backup completed")
-                Me.DialogResult = Windows.Forms.DialogResult.OK
-                Me.Close()
-            Else
+            Try
+                Using Cmd As New SqlClient.SqlCommand("BACKUP DATABASE [" & COMPANY_NAME.Text.Replace("]", "]]") & "] TO DISK=@Disk", Con_Open())
+                    Cmd.Parameters.AddWithValue("@Disk", FILELOCATION2.Text)
+                    Cmd.ExecuteNonQuery()
+                End Using
+            Catch ex As Exception
+                ConClosed()
                 MsgBox("Backup failed", MsgBoxStyle.Critical)
-            End If
+                Exit Sub
+            End Try
+            MsgBox("Backup completed")
+            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Me.Close()
         End If
     End Sub
 End Class

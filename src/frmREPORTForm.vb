@@ -113,7 +113,7 @@ Public Class frmREPORTForm
                 ' The month choice is only offered when a customer is selected; otherwise the
                 ' report is always a single day.
                 If MsgBox("Press Yes! for One Day,No! for Month", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
-                    Q = " Date Between '" & FilterFromDate & "' And  '" & LastDate & "' " & CQ
+                    Q = " Date Between '" & Format(MCalender.Value, "MM/01/yyyy") & "' And  '" & LastDate & "' " & CQ
                 End If
             End If
 

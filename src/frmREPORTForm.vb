@@ -9,7 +9,7 @@ Public Class frmREPORTForm
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             Dim S As New SaveFileDialog
-            Filter = "Excel|*.xls;*.xlsx"
+            S.Filter = "Excel|*.xls;*.xlsx"
 
 
             If S.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -41,17 +41,18 @@ Public Class frmREPORTForm
                     row = sheet.Table.Rows.Add()
                     For j = 0 To DGV.ColumnCount - 1
                         If DGV.Columns(j).Visible = True Then
-                            If IsDBNull(DGV.Rows(i).Cells(j).Value) = True Then
-                                ' This writes "" back into the grid cell itself, so the grid also
-                                ' changes after an export.
-                                DGV.Rows(i).Cells(j).Value = ""
+                            Dim Value As Object = DGV.Rows(i).Cells(j).Value
+                            If IsDBNull(Value) = True Then
+                                ' A Null is exported as "", the grid itself is left as it is (a
+                                ' bound number column cannot take "").
+                                Value = ""
                             End If
                             ' A column is exported as numeric when its tooltip contains "number"
                             ' in any letter case.
                             If DGV.Columns(j).ToolTipText.ToString.ToLower.Contains("number") = True Then
-                                cell = New WorksheetCell(DGV.Rows(i).Cells(j).Value, DataType.Number)
+                                cell = New WorksheetCell(Value, DataType.Number)
                             Else
-                                cell = New WorksheetCell(DGV.Rows(i).Cells(j).Value)
+                                cell = New WorksheetCell(Value)
                             End If
                             row.Cells.Add(cell)
                         End If

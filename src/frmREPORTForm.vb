@@ -9,7 +9,7 @@ Public Class frmREPORTForm
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             Dim S As New SaveFileDialog
-            Filter = "Excel|*.xls;*.xlsx"
+            S.Filter = "Excel|*.xls;*.xlsx"
 
 
             If S.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -41,17 +41,18 @@ Public Class frmREPORTForm
                     row = sheet.Table.Rows.Add()
                     For j = 0 To DGV.ColumnCount - 1
                         If DGV.Columns(j).Visible = True Then
-                            If IsDBNull(DGV.Rows(i).Cells(j).Value) = True Then
-                                ' This writes "" back into the grid cell itself, so the grid also
-                                ' changes after an export.
-                                DGV.Rows(i).Cells(j).Value = ""
+                            Dim Value As Object = DGV.Rows(i).Cells(j).Value
+                            If IsDBNull(Value) = True Then
+                                ' A Null is exported as "", the grid itself is left as it is (a
+                                ' bound number column cannot take "").
+                                Value = ""
                             End If
                             ' A column is exported as numeric when its tooltip contains "number"
                             ' in any letter case.
                             If DGV.Columns(j).ToolTipText.ToString.ToLower.Contains("number") = True Then
-                                cell = New WorksheetCell(DGV.Rows(i).Cells(j).Value, DataType.Number)
+                                cell = New WorksheetCell(Value, DataType.Number)
                             Else
-                                cell = New WorksheetCell(DGV.Rows(i).Cells(j).Value)
+                                cell = New WorksheetCell(Value)
                             End If
                             row.Cells.Add(cell)
                         End If
@@ -113,17 +114,17 @@ Public Class frmREPORTForm
                 ' The month choice is only offered when a customer is selected; otherwise the
                 ' report is always a single day.
                 If MsgBox("Press Yes! for One Day,No! for Month", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
-                    Q = " Date Between '" & FilterFromDate & "' And  '" & LastDate & "' " & CQ
+                    Q = " Date Between '" & Format(MCalender.Value, "MM/01/yyyy") & "' And  '" & LastDate & "' " & CQ
                 End If
             End If
 
             ' The column order here fixes the grid indexes used below: 3 to 6 are Customer through
             ' ToPlace, and 7 onward are the amount columns.
             Dim Query As String = "Select [VNo],[VDate] as Date,[Type],Case When VCustomer Is Null then [LocalCustomer] else VCustomer end as Customer ,Case When MCustomer Is Null then [LocalMobileNo] else MCustomer end as [LocalMobileNo],[FromPlace],[ToPlace],[Paid],[credit],[TOPAY],[Gross],CGst,SGst,IGst,[LRC], [Amount] from("
-            Query &= " Select ID,VNo,Date,IsNull(Note,'') as Note,Convert(NVarchar(20),Date,103) as VDate,IsNull(Type,'') as Type,IsNull(Receipt,0) as Receipt,LocalCustomer,LocalMobileNo,(Select Phone from Customer Where V.Customer=ID) as MCustomer,(Select Name from Customer Where V.Customer=ID) as VCustomer,(Select Name from GroupInfo Where ID=V.FromPlace) as FromPlace,(Select Name from GroupInfo Where ID=V.ToPlace) as ToPlace,Case when Type='PAID' THEN Gross else 0 end as Paid,Case when Type='CREDIT' THEN Gross else 0 end as credit,Case when Type='TOPAY' THEN Gross else 0 end as TOPAY,Gross,(Select convert(decimaL(15,2),Sum(Case When STax<>0 then Tax/2 else 0 end)) from Transaction_Body Where vno=v.vno) as SGST,(Select convert(decimaL(15,2),Sum(Case When STax<>0 then Tax/2 else 0 end)) from Transaction_Body Where vno=v.vno) as CGST,(Select convert(decimaL(15,2),Sum(Case When ITax<>0 then Tax/2 else 0 end)) from Transaction_Body Where vno=v.vno) as IGST,Customer,Amount ,Balance ,LRC,PAIDLRC,TOPAYLRC,CREDITLRC from Transaction_Header V  Where " & Q & "  Union All"
+            Query &= " Select ID,VNo,Date,IsNull(Note,'') as Note,Convert(NVarchar(20),Date,103) as VDate,IsNull(Type,'') as Type,IsNull(Receipt,0) as Receipt,LocalCustomer,LocalMobileNo,(Select Phone from Customer Where V.Customer=ID) as MCustomer,(Select Name from Customer Where V.Customer=ID) as VCustomer,(Select Name from GroupInfo Where ID=V.FromPlace) as FromPlace,(Select Name from GroupInfo Where ID=V.ToPlace) as ToPlace,Case when Type='PAID' THEN Gross else 0 end as Paid,Case when Type='CREDIT' THEN Gross else 0 end as credit,Case when Type='TOPAY' THEN Gross else 0 end as TOPAY,Gross,(Select convert(decimaL(15,2),Sum(Case When STax<>0 then Tax/2 else 0 end)) from Transaction_Body Where vno=v.vno) as SGST,(Select convert(decimaL(15,2),Sum(Case When STax<>0 then Tax/2 else 0 end)) from Transaction_Body Where vno=v.vno) as CGST,(Select convert(decimaL(15,2),Sum(Case When ITax<>0 then Tax else 0 end)) from Transaction_Body Where vno=v.vno) as IGST,Customer,Amount ,Balance ,LRC,PAIDLRC,TOPAYLRC,CREDITLRC from Transaction_Header V  Where " & Q & "  Union All"
             ' The totals row takes ID 2000000000, so "Order By id" puts it after every booking row
             ' whose ID is below that.
-            Query &= " Select 2000000000,'' as VNo,null as Date,'' as  Note,'' as VDate,'' as Type,sum(Receipt) as Receipt,null as LocalCustomer,null as LocalMobileNo,null as  MCustomer,null as  VCustomer,null as  FromPlace,null as  ToPlace,( Select sum(Gross) from Transaction_Header WHERE  Type='PAID' and " & Q & ") as Paid,( Select sum(Gross) from Transaction_Header WHERE  Type='CREDIT' and " & Q & " ) as credit,( Select sum(Gross) from Transaction_Header WHERE  Type='TOPAY' and " & Q & " ),sum(Gross),(Select convert(decimaL(15,2),Sum(Case When STax<>0 then Tax/2 else 0 end)) from Transaction_Body Where vno In (Select VNo from Transaction_Header V  Where " & Q & ")) as SGST,(Select convert(decimaL(15,2),Sum(Case When STax<>0 then Tax/2 else 0 end)) from Transaction_Body Where vno In (Select VNo from Transaction_Header V  Where " & Q & ")) as CGST,(Select convert(decimaL(15,2),Sum(Case When ITax<>0 then Tax/2 else 0 end)) from Transaction_Body Where vno In (Select VNo from Transaction_Header V  Where " & Q & ")) as ITax,null as Customer,sum(Amount) ,null as Balance ,sum(LRC),SUM(PAIDLRC) AS PAIDLRC,SUM(TOPAYLRC) AS TOPAYLRC,SUM(CREDITLRC) AS CREDITLRC from Transaction_Header V  Where " & Q & "   )T Order By id"
+            Query &= " Select 2000000000,'' as VNo,null as Date,'' as  Note,'' as VDate,'' as Type,sum(Receipt) as Receipt,null as LocalCustomer,null as LocalMobileNo,null as  MCustomer,null as  VCustomer,null as  FromPlace,null as  ToPlace,( Select sum(Gross) from Transaction_Header WHERE  Type='PAID' and " & Q & ") as Paid,( Select sum(Gross) from Transaction_Header WHERE  Type='CREDIT' and " & Q & " ) as credit,( Select sum(Gross) from Transaction_Header WHERE  Type='TOPAY' and " & Q & " ),sum(Gross),(Select convert(decimaL(15,2),Sum(Case When STax<>0 then Tax/2 else 0 end)) from Transaction_Body Where vno In (Select VNo from Transaction_Header V  Where " & Q & ")) as SGST,(Select convert(decimaL(15,2),Sum(Case When STax<>0 then Tax/2 else 0 end)) from Transaction_Body Where vno In (Select VNo from Transaction_Header V  Where " & Q & ")) as CGST,(Select convert(decimaL(15,2),Sum(Case When ITax<>0 then Tax else 0 end)) from Transaction_Body Where vno In (Select VNo from Transaction_Header V  Where " & Q & ")) as ITax,null as Customer,sum(Amount) ,null as Balance ,sum(LRC),SUM(PAIDLRC) AS PAIDLRC,SUM(TOPAYLRC) AS TOPAYLRC,SUM(CREDITLRC) AS CREDITLRC from Transaction_Header V  Where " & Q & "   )T Order By id"
             Me.DGV.DataSource = General_Class.Get_Datatable(Query)
             Dim ii As String
             For i As Integer = 0 To Me.DGV.Columns.Count - 1

@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.IO
 
 ''' <summary>
 ''' Issue 9: the backup dialog (BACKUP_DB), the Tamil typing pad (Tamil, Tamiltxt) and the licence
@@ -21,23 +19,6 @@ Public Class BackupTamilLicenceTests
     Public Sub DropFolder()
         Directory.Delete(Folder, True)
     End Sub
-
-    ''' <summary>
-    ''' Answers a file or folder dialog. Mono shows it as a modal form of its own, whose "owner"
-    ''' field is the dialog: the folder is set as its selected path, a file name typed into its
-    ''' file name box, and its OK (accept) button clicked.
-    ''' </summary>
-    Private Shared Function Choose(chosen As String) As Action(Of Form)
-        Return Sub(F)
-                   Dim Dialog As Object = F.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F)
-                   If TypeOf Dialog Is FolderBrowserDialog Then
-                       Dialog.SelectedPath = chosen
-                   Else
-                       F.Controls.OfType(Of ComboBox).First(Function(C) C.DropDownStyle = ComboBoxStyle.DropDown).Text = chosen
-                   End If
-                   Ui.Click(F.AcceptButton)
-               End Sub
-    End Function
 
     ''' <summary>
     ''' Answers a dialog by running the given clicks once its own message loop runs (so that the
@@ -66,7 +47,7 @@ Public Class BackupTamilLicenceTests
                                                        Ui.Click(B.BTN_Browse)
                                                        Ui.Click(B.BTN_Start)
                                                        Result = B.DialogResult
-                                                   End Sub), Choose(Folder), DialogResult.OK)
+                                                   End Sub), Ui.Choose(Folder), DialogResult.OK)
             Ui.Click(Main.Label3)
             Assert.That(Answers.Messages.Last(), [Is].EqualTo("Backup completed"))
         End Using
@@ -148,7 +129,7 @@ Public Class BackupTamilLicenceTests
         Dim Answers As New Ui(DialogResult.No, Later(Of LICENSE)(Sub(L)
                                                                      Label = L.LabelName.Text
                                                                      Ui.Click(button(L))
-                                                                 End Sub), Choose(chosen), DialogResult.OK)
+                                                                 End Sub), Ui.Choose(chosen), DialogResult.OK)
         Using Answers
             Check = Main.Licenceinfo()
         End Using

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 
 ''' <summary>Billing (issue #4): bills entered on Billingform as Mainform opens it.</summary>
 <TestFixture>
@@ -19,15 +18,6 @@ Public Class BillingTests
         Ui.Click(M.BTN_Billing)
         F = M.MDITab.TabPages(M.MDITab.TabPages.Count - 1).Form
     End Sub
-
-    Private Shared Function Sql(text As String, ParamArray values As Object()) As Object
-        Using Cmd As New SqlCommand(text, General_Class.Con_Open())
-            For i As Integer = 0 To values.Length - 1
-                Cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return Cmd.ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Sub Raise(control As Control, name As String, args As EventArgs)
         control.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {args})

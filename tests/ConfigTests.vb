@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 ''' <summary>
 ''' Issue #6: Config's masters (customers, products, GroupInfo kinds) and its reports (GSTR 1 B,
 ''' Today Bills with the customer filter), each exported to Excel.
@@ -13,13 +12,7 @@ Public Class ConfigTests
     End Sub
 
     Private Shared Function Unique(ByVal text As String) As String
-        Return "C6" & Guid.NewGuid().ToString("N").Substring(0, 8) & text
-    End Function
-
-    ''' <summary>Raises a Mainform button and hands on the form of the tab it opens.</summary>
-    Private Shared Function Opened(Of T As Form)(ByVal button As Control) As T
-        Ui.Click(button)
-        Return Main.MDITab.TabPages(Main.MDITab.TabPages.Count - 1).Form
+        Return Session.Unique("C6") & text
     End Function
 
     ''' <summary>Raises a Config button and hands on the form it shows in its CPanel.</summary>
@@ -74,18 +67,10 @@ Public Class ConfigTests
                End Sub
     End Function
 
-    ''' <summary>Answers Mono's SaveFileDialog (a CommonDialog's form) with a file name and its Save button.</summary>
-    Private Shared Function SaveAs(ByVal path As String) As Action(Of Form)
-        Return Sub(F)
-                   F.Controls.OfType(Of ComboBox)().First(Function(B) B.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                   F.Controls.OfType(Of Button)().First(Function(B) B.Text = "Save").PerformClick()
-               End Sub
-    End Function
-
     ''' <summary>Exports the report through its Excel button and reads the file back, a row a line.</summary>
     Private Shared Function Export(ByVal R As frmREPORTForm) As String()
         Dim Path As String = IO.Path.Combine(IO.Path.GetTempPath(), Unique(""))
-        Using Answers As New Ui(SaveAs(Path))
+        Using Answers As New Ui(Ui.Choose(Path))
             Ui.Click(R.Button1)
             Assert.That(Answers.Messages.Last(), [Is].EqualTo("Exported"))
         End Using

@@ -5,20 +5,6 @@
 <TestFixture>
 Public Class HomeTests
 
-    Private Shared Function Sql(text As String, ParamArray values As Object()) As Object
-        Using Con As New SqlClient.SqlConnection(General_Class.GetFilePath()), Cmd As New SqlClient.SqlCommand(text, Con)
-            For i As Integer = 0 To values.Length - 1
-                Cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Con.Open()
-            Return Cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    Private Shared Function Unique(prefix As String) As String
-        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
-    End Function
-
     Private Shared ReadOnly First As Date = DateSerial(Today.Year, Today.Month, 1)
 
     ''' <summary>A customer whose opening balance is dated a month back, as frmCustomer stores it.</summary>
@@ -230,13 +216,7 @@ Public Class HomeTests
         Dim V As String = Nothing, Name As String = LedgerCustomer(V)
         Dim Path As String = IO.Path.Combine(IO.Path.GetTempPath(), Unique("ledger"))
         Dim Said As New List(Of String)
-        ' Mono's SaveFileDialog is a Form whose owner field is the dialog: type the name and click Save.
-        Dim SaveAs As Action(Of Form) = Sub(F As Form)
-                                            Dim Dialog As Object = F.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F)
-                                            Dim Part = Function(N As String) GetType(FileDialog).GetField(N, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Dialog)
-                                            CType(Part("fileNameComboBox"), ComboBox).Text = Path
-                                            CType(Part("openSaveButton"), Button).PerformClick()
-                                        End Sub
+        Dim SaveAs As Action(Of Form) = Ui.Choose(Path)
         InLedger(Name, Sub(L)
                            For Each Reply As Object In {SaveAs, DialogResult.Cancel}
                                ' This Ui sees the open Ledger dialog first and leaves it be.

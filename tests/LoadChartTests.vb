@@ -9,16 +9,6 @@ Public Class LoadChartTests
     Private Route, Place, Driver, Lorry As Integer
     Private Form As LoadChart
 
-    Private Shared Function Sql(query As String, ParamArray values As Object()) As Object
-        Using C As New SqlClient.SqlConnection(VelvoVex.My.Settings.ConString), Cmd As New SqlClient.SqlCommand(query, C)
-            For I As Integer = 0 To values.Length - 1
-                Cmd.Parameters.AddWithValue("@p" & I, If(values(I), DBNull.Value))
-            Next
-            C.Open()
-            Return Cmd.ExecuteScalar()
-        End Using
-    End Function
-
     Private Shared Function Group(kind As String, name As String, Optional route As Object = Nothing) As Integer
         Return CInt(Sql("Insert Into GroupInfo(GroupInfo,Name,Tamil,RouteID) Values(@p0,@p1,@p2,@p3); Select SCOPE_IDENTITY()", kind, name, "த" & name, route))
     End Function

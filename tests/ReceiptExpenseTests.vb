@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 
 ''' <summary>
 ''' Issue 5: receipts (billingreceipt, Cash table, C-n) and expenses (BillingExpenses, Expenses
@@ -6,20 +5,6 @@ Imports System.Data.SqlClient
 ''' </summary>
 <TestFixture>
 Public Class ReceiptExpenseTests
-
-    Private Shared Function Sql(text As String, ParamArray values As Object()) As Object
-        Using Con As New SqlConnection(General_Class.GetFilePath()), Cmd As New SqlCommand(text, Con)
-            For i As Integer = 0 To values.Length - 1
-                Cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Con.Open()
-            Return Cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    Private Shared Function Unique(prefix As String) As String
-        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
-    End Function
 
     Private Shared Function NewCustomer(name As String, Optional balance As Decimal = 0) As Integer
         Return Sql("Insert Into Customer(Parent,Name,City,Balance,Date) Values('Customer',@p0,'Salem',@p1,GETDATE()); Select Convert(Int,SCOPE_IDENTITY())", name, balance)
@@ -30,13 +15,11 @@ Public Class ReceiptExpenseTests
     End Function
 
     Private Shared Function Receipts() As billingreceipt
-        Ui.Click(Main.BTNReceipt)
-        Return Main.MDITab.TabPages(Main.MDITab.TabPages.Count - 1).Form
+        Return Opened(Of billingreceipt)(Main.BTNReceipt)
     End Function
 
     Private Shared Function Expenses() As BillingExpenses
-        Ui.Click(Main.Label2)
-        Return Main.MDITab.TabPages(Main.MDITab.TabPages.Count - 1).Form
+        Return Opened(Of BillingExpenses)(Main.Label2)
     End Function
 
     ''' <summary>Answers the DATESEARCH dialog that a date label opens with the given day.</summary>

@@ -18,6 +18,27 @@ Public Module Session
         Return Answers
     End Function
 
+    ''' <summary>Runs a statement on the test database with the values @p0, @p1, ... and returns its first value.</summary>
+    Public Function Sql(text As String, ParamArray values As Object()) As Object
+        Using Con As New SqlConnection(General_Class.GetFilePath()), Cmd As New SqlCommand(text, Con)
+            For i As Integer = 0 To values.Length - 1
+                Cmd.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
+            Next
+            Con.Open()
+            Return Cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Public Function Unique(prefix As String) As String
+        Return prefix & Guid.NewGuid().ToString("N").Substring(0, 8)
+    End Function
+
+    ''' <summary>Raises a Mainform button and hands on the form of the tab it opens.</summary>
+    Public Function Opened(Of T As Form)(button As Control) As T
+        Ui.Click(button)
+        Return Main.MDITab.TabPages(Main.MDITab.TabPages.Count - 1).Form
+    End Function
+
     Public ReadOnly Property Main As Mainform
         Get
             If VelvoVex.My.MyProject.Forms.Mainform.M_UserName = 0 Then SignIn(FirstUser, FirstPassword, DialogResult.Yes)

@@ -36,6 +36,23 @@ Public Class Ui
         GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {args})
     End Sub
 
+    ''' <summary>
+    ''' Answers a file or folder dialog. Mono shows it as a modal form of its own, whose "owner"
+    ''' field is the dialog: the folder is set as its selected path, a file name typed into its
+    ''' file name box, and its OK (accept) button clicked.
+    ''' </summary>
+    Public Shared Function Choose(chosen As String) As Action(Of Form)
+        Return Sub(F)
+                   Dim Dialog As Object = F.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F)
+                   If TypeOf Dialog Is FolderBrowserDialog Then
+                       Dialog.SelectedPath = chosen
+                   Else
+                       F.Controls.OfType(Of ComboBox).First(Function(C) C.DropDownStyle = ComboBoxStyle.DropDown).Text = chosen
+                   End If
+                   Ui.Click(F.AcceptButton)
+               End Sub
+    End Function
+
     Public Shared Sub Click(control As Control)
         Raise(control, "OnClick", EventArgs.Empty)
     End Sub

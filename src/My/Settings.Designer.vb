@@ -51,7 +51,7 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=VelvoVex;User ID=sa;Password=VelvoVex")> _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=VelvoVex;User ID=velvovex;Password=velvovex;Integrated Security=False")> _
         Public ReadOnly Property ConnectionString() As String
             Get
                 Return CType(Me("ConnectionString"), String)

@@ -1,4 +1,3 @@
-
 ''' <summary>
 ''' Issue 9: the backup dialog (BACKUP_DB), the Tamil typing pad (Tamil, Tamiltxt) and the licence
 ''' dialog (LICENSE), opened from Mainform as a user opens them.

@@ -46,3 +46,14 @@ Public Module Session
         End Get
     End Property
 End Module
+
+''' <summary>
+''' Signs in before any test runs, so that no test's answers are taken by the sign-in's dialogs.
+''' </summary>
+<SetUpFixture>
+Public Class SignedInFirst
+    <OneTimeSetUp>
+    Public Sub SignIn()
+        Assert.That(Main.M_UserName, [Is].EqualTo(1))
+    End Sub
+End Class

@@ -100,8 +100,7 @@ Public Class BackupTamilLicenceTests
     Public Sub TamilPadAndTheBillingNameBoxesTurnTypedLatinIntoTamil()
         Assert.That(TypeOnPad("ammaa thamiz naan 12!, ok."), [Is].EqualTo({"அம்மா தமிழ் னான் 12!, ஒக்."}))
 
-        Ui.Click(Main.BTN_Billing)
-        Dim F As Billingform = Main.MDITab.TabPages(Main.MDITab.TabPages.Count - 1).Form
+        Dim F As Billingform = Opened(Of Billingform)(Main.BTN_Billing)
         Ui.Type(F.TCustomer, "thamiz")
         Ui.Type(F.ConSignee, "ammaa")
         Assert.That({F.TCustomer.Text, F.ConSignee.Text}, [Is].EqualTo({"தமிழ்", "அம்மா"}))

@@ -15,20 +15,15 @@ Public Class BillingTests
         Sql("Insert Into GroupInfo(GroupInfo,Name,Tamil) Values('PLACES',@p0,@p0),('PLACES',@p1,@p1)", "From" & N, "To" & N)
         Sql("Insert Into Customer(Parent,Name,Tamil,Phone,GSTIN,Balance) Values('Customers',@p0,@p0,@p1,@p2,0)", "ZQ" & N, "98" & N, "33GST" & N)
         Sql("Insert Into Search_Table(Name,SType) Values(@p0,'Consignee')", Tamiltxt.ToTamil("kumaar" & N))
-        Ui.Click(M.BTN_Billing)
-        F = M.MDITab.TabPages(M.MDITab.TabPages.Count - 1).Form
-    End Sub
-
-    Private Shared Sub Raise(control As Control, name As String, args As EventArgs)
-        control.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {args})
+        F = Opened(Of Billingform)(M.BTN_Billing)
     End Sub
 
     ''' <summary>Enters a lookup box, types, and presses Enter (its KeyDown, then the KeyPress of Enter).</summary>
     Private Sub Pick(box As TextBox, text As String)
-        Raise(box, "OnEnter", EventArgs.Empty)
+        Ui.Raise(box, "OnEnter", EventArgs.Empty)
         Ui.Type(box, text)
         Ui.Key(box, Keys.Enter)
-        Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Ui.Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
     End Sub
 
     Private Sub Edit(row As Integer, column As DataGridViewColumn, value As String)
@@ -82,7 +77,7 @@ Public Class BillingTests
 
     Private Sub ClickList(column As DataGridViewColumn, ParamArray replies As Object())
         Using New Ui(replies)
-            Raise(F.D_Grid, "OnCellClick", New DataGridViewCellEventArgs(column.Index, 0))
+            Ui.Raise(F.D_Grid, "OnCellClick", New DataGridViewCellEventArgs(column.Index, 0))
         End Using
     End Sub
 
@@ -107,7 +102,7 @@ Public Class BillingTests
         Assert.That(F.LVNo.Text, [Is].EqualTo(VNo))
 
         ' The type lookup: P typed and rubbed out lists all three; Down, Down, Up and Enter choose CREDIT.
-        Raise(F.TType, "OnEnter", EventArgs.Empty)
+        Ui.Raise(F.TType, "OnEnter", EventArgs.Empty)
         Ui.Type(F.TType, "P")
         F.TType.Text = ""
         Assert.That(F.C_Grid.Rows.Cast(Of DataGridViewRow).Select(Function(R) R.Cells(1).Value).ToList(), [Is].EqualTo({"PAID", "CREDIT", "TOPAY"}))

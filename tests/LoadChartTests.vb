@@ -72,8 +72,7 @@ Public Class LoadChartTests
         Place = Group("PLACES", Name & "P", Route)
         Driver = Group("DRIVER", Name & "D")
         Lorry = Group("LORRY", Name & "L")
-        Ui.Click(M.Label4)
-        Form = M.MDITab.TabPages(M.MDITab.TabPages.Count - 1).Form
+        Form = Opened(Of LoadChart)(M.Label4)
     End Sub
 
     <Test>

@@ -32,8 +32,9 @@ Public Class Ui
         Clock.Dispose()
     End Sub
 
-    Private Shared Sub Raise(control As Control, name As String, args As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {args})
+    ''' <summary>Raises an event through the control's own protected On... method.</summary>
+    Public Shared Sub Raise(control As Control, name As String, args As EventArgs)
+        control.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {args})
     End Sub
 
     ''' <summary>

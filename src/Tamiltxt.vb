@@ -2,12 +2,15 @@
 ''' A TextBox that turns the Latin keys typed into Tamil through Mainform.TAMIL. The keys of the
 ''' word being typed are kept, and the word is written anew on every key, the longest key first:
 ''' "kaa" gives கா, "nhaan" gives நான். Keys missing from the table pass through as typed.
+''' Ctrl pressed and released on its own switches the box between Tamil and Latin typing.
 ''' </summary>
 Public Class Tamiltxt
     Inherits TextBox
 
     Dim Word As String = ""
     Dim Shown As Integer = 0
+    Dim Latin As Boolean = False
+    Dim CtrlAlone As Boolean = False
 
     Public Shared Function ToTamil(ByVal Latin As String) As String
         Dim Result As New System.Text.StringBuilder
@@ -25,7 +28,7 @@ Public Class Tamiltxt
     End Function
 
     Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
-        If Not Mainform.TAMIL.ContainsKey(e.KeyChar.ToString) Then
+        If Latin OrElse Not Mainform.TAMIL.ContainsKey(e.KeyChar.ToString) Then
             Word = ""
             Shown = 0
             MyBase.OnKeyPress(e)
@@ -42,7 +45,14 @@ Public Class Tamiltxt
 
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
         If e.KeyCode = Keys.Back OrElse e.KeyCode = Keys.Delete OrElse e.KeyCode = Keys.Left OrElse e.KeyCode = Keys.Right OrElse e.KeyCode = Keys.Home OrElse e.KeyCode = Keys.End Then Word = "" : Shown = 0
+        CtrlAlone = e.KeyCode = Keys.ControlKey
         MyBase.OnKeyDown(e)
+    End Sub
+
+    Protected Overrides Sub OnKeyUp(ByVal e As KeyEventArgs)
+        If e.KeyCode = Keys.ControlKey AndAlso CtrlAlone Then Latin = Not Latin : Word = "" : Shown = 0
+        CtrlAlone = False
+        MyBase.OnKeyUp(e)
     End Sub
 
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)

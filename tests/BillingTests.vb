@@ -131,6 +131,30 @@ Public Class BillingTests
         Assert.That({F.D_Grid.Rows(0).Cells(F.VNo.Name).Value, F.D_Grid.Rows(0).Cells(F.Customer.Name).Value}, [Is].EqualTo({VNo, "ZQ" & N}))
     End Sub
 
+    ''' <summary>
+    ''' Issue 12: Ctrl alone switches the customer box to Latin typing, so a CREDIT customer whose
+    ''' name starts with Tamil keys is found; Ctrl with another key does not switch, and Ctrl again
+    ''' types Tamil, starting a new word.
+    ''' </summary>
+    <Test>
+    Public Sub CtrlAloneSwitchesTheCustomerBoxBetweenTamilAndLatinTyping()
+        Dim Name As String = "Murugan" & N
+        Sql("Insert Into Customer(Parent,Name,Tamil,Phone,GSTIN,Balance) Values('Customers',@p0,@p0,@p1,@p2,0)", Name, "97" & N, "33MU" & N)
+        Pick(F.TType, "C")
+        Ui.Key(F.TCustomer, Keys.ControlKey)
+        Pick(F.TCustomer, Name)
+        Assert.That({F.TCustomer.Text, F.TMobile.Text, F.TGSTIN.Text}, [Is].EqualTo({Name, "97" & N, "33MU" & N}))
+
+        F.TCustomer.Text = ""
+        Ui.Raise(F.TCustomer, "OnKeyDown", New KeyEventArgs(Keys.ControlKey Or Keys.Control))
+        Ui.Key(F.TCustomer, Keys.S Or Keys.Control)
+        Ui.Raise(F.TCustomer, "OnKeyUp", New KeyEventArgs(Keys.ControlKey))
+        Ui.Type(F.TCustomer, "mu")
+        Ui.Key(F.TCustomer, Keys.ControlKey)
+        Ui.Type(F.TCustomer, "rukan")
+        Assert.That(F.TCustomer.Text, [Is].EqualTo("muருகன்"))
+    End Sub
+
     <Test>
     Public Sub AmountIsTheLinesNetWithTaxPlusLrcAndDdAndTheTotalsAreStored()
         Fill("CREDIT", "ZQ" & N)

@@ -58,8 +58,10 @@ Public Class Ui
         Raise(control, "OnClick", EventArgs.Empty)
     End Sub
 
+    ''' <summary>Presses and releases the key.</summary>
     Public Shared Sub Key(control As Control, keyData As Keys)
         Raise(control, "OnKeyDown", New KeyEventArgs(keyData))
+        Raise(control, "OnKeyUp", New KeyEventArgs(keyData))
     End Sub
 
     ''' <summary>Types the text one key at a time, as the keyboard would.</summary>

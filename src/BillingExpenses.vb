@@ -279,6 +279,16 @@ Public Class BillingExpenses
 
     End Sub
 
+    Private Sub BTN_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Delete.Click
+        ' As on the receipt form: the prompt shows the number in LVNo, the delete goes by the ID in LVNo.Tag.
+        If MsgBox("Confirm To Delete " & Me.LVNo.Text & "?", vbYesNo) = MsgBoxResult.Yes Then
+            Dim HT As New Hashtable
+            HT.Add("@ID", CInt(Val(LVNo.Tag)))
+            Cmd_ExecuteParameter("Delete from Expenses Where ID=@ID", HT)
+            Call TClear() : Call GetData()
+        End If
+    End Sub
+
     Private Sub BTNSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNSearch.Click
         Try
 

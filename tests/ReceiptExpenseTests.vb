@@ -197,22 +197,33 @@ Public Class ReceiptExpenseTests
         Next
     End Sub
 
+    ''' <summary>Delete, answered No, keeps the voucher loaded with Edit; answered Yes, deletes it and clears the form (issue 13 for expenses).</summary>
     <Test>
-    Public Sub DeleteRemovesTheReceiptLoadedForEdit()
+    Public Sub DeleteRemovesTheVoucherLoadedForEditWhenConfirmed()
         Dim Name As String = Unique("Del")
         Dim Cust As Integer = NewCustomer(Name)
-        Dim F As billingreceipt = Receipts()
-        Pick(F.TCustomer, F.CGrid, Name)
-        Ui.Type(F.TReceipt, "60")
-        Ui.Click(F.BTN_Save)
-        Dim VNo As String = Sql("Select VNo From Cash Where Customer=@p0", Cust)
-        EditRow(F.DGV, VNo)
-        Using New Ui(DialogResult.Yes)
-            Ui.Click(F.BTN_Delete)
-        End Using
-        Assert.That(Sql("Select Count(*) From Cash Where Customer=@p0", Cust), [Is].EqualTo(0))
-        Assert.That(Listed(F.DGV), Has.No.Member(VNo))
-        Assert.That(F.LVNo.Tag, [Is].EqualTo(""))
+        Dim Head As Integer = NewGroup("EXPENSES", Name)
+        For Each Form As Form In {Receipts(), Expenses()}
+            Dim Table As String = If(TypeOf Form Is billingreceipt, "Cash", "Expenses")
+            Dim Ref As String = If(TypeOf Form Is billingreceipt, "Customer", "Expenses") & "=@p0"
+            Dim ID As Integer = If(Table = "Cash", Cust, Head)
+            Pick(C(Form, If(Table = "Cash", "TCustomer", "TExpenses")), C(Form, "CGrid"), Name)
+            Ui.Type(C(Form, "TReceipt"), "60")
+            Ui.Click(C(Form, "BTN_Save"))
+            Dim VNo As String = Sql("Select VNo From " & Table & " Where " & Ref, ID)
+            EditRow(C(Form, "DGV"), VNo)
+            Dim Answers As New Ui(DialogResult.No, DialogResult.Yes)
+            Using Answers
+                Ui.Click(C(Form, "BTN_Delete"))
+                Assert.That(Sql("Select Count(*) From " & Table & " Where " & Ref, ID), [Is].EqualTo(1))
+                Assert.That(Listed(C(Form, "DGV")), Has.Member(VNo))
+                Ui.Click(C(Form, "BTN_Delete"))
+            End Using
+            Assert.That(Answers.Messages, [Is].EqualTo({"Confirm To Delete " & VNo & "?", "Confirm To Delete " & VNo & "?"}))
+            Assert.That(Sql("Select Count(*) From " & Table & " Where " & Ref, ID), [Is].EqualTo(0))
+            Assert.That(Listed(C(Form, "DGV")), Has.No.Member(VNo))
+            Assert.That(C(Form, "LVNo").Tag, [Is].EqualTo(""))
+        Next
     End Sub
 
 End Class

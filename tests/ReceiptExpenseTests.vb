@@ -65,6 +65,24 @@ Public Class ReceiptExpenseTests
         Return form.Controls.Find(name, True)(0)
     End Function
 
+''' <summary>What differs between the two forms: the voucher table, its number prefix, the lookup box, the column naming the pick and the amount column.</summary>
+    Private Shared Function Kind(form As Form) As (Table As String, Prefix As String, Lookup As String, Ref As String, Amount As String)
+        Return If(TypeOf form Is billingreceipt, ("Cash", "C-", "TCustomer", "Customer", "Receipt"), ("Expenses", "E-", "TExpenses", "Expenses", "Amount"))
+    End Function
+
+    ''' <summary>Registers the name for the form (a customer for receipts, an expense head for expenses) and returns its ID.</summary>
+    Private Shared Function NewPick(form As Form, name As String) As Integer
+        Return If(TypeOf form Is billingreceipt, NewCustomer(name), NewGroup("EXPENSES", name))
+    End Function
+
+    ''' <summary>Picks the name in the form's lookup, types the amount and notes, and saves.</summary>
+    Private Shared Sub SaveVoucher(form As Form, name As String, amount As String, Optional notes As String = "")
+        Pick(C(form, Kind(form).Lookup), C(form, "CGrid"), name)
+        Ui.Type(C(form, "TReceipt"), amount)
+        Ui.Type(C(form, "TNotes"), notes)
+        Ui.Click(C(form, "BTN_Save"))
+    End Sub
+
     Private Shared Function SaveWith(button As Label) As List(Of String)
         Dim Answers As New Ui()
         Using Answers
@@ -125,23 +143,15 @@ Public Class ReceiptExpenseTests
     <Test>
     Public Sub VouchersAreNumberedAfterTheHighestNumberNotTheHighestText()
         For Each Form As Form In {Receipts(), Expenses()}
-            Dim Table As String = If(TypeOf Form Is billingreceipt, "Cash", "Expenses")
-            Dim Prefix As String = If(TypeOf Form Is billingreceipt, "C-", "E-")
-            Dim Top As Long = Sql("Select IsNull(Max(Convert(BigInt,Replace(VNo,@p0,''))),0) From " & Table, Prefix)
+            Dim K = Kind(Form)
+            Dim Top As Long = Sql("Select IsNull(Max(Convert(BigInt,Replace(VNo,@p0,''))),0) From " & K.Table, K.Prefix)
             Dim X As Long = CLng(10 ^ (Top + 1).ToString().Length)
-            Sql("Insert Into " & Table & "(VNo,Date) Values(@p0,GETDATE()),(@p1,GETDATE())", Prefix & (9 * X), Prefix & (10 * X))
+            Sql("Insert Into " & K.Table & "(VNo,Date) Values(@p0,GETDATE()),(@p1,GETDATE())", K.Prefix & (9 * X), K.Prefix & (10 * X))
             Dim Name As String = Unique("Num")
-            If TypeOf Form Is billingreceipt Then
-                NewCustomer(Name)
-                Pick(C(Form, "TCustomer"), C(Form, "CGrid"), Name)
-            Else
-                NewGroup("EXPENSES", Name)
-                Pick(C(Form, "TExpenses"), C(Form, "CGrid"), Name)
-            End If
-            Ui.Type(C(Form, "TReceipt"), "10")
-            Ui.Click(C(Form, "BTN_Save"))
-            Assert.That(Sql("Select Max(ID) From " & Table & " Where VNo=@p0", Prefix & (10 * X + 1)), [Is].Not.EqualTo(DBNull.Value))
-            Assert.That(C(Form, "LVNo").Text, [Is].EqualTo(Prefix & (10 * X + 2)))
+            NewPick(Form, Name)
+            SaveVoucher(Form, Name, "10")
+            Assert.That(Sql("Select Max(ID) From " & K.Table & " Where VNo=@p0", K.Prefix & (10 * X + 1)), [Is].Not.EqualTo(DBNull.Value))
+            Assert.That(C(Form, "LVNo").Text, [Is].EqualTo(K.Prefix & (10 * X + 2)))
         Next
     End Sub
 
@@ -170,30 +180,23 @@ Public Class ReceiptExpenseTests
     <Test>
     Public Sub EditLoadsAVoucherBackAndSavesOverItKeepingItsNumber()
         Dim Name As String = Unique("Edit")
-        Dim Cust As Integer = NewCustomer(Name)
-        Dim Head As Integer = NewGroup("EXPENSES", Name)
         For Each Form As Form In {Receipts(), Expenses()}
-            Dim Table As String = If(TypeOf Form Is billingreceipt, "Cash", "Expenses")
-            Dim Amount As String = If(TypeOf Form Is billingreceipt, "Receipt", "Amount")
-            Dim Ref As String = If(TypeOf Form Is billingreceipt, "Customer", "Expenses")
-            Dim Lookup As TextBox = If(TypeOf Form Is billingreceipt, C(Form, "TCustomer"), C(Form, "TExpenses"))
-            Pick(Lookup, C(Form, "CGrid"), Name)
-            Ui.Type(C(Form, "TReceipt"), "100")
-            Ui.Type(C(Form, "TNotes"), "first")
-            Ui.Click(C(Form, "BTN_Save"))
-            Dim ID As Integer = Sql("Select ID From " & Table & " Where " & Ref & "=@p0", If(Table = "Cash", Cust, Head))
-            Dim VNo As String = Sql("Select VNo From " & Table & " Where ID=@p0", ID)
+            Dim K = Kind(Form)
+            Dim Picked As Integer = NewPick(Form, Name)
+            SaveVoucher(Form, Name, "100", "first")
+            Dim ID As Integer = Sql("Select ID From " & K.Table & " Where " & K.Ref & "=@p0", Picked)
+            Dim VNo As String = Sql("Select VNo From " & K.Table & " Where ID=@p0", ID)
 
             EditRow(C(Form, "DGV"), VNo)
             Assert.That(C(Form, "LVNo").Text, [Is].EqualTo(VNo))
-            Assert.That(Lookup.Text, [Is].EqualTo(Name))
+            Assert.That(C(Form, K.Lookup).Text, [Is].EqualTo(Name))
             Assert.That(C(Form, "TReceipt").Text, [Is].EqualTo("100.00"))
             Assert.That(C(Form, "TNotes").Text, [Is].EqualTo("first"))
             C(Form, "TReceipt").Text = ""
             Ui.Type(C(Form, "TReceipt"), "175")
             Ui.Click(C(Form, "BTN_Save"))
-            Assert.That(Sql("Select Count(*) From " & Table & " Where " & Ref & "=@p0", If(Table = "Cash", Cust, Head)), [Is].EqualTo(1))
-            Assert.That(Sql("Select VNo+':'+Convert(NVarchar(20),Convert(Int," & Amount & ")) From " & Table & " Where ID=@p0", ID), [Is].EqualTo(VNo & ":175"))
+            Assert.That(Sql("Select Count(*) From " & K.Table & " Where " & K.Ref & "=@p0", Picked), [Is].EqualTo(1))
+            Assert.That(Sql("Select VNo+':'+Convert(NVarchar(20),Convert(Int," & K.Amount & ")) From " & K.Table & " Where ID=@p0", ID), [Is].EqualTo(VNo & ":175"))
         Next
     End Sub
 
@@ -201,26 +204,22 @@ Public Class ReceiptExpenseTests
     <Test>
     Public Sub DeleteRemovesTheVoucherLoadedForEditWhenConfirmed()
         Dim Name As String = Unique("Del")
-        Dim Cust As Integer = NewCustomer(Name)
-        Dim Head As Integer = NewGroup("EXPENSES", Name)
         For Each Form As Form In {Receipts(), Expenses()}
-            Dim Table As String = If(TypeOf Form Is billingreceipt, "Cash", "Expenses")
-            Dim Ref As String = If(TypeOf Form Is billingreceipt, "Customer", "Expenses") & "=@p0"
-            Dim ID As Integer = If(Table = "Cash", Cust, Head)
-            Pick(C(Form, If(Table = "Cash", "TCustomer", "TExpenses")), C(Form, "CGrid"), Name)
-            Ui.Type(C(Form, "TReceipt"), "60")
-            Ui.Click(C(Form, "BTN_Save"))
-            Dim VNo As String = Sql("Select VNo From " & Table & " Where " & Ref, ID)
+            Dim K = Kind(Form)
+            Dim Mine As String = " From " & K.Table & " Where " & K.Ref & "=@p0"
+            Dim Picked As Integer = NewPick(Form, Name)
+            SaveVoucher(Form, Name, "60")
+            Dim VNo As String = Sql("Select VNo" & Mine, Picked)
             EditRow(C(Form, "DGV"), VNo)
             Dim Answers As New Ui(DialogResult.No, DialogResult.Yes)
             Using Answers
                 Ui.Click(C(Form, "BTN_Delete"))
-                Assert.That(Sql("Select Count(*) From " & Table & " Where " & Ref, ID), [Is].EqualTo(1))
+                Assert.That(Sql("Select Count(*)" & Mine, Picked), [Is].EqualTo(1))
                 Assert.That(Listed(C(Form, "DGV")), Has.Member(VNo))
                 Ui.Click(C(Form, "BTN_Delete"))
             End Using
             Assert.That(Answers.Messages, [Is].EqualTo({"Confirm To Delete " & VNo & "?", "Confirm To Delete " & VNo & "?"}))
-            Assert.That(Sql("Select Count(*) From " & Table & " Where " & Ref, ID), [Is].EqualTo(0))
+            Assert.That(Sql("Select Count(*)" & Mine, Picked), [Is].EqualTo(0))
             Assert.That(Listed(C(Form, "DGV")), Has.No.Member(VNo))
             Assert.That(C(Form, "LVNo").Tag, [Is].EqualTo(""))
         Next

@@ -176,7 +176,7 @@ Public Class BillingExpenses
         Dim D As Object
         D = sender.Tag
 
-        cld.MCalender.SetDate(D)
+        cld.MCalender.SetDate(Date.ParseExact(D, "MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture))
         If cld.ShowDialog() = DialogResult.OK Then
             ' The same two formats as Form1_Load, so searches use the chosen date.
             sender.Tag = Format(cld.MCalender.SelectionStart.Date, "MM/dd/yyyy")
@@ -243,7 +243,7 @@ Public Class BillingExpenses
                 Call TClear() : Call GetData()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -315,7 +315,8 @@ Public Class BillingExpenses
         Select Case CType(sender, TextBox).Name
             Case TExpenses.Name
                 ' This is a prefix match capped at 20 rows, with quotes doubled for the SQL
-                ' literal.
+                ' literal. A typed name drops the head picked before.
+                Me.TExpenses.Tag = 0
                 Me.CGrid.DataSource = Get_Datatable("select Top(20) ID,Name from GroupInfo Where GroupInfo='EXPENSES' And Name Like '" & Me.TExpenses.Text.Replace("'", "''") & "%'")
         End Select
     End Sub
@@ -351,8 +352,9 @@ Public Class BillingExpenses
                             ' The text must be set before the grid is cleared. Setting Text fires
                             ' TextChanged, which fills the grid again, and the next line leaves it
                             ' empty.
-                            Me.TExpenses.Tag = Me.CGrid.CurrentRow.Cells(0).Value
+                            Dim Picked As Object = Me.CGrid.CurrentRow.Cells(0).Value
                             Me.TExpenses.Text = Me.CGrid.CurrentRow.Cells(1).Value
+                            Me.TExpenses.Tag = Picked
                             Me.CGrid.DataSource = Nothing
                             Me.TReceipt.Focus()
                         Catch ex As Exception

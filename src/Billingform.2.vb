@@ -15,7 +15,7 @@ Partial Public Class Billingform
         frm.Width = Panel1.Width - 3
         frm.Height = Panel1.Height
         Panel1.Controls.Add(frm)
-        frm.TopLevel = True
+        frm.BringToFront()
     End Sub
 
     Sub Reload()
@@ -46,8 +46,8 @@ Partial Public Class Billingform
             LVNo.Tag = ""
             Dim id As String = ""
             If L_V_No.Text = "" Then
-                ' An empty L_V_No falls back to "K" as the voucher prefix.
-                id = "K"
+                ' An empty L_V_No falls back to "KR" as the voucher prefix, as in TClear and the save.
+                id = "KR"
             Else
                 id = L_V_No.Text
             End If
@@ -55,8 +55,8 @@ Partial Public Class Billingform
 
             ' Builds the next voucher number as id & pf & "-" & n, where n is one more than the
             ' largest numeric suffix among existing vouchers with that prefix. Suffixes are
-            ' compared as BigInt, not text, so with id "K" and pf "A", KA-7 and KA-12 give KA-13.
-            ' With no matching rows, ISNULL gives 0 and the first number is KA-1.
+            ' compared as BigInt, not text, so with id "KR" and pf "A", KRA-7 and KRA-12 give KRA-13.
+            ' With no matching rows, ISNULL gives 0 and the first number is KRA-1.
             LVNo.Text = General_Class.SingleString("select '" & id & pf & "-'+Convert(NVarchar(20),ISNULL( Max(Convert(BigInt,Replace(VNo,'" & id & pf & "-',''))),0)+1) from Transaction_Header Where VNo Like '" & id & pf & "-%'")
             TClear(False)
         Catch ex As Exception

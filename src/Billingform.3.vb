@@ -67,7 +67,7 @@ Partial Public Class Billingform
                     If MsgBox("Do You Want Edit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         p = New PASSWORDFORM
                         If p.ShowDialog = Windows.Forms.DialogResult.OK Then
-                            If p.TextBox1.Text = "ineedtodelete" Then TGetData(D_Grid.Rows(e.RowIndex).Tag)
+                            If p.TextBox1.Text = My.Settings.EditPassword Then TGetData(D_Grid.Rows(e.RowIndex).Tag)
                             TType.Focus()
                         End If
                     End If
@@ -117,31 +117,31 @@ Partial Public Class Billingform
                 End Try
                 TType.Text = Data.Rows(intcount)("Type")
                 If TType.Text.ToUpper = "CREDIT" Then
-                    TCustomer.Tag = Data.Rows(intcount)("Customer")
                     TCustomer.Text = Data.Rows(intcount)("VCustomer")
+                    TCustomer.Tag = Data.Rows(intcount)("Customer")
                     TMobile.Text = Data.Rows(intcount)("MCustomer")
                 Else
-                    TCustomer.Text = Data.Rows(intcount)("LocalCustomer")
-                    TMobile.Text = Data.Rows(intcount)("LocalMobileNo")
+                    TCustomer.Text = Data.Rows(intcount)("LocalCustomer") & ""
+                    TMobile.Text = Data.Rows(intcount)("LocalMobileNo") & ""
                 End If
                 TNotes.Text = Data.Rows(intcount)("Note")
                 TGSTIN.Text = Data.Rows(intcount)("GSTIN")
                 LVNo.Tag = Data.Rows(intcount)("ID")
-                FromPlace.Tag = Val(Data.Rows(intcount)("fromPlace"))
-                FromPlace.Text = Data.Rows(intcount)("vfromPlace")
-                ConSignee.Text = Data.Rows(intcount)("consignee")
-                ToPlace.Tag = Val(Data.Rows(intcount)("toPlace"))
-                LRC.Text = Val(Data.Rows(intcount)("lrc"))
-                DD.Text = Val(Data.Rows(intcount)("dd"))
-                tqty = Val(Data.Rows(intcount)("qty"))
-                TGross = Val(Data.Rows(intcount)("gross"))
-                TTax = Val(Data.Rows(intcount)("tax"))
-                ToPlace.Text = Data.Rows(intcount)("vtoplace")
-                ArticleValue.Text = Val(Data.Rows(intcount)("articlevalue"))
-                CAmount.Text = Val(Data.Rows(intcount)("Amount"))
+                FromPlace.Tag = Val(Data.Rows(intcount)("fromPlace") & "")
+                FromPlace.Text = Data.Rows(intcount)("vfromPlace") & ""
+                ConSignee.Text = Data.Rows(intcount)("consignee") & ""
+                ToPlace.Tag = Val(Data.Rows(intcount)("toPlace") & "")
+                LRC.Text = Val(Data.Rows(intcount)("lrc") & "")
+                DD.Text = Val(Data.Rows(intcount)("dd") & "")
+                tqty = Val(Data.Rows(intcount)("qty") & "")
+                TGross = Val(Data.Rows(intcount)("gross") & "")
+                TTax = Val(Data.Rows(intcount)("tax") & "")
+                ToPlace.Text = Data.Rows(intcount)("vtoplace") & ""
+                ArticleValue.Text = Val(Data.Rows(intcount)("articlevalue") & "")
+                CAmount.Text = Val(Data.Rows(intcount)("Amount") & "")
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         Try
             CGV.Rows.Clear()

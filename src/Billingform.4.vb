@@ -65,7 +65,7 @@ Partial Public Class Billingform
                     ' The customer's date is stored one month before the bill date in LDate.Tag.
                     ' AddMonths clamps to month end, so the 31st of a month becomes the last day
                     ' of the month before.
-                    If Cmd_Execute("Insert Into Customer(Parent,Name,Phone,City,Balance,Date)Values('Customers','" & FrmC.TName.Text.Replace("'", "''") & "','" & FrmC.TPhone.Text.Replace("'", "''") & "','" & FrmC.TCity.Text.Replace("'", "''") & "','" & Val(FrmC.TBalance.Text) & "','" & Format(CDate(LDate.Tag).AddMonths(-1), "MM/dd/yyyy") & "')") Then MsgBox("Stored Successfully") Else MsgBox("Stored Failure")
+                    If Cmd_Execute("Insert Into Customer(Parent,Name,Phone,City,Balance,Date)Values('Customers','" & FrmC.TName.Text.Replace("'", "''") & "','" & FrmC.TPhone.Text.Replace("'", "''") & "','" & FrmC.TCity.Text.Replace("'", "''") & "','" & Val(FrmC.TBalance.Text) & "','" & Format(Date.ParseExact(LDate.Tag, "MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture).AddMonths(-1), "MM/dd/yyyy") & "')") Then MsgBox("Stored Successfully") Else MsgBox("Stored Failure")
 
                 End If
             End If
@@ -76,10 +76,10 @@ Partial Public Class Billingform
     Private Sub TDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LDate.Click, FDate.Click, TDate.Click
         Dim Obj As DATESEARCH = New DATESEARCH
         Dim TN As Object = sender.Tag
-        Obj.MCalender.SetDate(CDate(TN))
+        Obj.MCalender.SetDate(Date.ParseExact(TN, "MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture))
 
         If Obj.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' Tag keeps the MM/dd/yyyy form used in SQL text and read back by CDate on the next
+            ' Tag keeps the MM/dd/yyyy form used in SQL text and read back month-first on the next
             ' open. Text shows dd/MM/yyyy for the user.
             sender.Tag = Format(Obj.MCalender.SelectionStart.Date, "MM/dd/yyyy")
             sender.Text = Format(Obj.MCalender.SelectionStart.Date, "dd/MM/yyyy")
@@ -200,6 +200,8 @@ Partial Public Class Billingform
             C_Grid.DataSource = Get_Datatable("Select Top(20) ID,Name from GroupInfo  Where Name Like '" & T.Replace("'", "''") & "%' And GroupInfo='PLACES'")
             C_Grid.Columns("ID").Visible = False
         ElseIf N = TCustomer.Name Then
+            ' A typed name drops the customer picked before.
+            TCustomer.Tag = 0
             If TType.Text = "CREDIT" Then
                 C_Grid.DataSource = Get_Datatable("select Top(20) ID,Name,City from Customer Where Name Like '" & TCustomer.Text.Replace("'", "''") & "%'")
                 C_Grid.Columns("ID").Visible = False

@@ -50,7 +50,7 @@ Partial Public Class Billingform
                 For i As Integer = 0 To CGV.Rows.Count - 2
                     stat = Cmd_Execute("Insert Into Transaction_Body(VNo,Product,STax,ITax,Qty,Rate,Gross,Tax,NetAmount)" & _
                                                   "Values('" & Replace(LVv, "'", "''") & _
-                                                     "','" & CGV.Rows(i).Cells(ProductName.Name).Value.ToString.ToUpper.Replace("'", "''") & _
+                                                     "','" & (CGV.Rows(i).Cells(ProductName.Name).Value & "").ToUpper.Replace("'", "''") & _
                                                      "','" & Val(CGV.Rows(i).Cells(STax.Name).Value) & _
                                                      "','" & Val(CGV.Rows(i).Cells(ITax.Name).Value) & _
                                                      "','" & Val(CGV.Rows(i).Cells(Qty.Name).Value) & _
@@ -62,7 +62,7 @@ Partial Public Class Billingform
                 If stat Then TClear(True) : GetData("", 0) Else MsgBox("Plz Check the Error")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub

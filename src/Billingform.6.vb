@@ -89,8 +89,9 @@ Partial Public Class Billingform
                 If TCustomer.Name = nm Then
                     Try
                         ' Column 0 holds the ID kept in Tag, column 1 the shown name.
-                        TCustomer.Tag = C_Grid.CurrentRow.Cells(0).Value
+                        Dim Picked As Object = C_Grid.CurrentRow.Cells(0).Value
                         TCustomer.Text = C_Grid.CurrentRow.Cells(1).Value
+                        TCustomer.Tag = Picked
 
                         TMobile.Text = General_Class.SingleString("Select Phone from Customer Where ID='" & Val(TCustomer.Tag) & "'")
                         TGSTIN.Text = General_Class.SingleString("Select GSTIN from Customer Where ID='" & Val(TCustomer.Tag) & "'")
@@ -299,10 +300,11 @@ Partial Public Class Billingform
            "+Convert(NVarchar(20),ISNULL( Max(Convert(BigInt,Replace(VNo,N'" & cp & "-',''))),0)+1) " &
             "from Transaction_Header Where VNo Like N'" & cp & "-%'")
         Else
-            ' Non-TOPAY numbers start with the L_V_No text, or "K" when it is empty.
+            ' Non-TOPAY numbers start with the L_V_No text, or "KR" when it is empty, as the save
+            ' numbers them.
             Dim pr As String = ""
             If L_V_No.Text = "" Then
-                pr = "K"
+                pr = "KR"
             Else
                 pr = L_V_No.Text
             End If
@@ -312,8 +314,8 @@ Partial Public Class Billingform
 
             Dim pp As String = Replace(pr & pf, "'", "''")
 
-            ' Example: L_V_No empty and Login prefix "A" give "KA-"; with KA-3 as the highest bill
-            ' the next is "KA-4".
+            ' Example: L_V_No empty and Login prefix "A" give "KRA-"; with KRA-3 as the highest
+            ' bill the next is "KRA-4".
             LVNo.Text = General_Class.SingleString("select N'" & pp & "-'" & "+Convert(NVarchar(20),ISNULL( Max(Convert(BigInt,Replace(VNo,N'" & pp & "-',''))),0)+1) " &
                 "from Transaction_Header Where VNo Like N'" & pp & "-%'")
         End If

@@ -475,9 +475,8 @@ Read_Bytes:
 
             ConOpen()
 
-            Using Da As New SqlDataAdapter(Qry, Con)
-                Return Da
-            End Using
+            Dim Da As New SqlDataAdapter(Qry, Con)
+            Return Da
 
         Catch ex As Exception
 

@@ -86,8 +86,8 @@ Public Class Ledger
             ' match the format used in Button1_Click.
             Fromdate = DateAndTime.Now.Month & "/01/" & DateAndTime.Now.Year
             Todate = DateAndTime.Now.Month & "/" & DateAndTime.Now.Day & "/" & DateAndTime.Now.Year
-            tfromdate.Value = DateAndTime.Now.Month & "/01/" & DateAndTime.Now.Year
-            ttodate.Value = DateAndTime.Now.Month & "/" & DateAndTime.Now.Day & "/" & DateAndTime.Now.Year
+            tfromdate.Value = New Date(DateAndTime.Now.Year, DateAndTime.Now.Month, 1)
+            ttodate.Value = DateAndTime.Today
             LoadData()
         ElseIf Types = "Daily" Then
             Daily()

@@ -124,7 +124,7 @@ Public Class LoadChart
             CVNo = General_Class.SingleInteger("Select Id from Loadchart where vno='" & VNo & "'")
             Dim LK As Integer
             For LK = 0 To Me.D_Grid.Rows.Count - 1
-                If Val(Me.D_Grid.Rows(LK).Cells(Save.Name).Value) = 1 Then
+                If ST And Val(Me.D_Grid.Rows(LK).Cells(Save.Name).Value) = 1 Then
                     Call General_Class.Cmd_Execute("Update Transaction_Header Set LCVNo='" & CVNo & "' Where ID='" & Val(Me.D_Grid.Rows(LK).Tag) & "'")
                 End If
             Next
@@ -208,8 +208,10 @@ Public Class LoadChart
             CrystalReportViewer1.ReportSource = CrRpt
             CrystalReportViewer1.Zoom(1)
         Catch ex As Exception
-            ' On failure the connection is closed, and the viewer keeps whatever it showed before.
+            ' On failure the connection is closed, the viewer is emptied and the error shown.
             Call General_Class.ConClosed()
+            CrystalReportViewer1.ReportSource = Nothing
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -299,7 +301,7 @@ Public Class LoadChart
         Dim D As New DATESEARCH
         Dim DITE As Object
         DITE = sender.Tag
-        D.MCalender.SetDate(DITE)
+        D.MCalender.SetDate(Date.ParseExact(DITE, "MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture))
         If D.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Both forms of the date are rewritten together so SQL and display stay in step.
             sender.Tag = Format(D.MCalender.SelectionStart.Date, "MM/dd/yyyy")

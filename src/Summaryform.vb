@@ -75,6 +75,7 @@ Public Class Summaryform
             ' Only PAID transactions with an outstanding balance are shown. Style 103 formats the
             ' date as dd/mm/yyyy, and Decimal(15,0) drops the fraction.
             Dc_Table = Get_Datatable("Select Convert(NVarchar(20),Date,103) as VDate,(Select Phone from Customer Where V.Customer=ID) as MCustomer,LocalCustomer as VCustomer,convert(Decimal(15,0),Amount) as Amount ,convert(Decimal(15,0),Balance) as Balance from Transaction_Body V  Where (Type='PAID' And Balance>0)")
+            DC.Rows.Clear()
             For i As Integer = 0 To Dc_Table.Rows.Count - 1
                 DC.Rows.Add()
                 DC.Rows.Item(i).Cells(CSDate.Name).Value = Dc_Table.Rows(i).Item("VDate")
@@ -192,7 +193,7 @@ Public Class Summaryform
             ' The match is exact and ignores case. The loop runs through every row, so the last
             ' matching row wins, and parent header rows can match too.
             For i As Integer = 0 To PGV.Rows.Count - 1
-                If PGV.Rows(i).Cells(CustomerName.Name).Value.ToString.ToLower = LCustomer.Text.ToLower Then
+                If (PGV.Rows(i).Cells(CustomerName.Name).Value & "").ToLower = LCustomer.Text.ToLower Then
                     PGV.CurrentCell = PGV.Rows(i).Cells(CustomerName.Name)
                 End If
             Next

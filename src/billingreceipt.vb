@@ -154,14 +154,13 @@ Public Class billingreceipt
         DGV.Rows(DGV.NewRowIndex).Cells(Save.Name).Value = "Save"
     End Sub
     ''' <summary>
-    ''' One handler serves all three date labels; sender.Tag must already hold a date string SetDate
-    ''' can take.
+    ''' One handler serves all three date labels; sender.Tag must already hold a MM/dd/yyyy date.
     ''' </summary>
     Private Sub TDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TDate.Click, LDate.Click, FDate.Click
         Dim Value As Object
         Value = sender.Tag
         Dim Stu As New DATESEARCH
-        Stu.MCalender.SetDate(Value)
+        Stu.MCalender.SetDate(Date.ParseExact(Value, "MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture))
         If Stu.ShowDialog() = Windows.Forms.DialogResult.OK Then
             sender.Tag = Format(Stu.MCalender.SelectionStart.Date, "MM/dd/yyyy")
             sender.Text = Format(Stu.MCalender.SelectionStart.Date, "dd/MM/yyyy")
@@ -213,6 +212,7 @@ Public Class billingreceipt
                 GetData()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub TClear(Optional ByVal b As Boolean = False)
@@ -277,7 +277,8 @@ Public Class billingreceipt
         Select Case CType(sender, TextBox).Name
             Case TCustomer.Name
                 ' Prefix match on Name, limited to 20 rows; the ID column feeds TCustomer.Tag on
-                ' Enter.
+                ' Enter. A typed name drops the customer picked before.
+                TCustomer.Tag = 0
                 Me.CGrid.DataSource = General_Class.Get_Datatable("select Top(20) ID,Name,City from Customer Where Name Like '" & TCustomer.Text.Replace("'", "''") & "%'")
         End Select
     End Sub
@@ -316,8 +317,9 @@ Public Class billingreceipt
                         Try
                             ' Text is set before the grid is cleared, because setting Text refills
                             ' the grid through TextChanged and the clear must come last.
-                            TCustomer.Tag = CGrid.CurrentRow.Cells(0).Value
+                            Dim Picked As Object = CGrid.CurrentRow.Cells(0).Value
                             TCustomer.Text = CGrid.CurrentRow.Cells(1).Value
+                            TCustomer.Tag = Picked
                             Me.CGrid.DataSource = Nothing
                             TReceipt.Focus()
                         Catch ex As Exception

@@ -188,6 +188,11 @@ Public Class BillingTests
             Fill("CREDIT", "ZQ" & N)
             Save()
             Assert.That(Header(Month & "-1000000012")("Type"), [Is].EqualTo("CREDIT"))
+            ' With no month text, leaving the type shows the KR number that the save gives.
+            F.L_V_No.Text = ""
+            F.TType.Text = "PAID"
+            Ui.Raise(F.TType, "OnLeave", EventArgs.Empty)
+            Assert.That(F.LVNo.Text, [Is].EqualTo(NextNumber("KR" & Prefix)))
         Finally
             Sql("Delete From Transaction_Body Where VNo Like @p0 Or VNo Like @p1", Month & "-10000000%", Prefix & "-10000000%")
             Sql("Delete From Transaction_Header Where VNo Like @p0 Or VNo Like @p1 Or VNo Like @p2 Or VNo Like @p3", Month & "-10000000%", Prefix & "-10000000%", Month & "-900000009", Prefix & "-900000009")
@@ -203,8 +208,10 @@ Public Class BillingTests
         Assert.That(Save().Messages, [Is].EqualTo({"FromPlace ToPlace ArticleValue "}))
         Assert.That(Sql("Select Count(*) from Transaction_Header"), [Is].EqualTo(Count))
         Assert.That({F.TType.Text, F.CGV.Rows.Count & ""}, [Is].EqualTo({"PAID", "2"}))
-        ' A CREDIT bill also needs its registered customer.
+        ' A CREDIT bill also needs its registered customer; a name typed after the pick drops it.
         F.TType.Text = "CREDIT"
+        Pick(F.TCustomer, "ZQ" & N)
+        Ui.Type(F.TCustomer, "x")
         Assert.That(Save().Messages, [Is].EqualTo({"Customer FromPlace ToPlace ArticleValue "}))
         Assert.That(Sql("Select Count(*) from Transaction_Header"), [Is].EqualTo(Count))
     End Sub
@@ -237,6 +244,26 @@ Public Class BillingTests
     End Sub
 
     <Test>
+    Public Sub ALineLeftWithoutAProductIsStoredWithTheBill()
+        Fill("PAID", "ravi" & N)
+        Edit(1, F.Qty, "3")
+        Edit(1, F.Rate, "40")
+        Dim VNo As String = F.LVNo.Text
+        Assert.That(Save().Messages, [Is].Empty)
+        Assert.That(Lines(VNo).Rows.Cast(Of DataRow).Select(Function(R) R("Product") & "/" & CInt(R("Gross"))), [Is].EqualTo({"BOXES/500", "/120"}))
+    End Sub
+
+    <Test>
+    Public Sub ABillWithNoLocalCustomerStoredLoadsForEditWithItsPlacesAndLines()
+        Dim VNo As String = Unique("NL")
+        Sql("Insert Into Transaction_Header(VNo,Date,Type,FromPlace,ToPlace,Amount,UserName) Select @p0,@p1,'PAID',F.ID,T.ID,70,1 From GroupInfo F,GroupInfo T Where F.Name=@p2 And T.Name=@p3", VNo, Today, "From" & N, "To" & N)
+        Sql("Insert Into Transaction_Body(VNo,Product,Qty,Rate,Gross,Tax,NetAmount) Values(@p0,'BAGS',1,70,70,0,70)", VNo)
+        Ui.Click(F.BTNRefresh)
+        ClickList(F.Save, DialogResult.Yes, Password("ineedtodelete"))
+        Assert.That({F.LVNo.Text, F.TCustomer.Text, F.FromPlace.Text, F.ToPlace.Text, F.CAmount.Text, F.CGV.Rows.Count & ""}, [Is].EqualTo({VNo, "", "From" & N, "To" & N, "70", "2"}))
+    End Sub
+
+    <Test>
     Public Sub ListShowsBillsOfTheDateRangeACustomersCreditBillsAndABillByNumber()
         Dim Back As Date = Today.AddDays(-40)
         Using New Ui(Calendar(Back))
@@ -253,6 +280,7 @@ Public Class BillingTests
             Ui.Click(F.FDate)
         End Using
         Assert.That({F.FDate.Text, F.FDate.Tag}, [Is].EqualTo({Format(Back.AddDays(-1), "dd/MM/yyyy"), Format(Back.AddDays(-1), "MM/dd/yyyy")}))
+        Assert.That(Ui.CalendarOpensOn(F.FDate), [Is].EqualTo(Back.AddDays(-1)))
         F.LCustomer.Text = "ZQ" & N
         Ui.Click(F.CreditPending)
         Assert.That(Listed(), [Is].EqualTo({VNo}))

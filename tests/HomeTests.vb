@@ -86,6 +86,8 @@ Public Class HomeTests
         Bill(B, Unique("H"), 50, Today)
         Receipt(B, 20, Today)
         NewCustomer(P, P & "Zero", 0)
+        ' A customer with no parent leaves no blank row that stops the find.
+        NewCustomer(Nothing, P & "NoParent", 70)
         Dim H As Summaryform = Home()
         Dim Names As List(Of String) = Texts(H.PGV, 0)
         Dim At As Integer = Names.IndexOf(P)
@@ -187,6 +189,12 @@ Public Class HomeTests
     <Test>
     Public Sub OkOpensTheLedgerForThisMonthWithTheOpeningBalanceAndARunningBalance()
         Dim V As String = Nothing, C As String = Nothing, Name As String = LedgerCustomer(V, C)
+        ' On a day-first machine the ledger opens with the same dates.
+        Ui.DayFirst(Sub()
+                        Dim L As New Ledger With {.Types = "Ledger", .RefName = Sql("Select ID from Customer Where Name=@p0", Name)}
+                        Ui.Raise(L, "OnLoad", EventArgs.Empty)
+                        Assert.That({L.tfromdate.Value.Date, L.ttodate.Value.Date}, [Is].EqualTo({First, Today}))
+                    End Sub)
         InLedger(Name, Sub(L)
                            Assert.That(L.Customer.Text, [Is].EqualTo(Name))
                            Assert.That({L.tfromdate.Value.Date, L.ttodate.Value.Date}, [Is].EqualTo({First, Today}))

@@ -160,6 +160,7 @@ Public Class LoadChartTests
             Ui.Click(Form.FDate)
         End Using
         Assert.That(Form.FDate.Text, [Is].EqualTo(Format(Today.AddDays(-1), "dd/MM/yyyy")))
+        Assert.That(Ui.CalendarOpensOn(Form.FDate), [Is].EqualTo(Today.AddDays(-1)))
         Dim Row As DataGridViewRow = LoadRow(Earlier)
         Assert.That({Val(Row.Cells(Form.Article.Name).Value), Val(Row.Cells(Form.NetAmount.Name).Value)}, [Is].EqualTo({8, 900}))
 

@@ -164,7 +164,8 @@ Public Class ReceiptExpenseTests
         NewCustomer(Name)
         Pick(R.TCustomer, R.CGrid, Name)
         Assert.That(SaveWith(R.BTN_Save), [Is].EqualTo({"Receipt "}))
-        R.TCustomer.Tag = 0
+        ' A name typed after the pick, without Enter, drops the customer picked.
+        Ui.Type(R.TCustomer, "x")
         Ui.Type(R.TReceipt, "5")
         Assert.That(SaveWith(R.BTN_Save), [Is].EqualTo({"Customer "}))
         Assert.That(Sql("Select Count(*) From Cash"), [Is].EqualTo(Count))
@@ -172,9 +173,21 @@ Public Class ReceiptExpenseTests
         Dim E As BillingExpenses = Expenses()
         Count = Sql("Select Count(*) From Expenses")
         Assert.That(SaveWith(E.BTN_Save), [Is].EqualTo({"Expenses Receipt "}))
+        NewGroup("EXPENSES", Name)
+        Pick(E.TExpenses, E.CGrid, Name)
+        Ui.Type(E.TExpenses, "x")
         Ui.Type(E.TReceipt, "5")
         Assert.That(SaveWith(E.BTN_Save), [Is].EqualTo({"Expenses "}))
         Assert.That(Sql("Select Count(*) From Expenses"), [Is].EqualTo(Count))
+    End Sub
+
+    <Test>
+    Public Sub DateLabelsOpenTheirCalendarOnTheirOwnDayOnADayFirstMachine()
+        Dim Day As Date = DateSerial(Today.Year, 1, 20)
+        For Each Form As Form In {Receipts(), Expenses()}
+            PickDate(C(Form, "LDate"), Day)
+            Assert.That(Ui.CalendarOpensOn(C(Form, "LDate")), [Is].EqualTo(Day))
+        Next
     End Sub
 
     <Test>

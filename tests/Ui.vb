@@ -64,6 +64,31 @@ Public Class Ui
         Raise(control, "OnKeyUp", New KeyEventArgs(keyData))
     End Sub
 
+    ''' <summary>Runs the work on a day-first (en-GB) machine, as an office in India sets its dates.</summary>
+    Public Shared Sub DayFirst(work As Action)
+        Dim Was As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            work()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Was
+        End Try
+    End Sub
+
+    ''' <summary>Clicks a date label on a day-first machine and returns the day its calendar opens on; the calendar is cancelled.</summary>
+    Public Shared Function CalendarOpensOn(label As Control) As Date
+        Dim Shown As Date
+        DayFirst(Sub()
+                     Using New Ui(New Action(Of Form)(Sub(F)
+                                                          Shown = CType(F, DATESEARCH).MCalender.SelectionStart
+                                                          F.DialogResult = DialogResult.Cancel
+                                                      End Sub))
+                         Click(label)
+                     End Using
+                 End Sub)
+        Return Shown
+    End Function
+
     ''' <summary>Types the text one key at a time, as the keyboard would.</summary>
     Public Shared Sub Type(control As Control, text As String)
         For Each C As Char In text

@@ -57,6 +57,15 @@ Namespace My
                 Return CType(Me("ConnectionString"), String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("ineedtodelete")> _
+        Public ReadOnly Property EditPassword() As String
+            Get
+                Return CType(Me("EditPassword"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 

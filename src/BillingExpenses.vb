@@ -120,7 +120,7 @@ Public Class BillingExpenses
             Next
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -270,7 +270,7 @@ Public Class BillingExpenses
 
             Return str
         Catch ex As Exception
-            Return ""
+            Return ex.Message
         End Try
 
     End Function

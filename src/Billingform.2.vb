@@ -24,7 +24,7 @@ Partial Public Class Billingform
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Any exception here is swallowed, and the form opens with whatever steps had already
+        ' Any exception here is shown, and the form opens with whatever steps had already
         ' finished.
         Try
             ' This comes first so that the loads below run after the connection string is set.
@@ -60,6 +60,7 @@ Partial Public Class Billingform
             LVNo.Text = General_Class.SingleString("select '" & id & pf & "-'+Convert(NVarchar(20),ISNULL( Max(Convert(BigInt,Replace(VNo,'" & id & pf & "-',''))),0)+1) from Transaction_Header Where VNo Like '" & id & pf & "-%'")
             TClear(False)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -105,8 +106,8 @@ Partial Public Class Billingform
             ' A Customer cell Tag that is empty or non-numeric gives 0 from Val, which counts as
             ' no customer chosen.
             If Val(D_Grid.Rows(i).Cells(Customer.Name).Tag) = 0 Then
-                ' Under the default binary compare this match is case-sensitive.
-                If D_Grid.Rows(i).Cells([Type].Name).Value = "CREDIT" Then
+                ' The match ignores case, as the other type checks do.
+                If D_Grid.Rows(i).Cells([Type].Name).Value.ToString.ToUpper = "CREDIT" Then
                     ErrorMessage &= "Customer "
                 End If
             End If

@@ -40,8 +40,8 @@ Partial Public Class Billingform
                 D_Grid.Rows(i).Cells(DToPlace.Name).Value = Data.Rows(i)("ToPlace")
                 D_Grid.Rows(i).Tag = Data.Rows(i)("ID")
                 D_Grid.Rows(i).Cells(Receipt.Name).Value = Data.Rows(i)("Receipt")
-                D_Grid.Rows(i).Cells(Amount.Name).Value = Val(Data.Rows(i)("Amount"))
-                D_Grid.Rows(i).Cells(Balance.Name).Value = Val(Data.Rows(i)("Balance"))
+                D_Grid.Rows(i).Cells(Amount.Name).Value = Val(Data.Rows(i)("Amount") & "")
+                D_Grid.Rows(i).Cells(Balance.Name).Value = Val(Data.Rows(i)("Balance") & "")
                 D_Grid.Rows(i).Cells(Save.Name).Value = "Edit"
                 D_Grid.Rows(i).Cells(Print.Name).Value = "Print"
                 D_Grid.Rows(i).Cells(Note.Name).Value = Data.Rows(i)("Note")
@@ -55,7 +55,7 @@ Partial Public Class Billingform
                 Read_Only(i)
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -47,8 +47,9 @@ Partial Public Class Billingform
 
         Catch ex As Exception
             ' Any failure while building or filling the report closes the connection and leaves
-            ' the viewer unchanged, with no message.
+            ' the viewer unchanged, and the error is shown.
             ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -70,6 +71,7 @@ Partial Public Class Billingform
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -128,6 +130,7 @@ Partial Public Class Billingform
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub

@@ -48,7 +48,7 @@ Partial Public Class Billingform
             End If
             If stat Then
                 For i As Integer = 0 To CGV.Rows.Count - 2
-                    stat = Cmd_Execute("Insert Into Transaction_Body(VNo,Product,STax,ITax,Qty,Rate,Gross,Tax,NetAmount)" & _
+                    stat = stat And Cmd_Execute("Insert Into Transaction_Body(VNo,Product,STax,ITax,Qty,Rate,Gross,Tax,NetAmount)" & _
                                                   "Values('" & Replace(LVv, "'", "''") & _
                                                      "','" & (CGV.Rows(i).Cells(ProductName.Name).Value & "").ToUpper.Replace("'", "''") & _
                                                      "','" & Val(CGV.Rows(i).Cells(STax.Name).Value) & _
@@ -116,7 +116,7 @@ Partial Public Class Billingform
             If Val(CGV.Rows.Count = 1) Then TE = TE & " Particulars Missing..."
             Return TE
         Catch ex As Exception
-            Return ""
+            Return ex.Message
         End Try
     End Function
     Private Sub BTN_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_New.Click

@@ -114,7 +114,7 @@ Public Class Config
 
         Dim DD As String = ""
         Try
-            Dim frm As New frmMonthSearch
+            Using frm As New frmMonthSearch
             If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' The month runs from day 1 to the month's last day. For February 2024 this gives
                 ' "02/01/2024" to "02/29/2024".
@@ -127,6 +127,7 @@ Public Class Config
                 ' If the month dialog is cancelled, no report is opened.
                 Exit Sub
             End If
+            End Using
         Catch ex As Exception
 
         End Try
@@ -161,7 +162,7 @@ Public Class Config
             CPanel.Controls.Add(frm)
             frm.Show()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

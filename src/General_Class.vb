@@ -432,7 +432,7 @@ Read_Bytes:
         Catch ex As Exception
 
             ConClosed()
-            MsgBox("Image Only Error")
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Function Get_ImageByte(ByVal ImgPath As String) As Byte()
@@ -443,6 +443,7 @@ Read_Bytes:
             Dim _FStream As New System.IO.FileStream(_FileInfo.FullName, System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Dim _BinaryReader As New System.IO.BinaryReader(_FStream)
             Dim _ImageData() As Byte = _BinaryReader.ReadBytes(CInt(_NumBytes))
+            _BinaryReader.Close()
             Return _ImageData
         Catch ex As Exception
             Return Nothing
@@ -452,7 +453,7 @@ Read_Bytes:
     Public Function Get_NoDBDatatable(ByVal Qry As String) As DataTable
 
         Try
-
+            ConClosed()
             Con = New SqlConnection()
             If My.Settings.ConString = "" Then
                 Con.ConnectionString = My.Settings.ConnectionString

@@ -98,7 +98,7 @@ Public Class Ledger
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            ' Switches back to the grid in case the report was showing. Any error is ignored, and
+            ' Switches back to the grid in case the report was showing. Any error is shown, and
             ' the grid keeps whatever it held.
             Vis("d")
             Fromdate = Format(tfromdate.Value, "MM/dd/yyyy")
@@ -107,7 +107,7 @@ Public Class Ledger
 
             LoadData()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -155,14 +155,14 @@ Public Class Ledger
                     Next
                 Next
                 ' Save the Excel file.
-                WBK.Save(SaveFD.FileName & ".xls")
+                WBK.Save(SaveFD.FileName)
                 MsgBox("Exported")
             Else
                 MsgBox("Exported Cancelled")
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -187,7 +187,7 @@ Public Class Ledger
         Next
         Try
             ' With no grid rows the command text is empty, the fill fails, and the error is
-            ' swallowed.
+            ' shown.
             Da = New Data.SqlClient.SqlDataAdapter(B, Con_Open)
             Dt = New DataTable
             Da.Fill(Dt)
@@ -200,7 +200,7 @@ Public Class Ledger
             CrystalReportViewer1.ReportSource = RS
             CrystalReportViewer1.Zoom(1)
         Catch EX As Exception
-
+            MsgBox(EX.Message)
         End Try
 
     End Sub

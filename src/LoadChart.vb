@@ -99,7 +99,7 @@ Public Class LoadChart
                 Call Read_Only(LK)
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click

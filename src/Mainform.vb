@@ -64,7 +64,7 @@ Partial Public Class Mainform
 
         Try
             ' All four settings come from the Login row with ID 1. A failure skips every read
-            ' after it and Update_Database too. The fields then keep "" or 0, and no message is
+            ' after it and Update_Database too. The fields then keep "" or 0, and the error is
             ' shown.
             MPrefix = General_Class.SingleString("Select Prefix from Login Where ID=1")
             MFromPlace = General_Class.SingleInteger("Select FromPlace from Login  Where ID=1 ")
@@ -72,9 +72,10 @@ Partial Public Class Mainform
             MAddress = General_Class.SingleString("Select Address1 from Login  Where ID=1")
             General_Class.Update_Database()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
-        ' Outside the Try, so an exception here is not swallowed like the reads above.
+        ' Outside the Try, so an exception here is not caught like the reads above.
         ENG2TAM()
     End Sub
     Private Sub BTN_Billing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Billing.Click
@@ -85,10 +86,11 @@ Partial Public Class Mainform
             F2.L_V_No.Text = General_Class.SingleString("select Replace(Left(Convert(Nvarchar(20),getdate(),2),5),'.','/')")
             F2.Text = "Billing"
             ' Each click adds a new tab, and nothing checks for one already open. The other
-            ' openers below work the same way. Errors while creating the form are swallowed and no
+            ' openers below work the same way. Errors while creating the form are shown and no
             ' tab appears.
             Me.MDITab.TabPages.Add(F2)
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub BTNConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNConfig.Click
@@ -651,7 +653,7 @@ Partial Public Class Mainform
         TAMIL.Add("shoo", "ஷோ")
         TAMIL.Add("shau", "ஷௌ")
 
-        TAMIL.Add("Sh", " க்ஷ்")
+        TAMIL.Add("Sh", "க்ஷ்")
         TAMIL.Add("Sha", "க்ஷ")
         TAMIL.Add("Shaa", "க்ஷா")
         TAMIL.Add("Shi", "க்ஷி")
@@ -665,7 +667,7 @@ Partial Public Class Mainform
         TAMIL.Add("Shoo", "க்ஷோ")
         TAMIL.Add("Shau", "க்ஷௌ")
 
-        TAMIL.Add("x", " க்ஷ்")
+        TAMIL.Add("x", "க்ஷ்")
         TAMIL.Add("xa", "க்ஷ")
         TAMIL.Add("xaa", "க்ஷா")
         TAMIL.Add("xi", "க்ஷி")

@@ -65,7 +65,7 @@ Public Class Punkdashboard
 
                     ' A header row is written whenever Parent changes. This relies on the query
                     ' ordering by Parent; otherwise one parent would get several headers.
-                    If pname <> dt_dash_CreditRec.Rows(i)(pfield) Or i = 0 Then
+                    If pname <> dt_dash_CreditRec.Rows(i)(pfield) & "" Or i = 0 Then
                         Call DGV.Rows.Add()
                         DGV.Rows(p).DefaultCellStyle.BackColor = Color.Green
                         DGV.Rows(p).DefaultCellStyle.ForeColor = Color.Orange
@@ -75,7 +75,7 @@ Public Class Punkdashboard
 
                         p += 1
                     End If
-                    pname = dt_dash_CreditRec.Rows(i)(pfield)
+                    pname = dt_dash_CreditRec.Rows(i)(pfield) & ""
 
                     DGV.Rows(p).Cells(CustomerName.Name).Value = dt_dash_CreditRec.Rows(i)("CName")
                     DGV.Rows(p).Cells(Contact.Name).Value = dt_dash_CreditRec.Rows(i)("Contact")

@@ -42,7 +42,7 @@ Public Class Summaryform
                     ' GVIndex points at the header first and then at the customer.
                     PGV.Rows.Add()
                     Dim st As String = "Parent"
-                    If tempP <> Datatable.Rows(i).Item(st) Or i = 0 Then
+                    If tempP <> Datatable.Rows(i).Item(st) & "" Or i = 0 Then
                         PGV.Rows.Add()
                         PGV.Rows(GVIndex).DefaultCellStyle.BackColor = Drawing.Color.Green
                         PGV.Rows(GVIndex).DefaultCellStyle.ForeColor = Drawing.Color.Orange
@@ -50,7 +50,7 @@ Public Class Summaryform
                         PGV.Rows(GVIndex).Cells(CustomerName.Name).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                         GVIndex += 1
                     End If
-                    tempP = Datatable.Rows(i).Item(st)
+                    tempP = Datatable.Rows(i).Item(st) & ""
                     PGV.Rows(GVIndex).Tag = Datatable.Rows(i).Item("ID")
                     Dim temp As Integer = PGV.Rows(GVIndex).Tag
                     DCList.Add(temp, GVIndex)

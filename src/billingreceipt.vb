@@ -50,6 +50,7 @@ Public Class billingreceipt
         For i As Integer = 0 To DT.Rows.Count - 1
             LVehicle.Add(DT.Rows(i).Item(0))
         Next
+        LExpenes.Clear()
         DT = General_Class.Get_Datatable("Select Name from Customer Where Parent='Expenses' Order bY ID")
         For i As Integer = 0 To DT.Rows.Count - 1
             LExpenes.Add(DT.Rows(i).Item(0))
@@ -197,7 +198,7 @@ Public Class billingreceipt
             ' Numbers are compared as BigInt after stripping "C-", so C-12 beats C-7 and gives
             ' C-13; an empty table gives C-1.
             Dim page As String = General_Class.SingleString("select 'C-'+Convert(NVarchar(20),ISNULL( Max(Convert(BigInt,Replace(VNo,'C-',''))),0)+1) from Cash")
-            LVNo.Text = page
+            If Val(LVNo.Tag) = 0 Then LVNo.Text = page
             Dim Invok As Boolean = False
             ' Val of "" or 0 is 0, so a cleared form inserts and a loaded one updates by ID.
             If Val(LVNo.Tag) = 0 Then
@@ -240,7 +241,7 @@ Public Class billingreceipt
             If Val(TReceipt.Text) = 0 Then TMsg += "Receipt "
             Return TMsg
         Catch ex As Exception
-            Return ""
+            Return ex.Message
         End Try
     End Function
     Private Sub BTN_New_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_New.Click

@@ -65,7 +65,7 @@ Public Class frmREPORTForm
                 MsgBox("Exported Cancelled")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -141,7 +141,7 @@ Public Class frmREPORTForm
             Next
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

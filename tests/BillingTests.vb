@@ -256,7 +256,7 @@ Public Class BillingTests
     <Test>
     Public Sub ABillWithNoLocalCustomerStoredLoadsForEditWithItsPlacesAndLines()
         Dim VNo As String = Unique("NL")
-        Sql("Insert Into Transaction_Header(VNo,Date,Type,FromPlace,ToPlace,Amount,UserName) Select @p0,@p1,'PAID',F.ID,T.ID,70,1 From GroupInfo F,GroupInfo T Where F.Name=@p2 And T.Name=@p3", VNo, Today, "From" & N, "To" & N)
+        Sql("Insert Into Transaction_Header(VNo,Date,Type,FromPlace,ToPlace,Qty,Gross,Tax,LRC,DD,ArticleValue,Amount,Receipt,Balance,UserName) Select @p0,@p1,'PAID',F.ID,T.ID,1,70,0,0,0,0,70,0,0,1 From GroupInfo F,GroupInfo T Where F.Name=@p2 And T.Name=@p3", VNo, Today, "From" & N, "To" & N)
         Sql("Insert Into Transaction_Body(VNo,Product,Qty,Rate,Gross,Tax,NetAmount) Values(@p0,'BAGS',1,70,70,0,70)", VNo)
         Ui.Click(F.BTNRefresh)
         ClickList(F.Save, DialogResult.Yes, Password("ineedtodelete"))

@@ -38,7 +38,7 @@ Public Class ConfigTests
             Scalar("Insert Into Transaction_Body(VNo,Product,STax,ITax,Qty,Rate,Gross,Tax,NetAmount)Values(@p0,'GOODS',@p1,@p2,1,@p3,@p3,@p4,@p5)", vno, lines(i), lines(i + 1), lines(i + 2), T, lines(i + 2) + T)
             Gross += lines(i + 2) : Tax += T
         Next
-        Scalar("Insert Into Transaction_Header(VNo,Date,Type,Customer,LocalCustomer,ToPlace,GSTIN,Gross,Tax,Amount,LRC,Receipt,Balance)Values(@p0,@p1,@p2,@p3,'',@p4,@p5,@p6,@p7,@p8,0,0,0)", vno, day, type, customer, toPlace, gstin, Gross, Tax, Gross + Tax)
+        Scalar("Insert Into Transaction_Header(VNo,Date,Type,Customer,LocalCustomer,ToPlace,GSTIN,Qty,Gross,Tax,Amount,LRC,DD,Receipt,Balance)Values(@p0,@p1,@p2,@p3,'',@p4,@p5,1,@p6,@p7,@p8,0,0,0,0)", vno, day, type, customer, toPlace, gstin, Gross, Tax, Gross + Tax)
     End Sub
 
     Private Shared Function Customer(ByVal name As String) As Integer

@@ -14,7 +14,7 @@ Public Class HomeTests
     End Function
 
     Private Shared Sub Bill(customer As Integer, vno As String, amount As Decimal, day As Date)
-        Sql("Insert Into Transaction_Header(VNo,Date,Type,Customer,Amount,Balance) Values(@p0,@p1,'CREDIT',@p2,@p3,0)", vno, day, customer, amount)
+        Sql("Insert Into Transaction_Header(VNo,Date,Type,Customer,Qty,Gross,Tax,LRC,DD,Amount,Receipt,Balance) Values(@p0,@p1,'CREDIT',@p2,1,@p3,0,0,0,@p3,0,0)", vno, day, customer, amount)
     End Sub
 
     ''' <summary>A receipt numbered next as billingreceipt numbers it; returns its VNo.</summary>

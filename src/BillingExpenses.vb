@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 
 Public Class BillingExpenses
     Dim LVehicle As New ArrayList
-    Dim LExpenes As New ArrayList
+    Dim LExpenses As New ArrayList
     Dim DCList As New SortedList
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim frmbill As New frmNewbill()
@@ -30,7 +30,7 @@ Public Class BillingExpenses
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.DGV.AllowUserToAddRows = True
-            My.Settings.ConString = GetFilePath()
+            My.Settings.ConString = GetConnectionString()
             ' Tag keeps the date as MM/dd/yyyy for the SQL literals. Text shows dd/MM/yyyy. Both
             ' must change together.
             LDate.Tag = Format(Now, "MM/dd/yyyy") : LDate.Text = Format(Now, "dd/MM/yyyy")
@@ -57,7 +57,7 @@ Public Class BillingExpenses
 
         Dt = Get_Datatable("Select Name from Customer Where Parent='Expenses' Order bY ID")
         For i = 0 To Dt.Rows.Count - 1
-            LExpenes.Add(Dt.Rows(i).Item(0))
+            LExpenses.Add(Dt.Rows(i).Item(0))
         Next
 
     End Sub

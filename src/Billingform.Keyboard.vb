@@ -1,7 +1,7 @@
 Partial Public Class Billingform
     Inherits System.Windows.Forms.Form
 
-    Private Sub TMCLose_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TNotes.KeyDown, TMobile.KeyDown, TCustomer.KeyDown, TType.KeyDown, ToPlace.KeyDown, FromPlace.KeyDown, ConSignee.KeyDown, LRC.KeyDown, ArticleValue.KeyDown, TGSTIN.KeyDown, DD.KeyDown
+    Private Sub BillField_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TNotes.KeyDown, TMobile.KeyDown, TCustomer.KeyDown, TType.KeyDown, ToPlace.KeyDown, FromPlace.KeyDown, ConSignee.KeyDown, LRC.KeyDown, ArticleValue.KeyDown, TGSTIN.KeyDown, DD.KeyDown
         Try
             Dim nm As String = DirectCast(sender, TextBox).Name
 
@@ -41,10 +41,8 @@ Partial Public Class Billingform
             ElseIf e.KeyCode = Keys.Enter Then
                 If TType.Name = nm Then
                     If TType.Text = "TOPAY" Then
-                        ' c stays empty, so a TOPAY number uses only pf, without the L_V_No
-                        ' letter, and pf is set only by TType_Leave.
-                        Dim c As String = ""
-                        Dim cp As String = Replace(c & pf, "'", "''")
+                        ' A TOPAY number uses only pf, without the L_V_No text.
+                        Dim cp As String = Replace(pf, "'", "''")
 
                         ' Next bill number for TOPAY is the highest numeric part after "pf-" plus
                         ' one. Example: with pf "A" and bills A-7 and A-12, this gives "A-13";
@@ -229,7 +227,7 @@ Partial Public Class Billingform
         End If
     End Sub
 
-    Private Sub Label2_Click_2(sender As System.Object, e As System.EventArgs) Handles CreditPending.Click
+    Private Sub CreditPending_Click(sender As System.Object, e As System.EventArgs) Handles CreditPending.Click
         Try
             Vis()
             Dim str As String = ""
@@ -246,7 +244,7 @@ Partial Public Class Billingform
         End Try
 
     End Sub
-    Private Sub Label2_Click_3(sender As System.Object, e As System.EventArgs) Handles M_BNo.Click, Label2.Click
+    Private Sub EnterBillNo_Click(sender As System.Object, e As System.EventArgs) Handles M_BNo.Click, Label2.Click
         Try
 
             ' Val turns a cancelled or non-numeric entry into 0. M_BNo.Click also runs
@@ -278,7 +276,7 @@ Partial Public Class Billingform
         End Try
     End Sub
 
-    Private Sub BTN_EditReceipt_Click(sender As System.Object, e As System.EventArgs) Handles BTN_Show.Click
+    Private Sub BTN_Show_Click(sender As System.Object, e As System.EventArgs) Handles BTN_Show.Click
 
     End Sub
 
@@ -293,8 +291,7 @@ Partial Public Class Billingform
     Private Sub TType_Leave(sender As Object, e As System.EventArgs) Handles TType.Leave
 
         If TType.Text = "TOPAY" Then
-            Dim c As String = ""
-            Dim cp As String = Replace(c & pf, "'", "''")
+            Dim cp As String = Replace(pf, "'", "''")
 
             LVNo.Text = General_Class.SingleString("select N'" & cp & "-'" &
            "+Convert(NVarchar(20),ISNULL( Max(Convert(BigInt,Replace(VNo,N'" & cp & "-',''))),0)+1) " &

@@ -9,8 +9,6 @@ Partial Public Class Billingform
         Try
             Vis("d")
             D_Grid.Rows.Clear()
-            Data = New DataTable
-            c = ""
             If Condition = "" Then
                 c = " (DATE Between '" & FDate.Tag & "' and '" & TDate.Tag & "' )  "
             Else
@@ -18,7 +16,7 @@ Partial Public Class Billingform
             End If
             If User = 0 Then
                 If c <> "" Then c += " And "
-                c += " Username= " & Mainform.M_UserName & ""
+                c += " Username= " & Mainform.M_UserID & ""
             End If
             Data = General_Class.Get_Datatable("Select Top(20) ID,VNo,Date,IsNull(Note,'') as Note,IsNull(GSTIn,'') as GSTIN,(Select Name From Groupinfo Where ID= V.FromPlace) as FromPlace,(Select Name From Groupinfo Where ID= V.toPlace) as ToPlace,Convert(NVarchar(20),Date,103) as VDate,IsNull(Type,'') as Type,IsNull(Receipt,0) as Receipt,LocalCustomer,LocalMobileNo,(Select Phone from Customer Where V.Customer=ID) as MCustomer,(Select Name from Customer Where V.Customer=ID) as VCustomer,Customer,Amount ,Balance ,IsNull(LCVNo,0) as LCVNo from Transaction_Header V  Where " & c & " Order By id Desc")
             For i As Integer = 0 To Data.Rows.Count - 1
@@ -92,7 +90,6 @@ Partial Public Class Billingform
         Dim Data As DataTable
         Try
             LCustomer.AutoCompleteCustomSource.Clear()
-            Data = New DataTable
             Data = General_Class.Get_Datatable("Select Name,Tamil from Customer")
             For i As Integer = 0 To Data.Rows.Count - 1
                 LCustomer.AutoCompleteCustomSource.Add(Data.Rows(i).Item(0))
@@ -105,7 +102,6 @@ Partial Public Class Billingform
     Public Sub TGetData(id As Integer, Optional Condition As String = "")
         Dim Data As DataTable
         Try
-            Data = New DataTable
             Data = General_Class.Get_Datatable("Select ID,VNo,isNull(DD,0) as DD,Date,IsNull(Note,'') as Note,IsNull(GSTIN,'') as GSTIN,qty,FromPlace,Gross,Tax,(Select Name from GroupInfo Where ID=V.FromPlace) as VFromPlace ,ToPlace,(Select Name from GroupInfo Where ID=V.TOPlace) as VToPlace,Consignee,Consigner,ArticleValue,LRC,Convert(NVarchar(20),Date,103) as VDate,IsNull(Type,'') as Type,IsNull(Receipt,0) as Receipt,LocalCustomer,LocalMobileNo,(Select Name from Product Where V.Product=ID) as VProduct,Product,IsNull((Select Phone from Customer Where V.Customer=ID),'') as MCustomer,IsNull((Select Name from Customer Where V.Customer=ID),'') as VCustomer,Customer,Amount ,Balance from Transaction_Header V  Where ID='" & id & "' Order By ID")
             For intcount As Integer = 0 To Data.Rows.Count - 1
                 LVNo.Text = Data.Rows(intcount)("VNo")

@@ -3,7 +3,7 @@ Partial Public Class Billingform
 
     Public WithEvents CGV As VelvoVex.MyDataGridView
 
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowNewBill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim frm As New frmNewbill
         ' WinForms refuses to add a top-level form to a control's Controls, so TopLevel is cleared
         ' first.
@@ -22,13 +22,13 @@ Partial Public Class Billingform
         GetData("", 0)
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Billingform_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Any exception here is shown, and the form opens with whatever steps had already
         ' finished.
         Try
             ' This comes first so that the loads below run after the connection string is set.
-            My.Settings.ConString = General_Class.GetFilePath()
+            My.Settings.ConString = General_Class.GetConnectionString()
             ' Tag keeps the month-first form and Text the day-first form shown to the user. They
             ' differ for days 1 to 12: 5 March is 03/05 in Tag and 05/03 in Text, so don't swap
             ' them.

@@ -9,22 +9,22 @@ Partial Public Class Billingform
             ' are told apart by the VNo suffix '.', '..' or none. SGST is half the stored tax when
             ' STax is nonzero, and its label shows half the rate, so STax 18 reads "9.00%". IGST
             ' shows the whole tax.
-            Query1 = "Select H.VNo +'.' as VNo,(Select Message from Login Where ID=1) as Message,(Select CompanyName from Login Where ID=1) as CompanyName,(Select Address1  from Login Where ID=1) as Address1,(Select Address2  from Login Where ID=1) as Address2,(Select Address3 from Login Where ID=1) as Address3,(Select GSTNo from Login Where ID=1) as GSTNo,(Select Phone from Login Where ID=1) as Phone, Convert(NVarchar(20),H.Date,103) as Date,(Case When H.Type<>'TOPAY' THEN H.TYPE ELSE '' END ) AS PAID,(Case When H.Type='TOPAY' THEN H.TYPE ELSE '' END ) AS Type,(Select Tamil From Groupinfo Where ID= H.FromPlace) as FromPlace,(Select Tamil From Groupinfo Where ID= H.toPlace) as Toplace,(Case When Type='CREDIT' THEN (Select Tamil from Customer Where H.Customer=ID)  ELSE LocalCustomer End ) as Consignor,H.Consignee,Case When Stax<> 0 then B.Tax/2 Else 0 end SGST,Case When itax<> 0 then b.Tax else 0 end IGST,Case When b.Stax<> 0 then Convert(NVarchar(20),Convert(Decimal(15,2),B.STax/2))+'%' End as State,Case When itax<> 0 then Convert(NVarchar(20),Convert(Decimal(15,2),B.iTax))+'%'  end IState,H.LRC,H.DD,H.ArticleValue,H.Amount,B.Qty,B.Product as ProductName,B.Gross ,case when H.Type='TOPAY' Then 'Consignee GSTNo:' else 'Consignor GSTNo:' end + H.GSTIN as CSGSTNo from Transaction_Body B Left Join Transaction_Header H on H.VNo=B.VNo Where H.ID='" & Val(ID) & "' "
+            Query1 = "Select H.VNo +'.' as VNo,(Select Message from Login Where ID=1) as Message,(Select CompanyName from Login Where ID=1) as CompanyName,(Select Address1  from Login Where ID=1) as Address1,(Select Address2  from Login Where ID=1) as Address2,(Select Address3 from Login Where ID=1) as Address3,(Select GSTNo from Login Where ID=1) as GSTNo,(Select Phone from Login Where ID=1) as Phone, Convert(NVarchar(20),H.Date,103) as Date,(Case When H.Type<>'TOPAY' THEN H.TYPE ELSE '' END ) AS PAID,(Case When H.Type='TOPAY' THEN H.TYPE ELSE '' END ) AS Type,(Select Tamil From Groupinfo Where ID= H.FromPlace) as FromPlace,(Select Tamil From Groupinfo Where ID= H.toPlace) as Toplace,(Case When Type='CREDIT' THEN (Select Tamil from Customer Where H.Customer=ID)  ELSE LocalCustomer End ) as Consignor,H.Consignee,Case When Stax<> 0 then B.Tax/2 Else 0 end SGST,Case When itax<> 0 then b.Tax else 0 end IGST,Case When b.Stax<> 0 then Convert(NVarchar(20),Convert(Decimal(15,2),B.STax/2))+'%' End as State,Case When itax<> 0 then Convert(NVarchar(20),Convert(Decimal(15,2),B.iTax))+'%'  end IState,H.LRC,H.DD,H.ArticleValue,H.Amount,B.Qty,B.Product as ProductName,B.Gross ,case when H.Type='TOPAY' Then 'Consignee GSTNo:' else 'Consignor GSTNo:' end + H.GSTIN as CSGSTNo from Transaction_Body B Left Join Transaction_Header H on H.VNo=B.VNo Where H.ID='" & ID & "' "
 
-            Query1 = Query1 & " Union all Select H.VNo+'..',(Select Message from Login Where ID=1) as Message,(Select CompanyName from Login Where ID=1) as CompanyName,(Select Address1  from Login Where ID=1) as Address1,(Select Address2  from Login Where ID=1) as Address2,(Select Address3 from Login Where ID=1) as Address3,(Select GSTNo from Login Where ID=1) as GSTNo,(Select Phone from Login Where ID=1) as Phone, Convert(NVarchar(20),H.Date,103) as Date,(Case When H.Type<>'TOPAY' THEN H.TYPE ELSE '' END ) AS PAID,(Case When H.Type='TOPAY' THEN H.TYPE ELSE '' END ) AS Type,(Select Tamil From Groupinfo Where ID= H.FromPlace) as FromPlace,(Select Tamil From Groupinfo Where ID= H.toPlace) as Toplace,(Case When Type='CREDIT' THEN (Select Tamil from Customer Where H.Customer=ID)  ELSE LocalCustomer End ),H.Consignee,Case When Stax<> 0 then B.Tax/2 Else 0 end SGST,Case When itax<> 0 then b.Tax else 0 end IGST,Case When b.Stax<> 0 then Convert(NVarchar(20),Convert(Decimal(15,2),B.STax/2))+'%' Else Null end SGSType,Case When itax<> 0 then Convert(NVarchar(20),Convert(Decimal(15,2),B.iTax))+'%' else Null end IGSType,H.LRC,H.DD,H.ArticleValue,H.Amount,B.Qty,B.Product,B.Gross,case when H.Type='TOPAY' Then 'Consignee GSTNo:' else 'Consignor GSTNo:' end +H.GSTIN as CSGSTNo  from Transaction_Body B Left Join Transaction_Header H on H.VNo=B.VNo  Where H.ID='" & Val(ID) & "' "
-            Query1 = Query1 & " Union all Select H.VNo,(Select Message from Login Where ID=1) as Message,(Select CompanyName from Login Where ID=1) as CompanyName,(Select Address1  from Login Where ID=1) as Address1,(Select Address2  from Login Where ID=1) as Address2,(Select Address3 from Login Where ID=1) as Address3,(Select GSTNo from Login Where ID=1) as GSTNo,(Select Phone from Login Where ID=1) as Phone, Convert(NVarchar(20),H.Date,103) as Date,(Case When H.Type<>'TOPAY' THEN H.TYPE ELSE '' END ) AS PAID,(Case When H.Type='TOPAY' THEN H.TYPE ELSE '' END ) AS Type,(Select Tamil From Groupinfo Where ID= H.FromPlace) as FromPlace,(Select Tamil From Groupinfo Where ID= H.toPlace) as Toplace,(Case When Type='CREDIT' THEN (Select Tamil from Customer Where H.Customer=ID)  ELSE LocalCustomer End ),H.Consignee,Case When Stax<> 0 then B.Tax/2 Else 0 end SGST,Case When itax<> 0 then b.Tax else 0 end IGST,Case When b.Stax<> 0 then Convert(NVarchar(20),Convert(Decimal(15,2),B.STax/2))+'%' Else Null end SGSType,Case When itax<> 0 then Convert(NVarchar(20),Convert(Decimal(15,2),B.iTax))+'%' else Null end IGSType,H.LRC,H.DD,H.ArticleValue,H.Amount,B.Qty,B.Product,B.Gross,case when H.Type='TOPAY' Then 'Consignee GSTNo:' else 'Consignor GSTNo:' end +H.GSTIN as CSGSTNo  from Transaction_Body B Left Join Transaction_Header H on H.VNo=B.VNo  Where H.ID='" & Val(ID) & "' "
+            Query1 = Query1 & " Union all Select H.VNo+'..',(Select Message from Login Where ID=1) as Message,(Select CompanyName from Login Where ID=1) as CompanyName,(Select Address1  from Login Where ID=1) as Address1,(Select Address2  from Login Where ID=1) as Address2,(Select Address3 from Login Where ID=1) as Address3,(Select GSTNo from Login Where ID=1) as GSTNo,(Select Phone from Login Where ID=1) as Phone, Convert(NVarchar(20),H.Date,103) as Date,(Case When H.Type<>'TOPAY' THEN H.TYPE ELSE '' END ) AS PAID,(Case When H.Type='TOPAY' THEN H.TYPE ELSE '' END ) AS Type,(Select Tamil From Groupinfo Where ID= H.FromPlace) as FromPlace,(Select Tamil From Groupinfo Where ID= H.toPlace) as Toplace,(Case When Type='CREDIT' THEN (Select Tamil from Customer Where H.Customer=ID)  ELSE LocalCustomer End ),H.Consignee,Case When Stax<> 0 then B.Tax/2 Else 0 end SGST,Case When itax<> 0 then b.Tax else 0 end IGST,Case When b.Stax<> 0 then Convert(NVarchar(20),Convert(Decimal(15,2),B.STax/2))+'%' Else Null end SGSType,Case When itax<> 0 then Convert(NVarchar(20),Convert(Decimal(15,2),B.iTax))+'%' else Null end IGSType,H.LRC,H.DD,H.ArticleValue,H.Amount,B.Qty,B.Product,B.Gross,case when H.Type='TOPAY' Then 'Consignee GSTNo:' else 'Consignor GSTNo:' end +H.GSTIN as CSGSTNo  from Transaction_Body B Left Join Transaction_Header H on H.VNo=B.VNo  Where H.ID='" & ID & "' "
+            Query1 = Query1 & " Union all Select H.VNo,(Select Message from Login Where ID=1) as Message,(Select CompanyName from Login Where ID=1) as CompanyName,(Select Address1  from Login Where ID=1) as Address1,(Select Address2  from Login Where ID=1) as Address2,(Select Address3 from Login Where ID=1) as Address3,(Select GSTNo from Login Where ID=1) as GSTNo,(Select Phone from Login Where ID=1) as Phone, Convert(NVarchar(20),H.Date,103) as Date,(Case When H.Type<>'TOPAY' THEN H.TYPE ELSE '' END ) AS PAID,(Case When H.Type='TOPAY' THEN H.TYPE ELSE '' END ) AS Type,(Select Tamil From Groupinfo Where ID= H.FromPlace) as FromPlace,(Select Tamil From Groupinfo Where ID= H.toPlace) as Toplace,(Case When Type='CREDIT' THEN (Select Tamil from Customer Where H.Customer=ID)  ELSE LocalCustomer End ),H.Consignee,Case When Stax<> 0 then B.Tax/2 Else 0 end SGST,Case When itax<> 0 then b.Tax else 0 end IGST,Case When b.Stax<> 0 then Convert(NVarchar(20),Convert(Decimal(15,2),B.STax/2))+'%' Else Null end SGSType,Case When itax<> 0 then Convert(NVarchar(20),Convert(Decimal(15,2),B.iTax))+'%' else Null end IGSType,H.LRC,H.DD,H.ArticleValue,H.Amount,B.Qty,B.Product,B.Gross,case when H.Type='TOPAY' Then 'Consignee GSTNo:' else 'Consignor GSTNo:' end +H.GSTIN as CSGSTNo  from Transaction_Body B Left Join Transaction_Header H on H.VNo=B.VNo  Where H.ID='" & ID & "' "
 
 
             ' Padding rows carry header fields only and leave the line fields Null. Every select
             ' joined by Union All must keep the same column count and order, because column names
             ' come from the first select in Query1.
-            Query2 = "Select H.VNo +'.',(Select Message from Login Where ID=1) as Message,(Select CompanyName from Login Where ID=1) as CompanyName,(Select Address1  from Login Where ID=1) as Address1,(Select Address2  from Login Where ID=1) as Address2,(Select Address3 from Login Where ID=1) as Address3,(Select GSTNo from Login Where ID=1) as GSTNo,(Select Phone from Login Where ID=1) as Phone, Convert(NVarchar(20),H.Date,103) as Date,(Case When H.Type<>'TOPAY' THEN H.TYPE ELSE '' END ) AS PAID,(Case When H.Type='TOPAY' THEN H.TYPE ELSE '' END ) AS Type,(Select Tamil From Groupinfo Where ID= H.FromPlace) as FromPlace,(Select Tamil From Groupinfo Where ID= H.toPlace) as Toplace,(Case When Type='CREDIT' THEN (Select Tamil from Customer Where H.Customer=ID)  ELSE LocalCustomer End ),H.Consignee,Null as  SGST,Null as  IGST,Null as SGType,Null as IGType,H.LRC,H.DD,H.ArticleValue,H.Amount,Null as Qty,Null as Product,Null as Gross,H.GSTIN as CSGSTNo  from Transaction_Header H Where H.ID='" & Val(ID) & "' "
+            Query2 = "Select H.VNo +'.',(Select Message from Login Where ID=1) as Message,(Select CompanyName from Login Where ID=1) as CompanyName,(Select Address1  from Login Where ID=1) as Address1,(Select Address2  from Login Where ID=1) as Address2,(Select Address3 from Login Where ID=1) as Address3,(Select GSTNo from Login Where ID=1) as GSTNo,(Select Phone from Login Where ID=1) as Phone, Convert(NVarchar(20),H.Date,103) as Date,(Case When H.Type<>'TOPAY' THEN H.TYPE ELSE '' END ) AS PAID,(Case When H.Type='TOPAY' THEN H.TYPE ELSE '' END ) AS Type,(Select Tamil From Groupinfo Where ID= H.FromPlace) as FromPlace,(Select Tamil From Groupinfo Where ID= H.toPlace) as Toplace,(Case When Type='CREDIT' THEN (Select Tamil from Customer Where H.Customer=ID)  ELSE LocalCustomer End ),H.Consignee,Null as  SGST,Null as  IGST,Null as SGType,Null as IGType,H.LRC,H.DD,H.ArticleValue,H.Amount,Null as Qty,Null as Product,Null as Gross,H.GSTIN as CSGSTNo  from Transaction_Header H Where H.ID='" & ID & "' "
 
-            Query2 = Query2 & " Union all Select H.VNo+'..',(Select Message from Login Where ID=1) as Message,(Select CompanyName from Login Where ID=1) as CompanyName,(Select Address1  from Login Where ID=1) as Address1,(Select Address2  from Login Where ID=1) as Address2,(Select Address3 from Login Where ID=1) as Address3,(Select GSTNo from Login Where ID=1) as GSTNo,(Select Phone from Login Where ID=1) as Phone, Convert(NVarchar(20),H.Date,103) as Date,(Case When H.Type<>'TOPAY' THEN H.TYPE ELSE '' END ) AS PAID,(Case When H.Type='TOPAY' THEN H.TYPE ELSE '' END ) AS Type,(Select Tamil From Groupinfo Where ID= H.FromPlace) as FromPlace,(Select Tamil From Groupinfo Where ID= H.toPlace) as Toplace,(Case When Type='CREDIT' THEN (Select Tamil from Customer Where H.Customer=ID)  ELSE LocalCustomer End ),H.Consignee,Null as  SGST,Null as  IGST,Null as SGType,Null as IGType,H.LRC,H.DD,H.ArticleValue,H.Amount,Null as Qty,Null as Product,Null as Gross,H.GSTIN as CSGSTNo   from Transaction_Header H Where H.ID='" & Val(ID) & "' "
-            Query2 = Query2 & " Union all Select H.VNo+'  ',(Select Message from Login Where ID=1) as Message,(Select CompanyName from Login Where ID=1) as CompanyName,(Select Address1  from Login Where ID=1) as Address1,(Select Address2  from Login Where ID=1) as Address2,(Select Address3 from Login Where ID=1) as Address3,(Select GSTNo from Login Where ID=1) as GSTNo,(Select Phone from Login Where ID=1) as Phone, Convert(NVarchar(20),H.Date,103) as Date,(Case When H.Type<>'TOPAY' THEN H.TYPE ELSE '' END ) AS PAID,(Case When H.Type='TOPAY' THEN H.TYPE ELSE '' END ) AS Type,(Select Tamil From Groupinfo Where ID= H.FromPlace) as FromPlace,(Select Tamil From Groupinfo Where ID= H.toPlace) as Toplace,(Case When Type='CREDIT' THEN (Select Tamil from Customer Where H.Customer=ID)  ELSE LocalCustomer End ),H.Consignee,Null as  SGST,Null as   IGST,Null as SGType,Null as IGType,H.LRC,H.DD,H.ArticleValue,H.Amount,Null as Qty,Null as Product,Null as Gross,H.GSTIN as CSGSTNo   from Transaction_Header H Where H.ID='" & Val(ID) & "' "
+            Query2 = Query2 & " Union all Select H.VNo+'..',(Select Message from Login Where ID=1) as Message,(Select CompanyName from Login Where ID=1) as CompanyName,(Select Address1  from Login Where ID=1) as Address1,(Select Address2  from Login Where ID=1) as Address2,(Select Address3 from Login Where ID=1) as Address3,(Select GSTNo from Login Where ID=1) as GSTNo,(Select Phone from Login Where ID=1) as Phone, Convert(NVarchar(20),H.Date,103) as Date,(Case When H.Type<>'TOPAY' THEN H.TYPE ELSE '' END ) AS PAID,(Case When H.Type='TOPAY' THEN H.TYPE ELSE '' END ) AS Type,(Select Tamil From Groupinfo Where ID= H.FromPlace) as FromPlace,(Select Tamil From Groupinfo Where ID= H.toPlace) as Toplace,(Case When Type='CREDIT' THEN (Select Tamil from Customer Where H.Customer=ID)  ELSE LocalCustomer End ),H.Consignee,Null as  SGST,Null as  IGST,Null as SGType,Null as IGType,H.LRC,H.DD,H.ArticleValue,H.Amount,Null as Qty,Null as Product,Null as Gross,H.GSTIN as CSGSTNo   from Transaction_Header H Where H.ID='" & ID & "' "
+            Query2 = Query2 & " Union all Select H.VNo+'  ',(Select Message from Login Where ID=1) as Message,(Select CompanyName from Login Where ID=1) as CompanyName,(Select Address1  from Login Where ID=1) as Address1,(Select Address2  from Login Where ID=1) as Address2,(Select Address3 from Login Where ID=1) as Address3,(Select GSTNo from Login Where ID=1) as GSTNo,(Select Phone from Login Where ID=1) as Phone, Convert(NVarchar(20),H.Date,103) as Date,(Case When H.Type<>'TOPAY' THEN H.TYPE ELSE '' END ) AS PAID,(Case When H.Type='TOPAY' THEN H.TYPE ELSE '' END ) AS Type,(Select Tamil From Groupinfo Where ID= H.FromPlace) as FromPlace,(Select Tamil From Groupinfo Where ID= H.toPlace) as Toplace,(Case When Type='CREDIT' THEN (Select Tamil from Customer Where H.Customer=ID)  ELSE LocalCustomer End ),H.Consignee,Null as  SGST,Null as   IGST,Null as SGType,Null as IGType,H.LRC,H.DD,H.ArticleValue,H.Amount,Null as Qty,Null as Product,Null as Gross,H.GSTIN as CSGSTNo   from Transaction_Header H Where H.ID='" & ID & "' "
 
             ' The number of stored body lines decides how many padding rows are added below.
-            Dim VBody As Integer = SingleInteger("Select Count(*) from Transaction_Body Where VNo=(Select VNo from Transaction_Header Where ID='" & Val(ID) & "' )")
+            Dim VBody As Integer = SingleInteger("Select Count(*) from Transaction_Body Where VNo=(Select VNo from Transaction_Header Where ID='" & ID & "' )")
             Dim Temp As String = ""
             ' Each body line short of three adds one padding row to every bill copy, so each copy
             ' prints at least three lines. With 1 body line the loop runs twice and adds 6
@@ -52,7 +52,7 @@ Partial Public Class Billingform
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Dim FrmC As New frmCustomer
             FrmC.Parent.Text = "Customers"
@@ -77,8 +77,7 @@ Partial Public Class Billingform
 
     Private Sub TDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LDate.Click, FDate.Click, TDate.Click
         Dim Obj As DATESEARCH = New DATESEARCH
-        Dim TN As Object = sender.Tag
-        Obj.MCalender.SetDate(Date.ParseExact(TN, "MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture))
+        Obj.MCalender.SetDate(Date.ParseExact(sender.Tag, "MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture))
 
         If Obj.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Tag keeps the MM/dd/yyyy form used in SQL text and read back month-first on the next
@@ -87,7 +86,7 @@ Partial Public Class Billingform
             sender.Text = Format(Obj.MCalender.SelectionStart.Date, "dd/MM/yyyy")
         End If
     End Sub
-    Private Sub Label12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EditExpenseHead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim FS As New frmSEARCH
         ' Only rows whose Parent is 'Expenses' are offered, so this path edits expense heads and
         ' never regular customers.
@@ -96,7 +95,6 @@ Partial Public Class Billingform
             Dim FrmC As New frmCustomer
             FrmC.TName.Text = FS.Quota
             FrmC.TName.Tag = FS.QuotaID
-            Dim DT As DataTable = New DataTable
             FrmC.Parent.Text = "Expenses"
 
             ' Expense heads keep only a name, so the phone, city and balance inputs are hidden.
@@ -115,17 +113,17 @@ Partial Public Class Billingform
         End If
     End Sub
 
-    Private Sub Label2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddProduct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            Dim FrmC As New frmProduct
-            FrmC.Parent.Text = "Product"
-            If FrmC.ShowDialog = Windows.Forms.DialogResult.OK Then
-                If FrmC.TName.Text.Replace(" ", "") = "" Then MsgBox("Invalid Name") : Exit Sub
-                Dim BID As Integer = SingleInteger("Select ID from Product Where Name='" & FrmC.TName.Text.Replace("'", "''") & "'")
+            Dim FrmP As New frmProduct
+            FrmP.Parent.Text = "Product"
+            If FrmP.ShowDialog = Windows.Forms.DialogResult.OK Then
+                If FrmP.TName.Text.Replace(" ", "") = "" Then MsgBox("Invalid Name") : Exit Sub
+                Dim BID As Integer = SingleInteger("Select ID from Product Where Name='" & FrmP.TName.Text.Replace("'", "''") & "'")
                 If BID = 0 Then
                     ' The product is added only when no product has the same name. A non-numeric
                     ' rate is stored as 0 through Val.
-                    If Cmd_Execute("Insert Into Product(Name,Amount)Values('" & FrmC.TName.Text.Replace("'", "''") & "','" & Val(FrmC.TRate.Text) & "')") Then MsgBox("Stored Successfully") Else MsgBox("Stored Failure")
+                    If Cmd_Execute("Insert Into Product(Name,Amount)Values('" & FrmP.TName.Text.Replace("'", "''") & "','" & Val(FrmP.TRate.Text) & "')") Then MsgBox("Stored Successfully") Else MsgBox("Stored Failure")
 
                 End If
             End If
@@ -135,7 +133,7 @@ Partial Public Class Billingform
 
     End Sub
 
-    Private Sub TMotor_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+    Private Sub LookupBox_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
         TType.Enter, ConSignee.Enter, ToPlace.Enter, FromPlace.Enter, TCustomer.Enter
 
         Dim N As String = CType(sender, TextBox).Name
@@ -188,7 +186,7 @@ Partial Public Class Billingform
     Private Sub ConSignee_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
-    Private Sub TMotor_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+    Private Sub LookupBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
         TType.TextChanged, ConSignee.TextChanged, ToPlace.TextChanged, FromPlace.TextChanged, TCustomer.TextChanged
 
         Dim N As String = CType(sender, TextBox).Name
@@ -230,7 +228,7 @@ Partial Public Class Billingform
         ElseIf N = ConSignee.Name Then
             ' Spaces and dots are dropped on both sides before matching, so "A.B" and "A B" both
             ' match "AB".
-            C_Grid.DataSource = Get_Datatable("Select top(10) 0 as ID,Name  from Search_Table Where Replace(Replace(Name,' ',''),'.','') Like N'%" & ConSignee.Text.ToString.Replace(" ", "").Replace(".", "").Replace("'", "''") & "%'")
+            C_Grid.DataSource = Get_Datatable("Select top(10) 0 as ID,Name  from Search_Table Where Replace(Replace(Name,' ',''),'.','') Like N'%" & ConSignee.Text.Replace(" ", "").Replace(".", "").Replace("'", "''") & "%'")
             C_Grid.Columns("ID").Visible = False
 
         End If

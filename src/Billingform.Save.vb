@@ -36,11 +36,11 @@ Partial Public Class Billingform
                                          "Values('" & Replace(LVv, "'", "''") & "','" & 0 & "','" & Val(TCustomer.Tag) & "'," & _
                                          "'" & Val(CAmount.Text) & "'  ," & _
                                          "'" & 0 & "','" & LDate.Tag & "','" & TType.Text.Replace("'", "''") & "',N'" & TLCustomer & "','" & TLmobile & "','" & TNotes.Text.Replace("'", "''") & "','" & Val(FromPlace.Tag) & "','" & Val(ToPlace.Tag) & "',N'',N'" & ConSignee.Text.Replace("'", "''") & "'," & _
-                                          "'" & Val(ArticleValue.Text) & "','" & Val(LRC.Text) & "','" & Val(DD.Text) & "','" & TGross & "','" & TTax & "','" & tqty & "','" & TGSTIN.Text.Replace("'", "''") & "','" & Val(Mainform.M_UserName) & "')")
+                                          "'" & Val(ArticleValue.Text) & "','" & Val(LRC.Text) & "','" & Val(DD.Text) & "','" & TGross & "','" & TTax & "','" & tqty & "','" & TGSTIN.Text.Replace("'", "''") & "','" & Val(Mainform.M_UserID) & "')")
 
             Else
                 stat = Cmd_Execute("Update Transaction_Header Set Receipt='" & 0 & "',Gross='" & TGross & "',Tax='" & TTax & "'," & _
-                                   "qty='" & tqty & "',Customer='" & Val(TCustomer.Tag) & "',Amount='" & Val(CAmount.Text) & "',FromPlace='" & Val(FromPlace.Tag) & "',ToPlace='" & Val(ToPlace.Tag) & "',Consigner=N'',Consignee=N'" & ConSignee.Text.Replace("'", "''") & "',ArticleValue='" & Val(ArticleValue.Text) & "',LRC='" & Val(LRC.Text) & "',DD='" & Val(DD.Text) & "'  ,Balance='" & 0 & "', Type='" & TType.Text.Replace("'", "''") & "',LocalCustomer=N'" & TLCustomer & "',Date='" & LDate.Tag & "',LocalMobileNo='" & TLmobile & "',Note='" & TNotes.Text.Replace("'", "''") & "',GSTIN='" & TGSTIN.Text.Replace("'", "''") & "',UserName='" & Val(Mainform.M_UserName) & "' Where ID='" & Val(LVNo.Tag) & "'")
+                                   "qty='" & tqty & "',Customer='" & Val(TCustomer.Tag) & "',Amount='" & Val(CAmount.Text) & "',FromPlace='" & Val(FromPlace.Tag) & "',ToPlace='" & Val(ToPlace.Tag) & "',Consigner=N'',Consignee=N'" & ConSignee.Text.Replace("'", "''") & "',ArticleValue='" & Val(ArticleValue.Text) & "',LRC='" & Val(LRC.Text) & "',DD='" & Val(DD.Text) & "'  ,Balance='" & 0 & "', Type='" & TType.Text.Replace("'", "''") & "',LocalCustomer=N'" & TLCustomer & "',Date='" & LDate.Tag & "',LocalMobileNo='" & TLmobile & "',Note='" & TNotes.Text.Replace("'", "''") & "',GSTIN='" & TGSTIN.Text.Replace("'", "''") & "',UserName='" & Val(Mainform.M_UserID) & "' Where ID='" & Val(LVNo.Tag) & "'")
                 LVv = SingleString("Select VNO from Transaction_Header where ID='" & Val(LVNo.Tag) & "'")
                 If stat Then
                     Cmd_Execute("Delete From Transaction_Body Where VNo=(select VNo from Transaction_Header Where ID='" & Val(LVNo.Tag) & "')")
@@ -113,7 +113,7 @@ Partial Public Class Billingform
             If Val(ToPlace.Tag) = 0 Then TE = TE & "ToPlace "
             If Val(ArticleValue.Text) = 0 Then TE = TE & "ArticleValue "
             If ((Val(CAmount.Text) - Val(LRC.Text)) = 0) Then TE = TE & "Particulars Missing..."
-            If Val(CGV.Rows.Count = 1) Then TE = TE & " Particulars Missing..."
+            If CGV.Rows.Count = 1 Then TE = TE & " Particulars Missing..."
             Return TE
         Catch ex As Exception
             Return ex.Message
@@ -136,7 +136,7 @@ Partial Public Class Billingform
         End Try
     End Sub
 
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNRefresh.Click
+    Private Sub BTNRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNRefresh.Click
         Try
             Vis("d")
             FDate.Tag = Format(Now, "MM/dd/yyyy")

@@ -138,7 +138,7 @@ Partial Public Class Billingform
     Friend WithEvents DD As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
 
-    Dim pf As String = "" 'print field 
+    Dim pf As String = "" 'Login prefix of the voucher numbers
     ''' <summary>
     ''' Da and DT are only declared here, not created. They stay Nothing until assigned, so using
     ''' them earlier throws NullReferenceException.

@@ -1,6 +1,6 @@
 Public Class DATESEARCH
     Dim List As New Hashtable
-    Public Const WM_LBLKeyDown As Int32 = &HA1
+    Public Const WM_NCLBUTTONDOWN As Int32 = &HA1
     Public Const HTCaption As Int32 = &H2
 
     Private Sub TITLELabel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TITLELabel.MouseDown
@@ -8,7 +8,7 @@ Public Class DATESEARCH
             ' Capture is released so Windows gets the press; the message below turns it into a
             ' title-bar click, which starts a native drag.
             Me.TITLELabel.Capture = False
-            Dim m As Message = Message.Create(Me.Handle, WM_LBLKeyDown, New IntPtr(HTCaption), IntPtr.Zero)
+            Dim m As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCaption), IntPtr.Zero)
             Me.DefWndProc(m)
         End If
     End Sub

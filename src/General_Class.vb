@@ -67,7 +67,7 @@ Module General_Class
 
         End Try
     End Sub
-    Public Function GetFilePath() As String
+    Public Function GetConnectionString() As String
         Try
             Dim _Path As String
             Dim ssReader As System.IO.StreamReader
@@ -254,11 +254,9 @@ Module General_Class
     End Function
     Public Function SingleSingle(ByVal Qry As String) As Single
         Try
-            Dim Vl As Single
             ConOpen()
             Cmd = New SqlCommand(Qry, Con)
-            Vl = Cmd.ExecuteScalar
-            Return Vl
+            Return Cmd.ExecuteScalar
         Catch ex As Exception
             ConClosed()
             Return 0
@@ -266,11 +264,9 @@ Module General_Class
     End Function
     Public Function SingleDouble(ByVal Qry As String) As Double
         Try
-            Dim Vl As Double
             ConOpen()
             Cmd = New SqlCommand(Qry, Con)
-            Vl = Cmd.ExecuteScalar
-            Return Vl
+            Return Cmd.ExecuteScalar
         Catch ex As Exception
             ConClosed()
             Return 0
@@ -278,36 +274,30 @@ Module General_Class
     End Function
     Public Function SingleDecimal(ByVal Qry As String) As Decimal
         Try
-            Dim Vl As Decimal
             ConOpen()
             Cmd = New SqlCommand(Qry, Con)
-            Vl = Cmd.ExecuteScalar
-            Return Vl
+            Return Cmd.ExecuteScalar
         Catch ex As Exception
             ConClosed()
             Return 0
         End Try
     End Function
     Public Function SingleBoolean(ByVal Qry As String) As Boolean
-        Dim Vl As Boolean = False
         Try
             ConOpen()
             Cmd = New SqlCommand(Qry, Con)
-            Vl = Cmd.ExecuteScalar
-            Return Vl
+            Return Cmd.ExecuteScalar
         Catch ex As Exception
             ConClosed()
             Return False
         End Try
     End Function
     Public Function SingleInteger(ByVal Qry As String) As Integer
-        Dim Vl As Integer = 0
         Try
 
             ConOpen()
             Cmd = New SqlCommand(Qry, Con)
-            Vl = Cmd.ExecuteScalar
-            Return Vl
+            Return Cmd.ExecuteScalar
         Catch ex As Exception
             ConClosed()
             Return 0
@@ -339,7 +329,7 @@ Module General_Class
         End If
     End Function
 
-    Public Sub WriteImage(ByVal ImgLocation As String, ByVal FieldName As String, ByVal Condition As String, ByVal TableName As String, Optional ByVal NoExt As Boolean = False, Optional ByVal ImageBytes As Long = 512000)
+    Public Sub WriteImage(ByVal ImgLocation As String, ByVal FieldName As String, ByVal Condition As String, ByVal TableName As String, Optional ByVal NoExt As Boolean = False, Optional ByVal MaxImageBytes As Long = 512000)
         If ImgLocation = "" Then Return
         Dim fObject As New System.IO.FileInfo(ImgLocation)
         Dim iData As Object = Nothing
@@ -348,14 +338,14 @@ Module General_Class
         Dim Qry As String = ""
         Dim BytesLength As Long
         BytesLength = fObject.Length
-        If (BytesLength > ImageBytes) Then
-            MsgBox("File Size Should Be Less Than " & ImageBytes / 1024 & "KB")
+        If (BytesLength > MaxImageBytes) Then
+            MsgBox("File Size Should Be Less Than " & MaxImageBytes / 1024 & "KB")
             Return
         End If
         If NoExt = True Then GoTo Read_Bytes
-        Dim BB As Boolean
-        BB = (imgType = ".jpg") Or (imgType = ".png") Or (imgType = ".bmp") Or (imgType = ".gif") Or (imgType = ".emf") Or (imgType = ".exif") Or (imgType = ".icon") Or (imgType = ".jpeg") Or (imgType = ".memorybmp") Or (imgType = ".tiff") Or (imgType = ".guid") Or (imgType = ".wmf")
-        If Not BB Then
+        Dim IsKnownImageType As Boolean
+        IsKnownImageType = (imgType = ".jpg") Or (imgType = ".png") Or (imgType = ".bmp") Or (imgType = ".gif") Or (imgType = ".emf") Or (imgType = ".exif") Or (imgType = ".icon") Or (imgType = ".jpeg") Or (imgType = ".memorybmp") Or (imgType = ".tiff") Or (imgType = ".guid") Or (imgType = ".wmf")
+        If Not IsKnownImageType Then
             MsgBox("File Format Is Not Supported", vbCritical)
             Return
         End If
@@ -414,8 +404,7 @@ Read_Bytes:
             Dim oMemoryStream As New System.IO.MemoryStream(InImage, 0, InImage.Length)
             oMemoryStream.Write(InImage, 0, InImage.Length)
 
-            Dim oImage As Image = System.Drawing.Image.FromStream(oMemoryStream, True, True)
-            Return oImage
+            Return System.Drawing.Image.FromStream(oMemoryStream, True, True)
         Catch ex As Exception
             Return Nothing
         End Try
@@ -476,8 +465,7 @@ Read_Bytes:
 
             ConOpen()
 
-            Dim Da As New SqlDataAdapter(Qry, Con)
-            Return Da
+            Return New SqlDataAdapter(Qry, Con)
 
         Catch ex As Exception
 

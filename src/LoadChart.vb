@@ -3,7 +3,7 @@ Imports CrystalDecisions.Shared
 Imports CrystalDecisions.CrystalReports.Engine
 Public Class LoadChart
     Private LVehicle As New ArrayList
-    Private LExpenes As New ArrayList
+    Private LExpenses As New ArrayList
     Private DCList As New SortedList
 
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -1,12 +1,12 @@
 Public Class Login
 
     Private Sub Login_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        My.Settings.ConString = General_Class.GetFilePath()
+        My.Settings.ConString = General_Class.GetConnectionString()
     End Sub
 
     ''' <summary>
     ''' The pair is checked against the Login table. A match puts that row's ID in
-    ''' Mainform.M_UserName and shows Mainform; a wrong pair is refused and sets nothing.
+    ''' Mainform.M_UserID and shows Mainform; a wrong pair is refused and sets nothing.
     ''' </summary>
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Dim ID As Integer = 0
@@ -24,7 +24,7 @@ Public Class Login
             TPassword.Focus()
             Exit Sub
         End If
-        Mainform.M_UserName = ID
+        Mainform.M_UserID = ID
         Mainform.Show()
         Me.Hide()
     End Sub

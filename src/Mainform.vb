@@ -13,7 +13,7 @@ Partial Public Class Mainform
     Public MFromPlace As Integer = 0
     Public MCompanyname As String = ""
     Public MAddress As String = ""
-    Public M_UserName As Integer = 0
+    Public M_UserID As Integer = 0
 
 #Region "Tamil"
     ''' <summary>

@@ -96,8 +96,8 @@ Public Class Summaryform
 
             ' User 1 sees every alert. Other users see their own alerts and those with no user or
             ' user 0.
-            If Val(Mainform.M_UserName) <> 1 Then
-                sqlWhere = " Where Username=" & Val(Mainform.M_UserName) & " or IsNull(Username,0)=0"
+            If Val(Mainform.M_UserID) <> 1 Then
+                sqlWhere = " Where Username=" & Val(Mainform.M_UserID) & " or IsNull(Username,0)=0"
             End If
             RDGV.DataSource = Get_Datatable("Select Info,Balance from Alert_List " & sqlWhere)
 

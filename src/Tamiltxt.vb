@@ -9,7 +9,7 @@ Public Class Tamiltxt
 
     Dim Word As String = ""
     Dim Shown As Integer = 0
-    Dim Latin As Boolean = False
+    Dim LatinTyping As Boolean = False
     Dim CtrlAlone As Boolean = False
 
     Public Shared Function ToTamil(ByVal Latin As String) As String
@@ -28,7 +28,7 @@ Public Class Tamiltxt
     End Function
 
     Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
-        If Latin OrElse Not Mainform.TAMIL.ContainsKey(e.KeyChar.ToString) Then
+        If LatinTyping OrElse Not Mainform.TAMIL.ContainsKey(e.KeyChar.ToString) Then
             Word = ""
             Shown = 0
             MyBase.OnKeyPress(e)
@@ -50,7 +50,7 @@ Public Class Tamiltxt
     End Sub
 
     Protected Overrides Sub OnKeyUp(ByVal e As KeyEventArgs)
-        If e.KeyCode = Keys.ControlKey AndAlso CtrlAlone Then Latin = Not Latin : Word = "" : Shown = 0
+        If e.KeyCode = Keys.ControlKey AndAlso CtrlAlone Then LatinTyping = Not LatinTyping : Word = "" : Shown = 0
         CtrlAlone = False
         MyBase.OnKeyUp(e)
     End Sub

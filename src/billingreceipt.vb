@@ -15,7 +15,7 @@ Public Class billingreceipt
         Panel1.Controls.Add(Stu)
         Stu.TopLevel = True
     End Sub
-    Dim LVehicle As New ArrayList, LExpenes As New ArrayList
+    Dim LVehicle As New ArrayList, LExpenses As New ArrayList
     Dim DCList As New SortedList
     Public Sub Reload()
         GetData()
@@ -29,7 +29,7 @@ Public Class billingreceipt
             DGV.AllowUserToAddRows = True
             ' The connection string is set before Reload, since every query after this depends on
             ' it.
-            My.Settings.ConString = General_Class.GetFilePath
+            My.Settings.ConString = General_Class.GetConnectionString
 
             ' Tag holds the date as MM/dd/yyyy for the SQL text and Text holds dd/MM/yyyy for
             ' display; every date label keeps this pair, and queries read only the Tag.
@@ -50,10 +50,10 @@ Public Class billingreceipt
         For i As Integer = 0 To DT.Rows.Count - 1
             LVehicle.Add(DT.Rows(i).Item(0))
         Next
-        LExpenes.Clear()
+        LExpenses.Clear()
         DT = General_Class.Get_Datatable("Select Name from Customer Where Parent='Expenses' Order bY ID")
         For i As Integer = 0 To DT.Rows.Count - 1
-            LExpenes.Add(DT.Rows(i).Item(0))
+            LExpenses.Add(DT.Rows(i).Item(0))
         Next
     End Sub
     ''' <summary>

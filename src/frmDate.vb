@@ -1,8 +1,7 @@
-Imports VelvoVex.ClsMain
 Imports System.Data.SqlClient
 Imports System.IO
 Public Class frmDate
-    Public Const WM_LBLKeyDown = &HA1
+    Public Const WM_NCLBUTTONDOWN = &HA1
     Public Const HTCaption = 2
     Dim List As New Hashtable
     Private Sub TITLELabel_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TITLELabel.MouseDown
@@ -10,10 +9,9 @@ Public Class frmDate
             ' Capture must be released first, otherwise the label keeps the mouse and Windows
             ' cannot start moving the form.
             TITLELabel.Capture = False
-            Dim msg As New Windows.Forms.Message
             ' Handing a caption hit-test press to the default procedure makes Windows drag the
             ' form as if its title bar were grabbed.
-            msg = Message.Create(Me.Handle, WM_LBLKeyDown, New System.IntPtr(HTCaption), System.IntPtr.Zero)
+            Dim msg As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New System.IntPtr(HTCaption), System.IntPtr.Zero)
             MyBase.DefWndProc(msg)
         End If
     End Sub
@@ -23,7 +21,7 @@ Public Class frmDate
         Me.DialogResult = DialogResult.OK
     End Sub
 
-    Private Sub DATESEARCH_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MCalender.Font = New Font("Times New Roman", 11, FontStyle.Regular)
 
     End Sub
@@ -33,7 +31,7 @@ Public Class frmDate
         Me.DialogResult = DialogResult.Cancel
     End Sub
 
-    Private Sub DATESEARCH_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmDate_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Focusing the calendar lets Enter reach MCalender_KeyDown without a click first.
         MCalender.Focus()
 

@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 
 
 Public Class frmDatesearch
-    Public Const WM_LBLKeyDown As Integer = &HA1
+    Public Const WM_NCLBUTTONDOWN As Integer = &HA1
     Public Const HTCaption As Integer = &H2
     
     Private Sub TITLELabel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TITLELabel.MouseDown
@@ -11,7 +11,7 @@ Public Class frmDatesearch
             ' Release capture first, or the label keeps the mouse and Windows never starts the
             ' move.
             TITLELabel.Capture = False
-            Dim msg As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, WM_LBLKeyDown, New IntPtr(HTCaption), IntPtr.Zero)
+            Dim msg As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCaption), IntPtr.Zero)
             ' Passing a caption hit-test to the default handler makes Windows drag the form as if
             ' by its title bar.
             Me.DefWndProc(msg)
@@ -23,7 +23,7 @@ Public Class frmDatesearch
         DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
-    Private Sub DATESEARCH_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmDatesearch_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
     End Sub
     Private Sub Cancel_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
@@ -31,7 +31,7 @@ Public Class frmDatesearch
     End Sub
 
     
-    Private Sub DATESEARCH_Shown(sender As System.Object, e As System.EventArgs) Handles MyBase.Shown
+    Private Sub frmDatesearch_Shown(sender As System.Object, e As System.EventArgs) Handles MyBase.Shown
         MCalender.Enabled = True
         ' The picker takes focus so that Enter, which only its KeyDown handles, confirms straight
         ' away.

@@ -1,12 +1,12 @@
 Public Class frmMonthSearch
-    Public Const WM_LBLKeyDown As Int32 = &HA1
+    Public Const WM_NCLBUTTONDOWN As Int32 = &HA1
     Public Const HTCaption As Int32 = &H2
     Private Sub TITLELabel_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TITLELabel.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ' Release the label's mouse capture first, or the label keeps the mouse and the
             ' caption message below cannot start dragging the window.
             TITLELabel.Capture = False
-            Dim m As Message = Message.Create(Me.Handle, WM_LBLKeyDown, New IntPtr(HTCaption), IntPtr.Zero)
+            Dim m As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCaption), IntPtr.Zero)
             Me.DefWndProc(m)
         End If
     End Sub

@@ -7,7 +7,7 @@ Public Class frmREMINDER
         HT.Add("@Particular", TextBox1.Text)
         If Val(Me.Tag) = 0 Then
             ' A new reminder belongs to the signed-in user, whose alerts (Alert_List) show it.
-            HT.Add("@Username", Mainform.M_UserName)
+            HT.Add("@Username", Mainform.M_UserID)
             Cmd_ExecuteParameter("Insert Into Reminder(Date,Particular,Username)Values(@Date,@Particular,@Username)", HT)
         Else
             HT.Add("@ID", CInt(Val(Me.Tag)))

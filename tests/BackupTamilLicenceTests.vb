@@ -9,7 +9,7 @@ Public Class BackupTamilLicenceTests
     ''' <summary>Signs in first (the trial prompt answered Yes) and makes an empty folder.</summary>
     <SetUp>
     Public Sub NewFolder()
-        Assert.That(Main.M_UserName, [Is].EqualTo(1))
+        Assert.That(Main.M_UserID, [Is].EqualTo(1))
         Folder = Path.Combine(Path.GetTempPath(), "velvovex-i9-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Folder)
     End Sub

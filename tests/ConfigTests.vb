@@ -8,7 +8,7 @@ Public Class ConfigTests
     <SetUp>
     Public Sub SignedIn()
         ' The program's connection string (the test database) is set at sign-in.
-        Assert.That(Main.M_UserName, [Is].Not.EqualTo(0))
+        Assert.That(Main.M_UserID, [Is].Not.EqualTo(0))
     End Sub
 
     Private Shared Function Unique(ByVal text As String) As String

@@ -136,10 +136,10 @@ Public Class HomeTests
         Sql("Insert Into Reminder(Date,Particular,Username) Values(@p0,@p1,1),(@p0,@p2,2),(@p0,@p3,Null),(@p0,@p4,0)", Today, T & "One", T & "Two", T & "Null", T & "Zero")
         Dim Seen = Function() Texts(Home().RDGV, 0).Where(Function(S) S.Contains(T)).Select(Function(S) S.Substring(S.IndexOf(T) + T.Length)).ToList()
         Try
-            Main.M_UserName = 2
+            Main.M_UserID = 2
             Assert.That(Seen(), [Is].EquivalentTo({"Two", "Null", "Zero"}))
         Finally
-            Main.M_UserName = 1
+            Main.M_UserID = 1
         End Try
         Assert.That(Seen(), [Is].EquivalentTo({"One", "Two", "Null", "Zero"}))
     End Sub

@@ -20,7 +20,7 @@ Public Module Session
 
     ''' <summary>Runs a statement on the test database with the values @p0, @p1, ... and returns its first value.</summary>
     Public Function Sql(text As String, ParamArray values As Object()) As Object
-        Using Con As New SqlConnection(General_Class.GetFilePath()), Cmd As New SqlCommand(text, Con)
+        Using Con As New SqlConnection(General_Class.GetConnectionString()), Cmd As New SqlCommand(text, Con)
             For i As Integer = 0 To values.Length - 1
                 Cmd.Parameters.AddWithValue("@p" & i, If(values(i), DBNull.Value))
             Next
@@ -41,7 +41,7 @@ Public Module Session
 
     Public ReadOnly Property Main As Mainform
         Get
-            If VelvoVex.My.MyProject.Forms.Mainform.M_UserName = 0 Then SignIn(FirstUser, FirstPassword, DialogResult.Yes)
+            If VelvoVex.My.MyProject.Forms.Mainform.M_UserID = 0 Then SignIn(FirstUser, FirstPassword, DialogResult.Yes)
             Return VelvoVex.My.MyProject.Forms.Mainform
         End Get
     End Property
@@ -54,6 +54,6 @@ End Module
 Public Class SignedInFirst
     <OneTimeSetUp>
     Public Sub SignIn()
-        Assert.That(Main.M_UserName, [Is].EqualTo(1))
+        Assert.That(Main.M_UserID, [Is].EqualTo(1))
     End Sub
 End Class

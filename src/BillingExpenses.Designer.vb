@@ -88,7 +88,7 @@ Partial Class BillingExpenses
         Me.DataGridViewTextBoxColumn15 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.VNo = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.NDate = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.MobileNo = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.ExpenseHead = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Amount = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Save = New System.Windows.Forms.DataGridViewButtonColumn
         Me.GroupBox2.SuspendLayout()
@@ -156,7 +156,7 @@ Partial Class BillingExpenses
         Me.DGV.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
         Me.DGV.ColumnHeadersHeight = 33
         Me.DGV.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Me.DGV.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.VNo, Me.NDate, Me.MobileNo, Me.Amount, Me.Save})
+        Me.DGV.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.VNo, Me.NDate, Me.ExpenseHead, Me.Amount, Me.Save})
         Me.DGV.Cursor = System.Windows.Forms.Cursors.Hand
         Me.DGV.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DGV.GridColor = System.Drawing.Color.SteelBlue
@@ -627,12 +627,12 @@ Partial Class BillingExpenses
         Me.NDate.Name = "NDate"
         Me.NDate.ReadOnly = True
         '
-        'MobileNo
+        'ExpenseHead
         '
-        Me.MobileNo.FillWeight = 150.0!
-        Me.MobileNo.HeaderText = "Expenses"
-        Me.MobileNo.Name = "MobileNo"
-        Me.MobileNo.ToolTipText = "1"
+        Me.ExpenseHead.FillWeight = 150.0!
+        Me.ExpenseHead.HeaderText = "Expenses"
+        Me.ExpenseHead.Name = "ExpenseHead"
+        Me.ExpenseHead.ToolTipText = "1"
         '
         'Amount
         '
@@ -715,7 +715,7 @@ Partial Class BillingExpenses
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents VNo As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents NDate As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents MobileNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ExpenseHead As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Amount As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Save As System.Windows.Forms.DataGridViewButtonColumn
 

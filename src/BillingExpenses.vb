@@ -5,7 +5,7 @@ Public Class BillingExpenses
     Dim LVehicle As New ArrayList
     Dim LExpenses As New ArrayList
     Dim DCList As New SortedList
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowNewBill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim frmbill As New frmNewbill()
         frmbill.TopLevel = False
         Try
@@ -27,7 +27,7 @@ Public Class BillingExpenses
         Call GetData()
         Call LoadVehicle()
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub BillingExpenses_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.DGV.AllowUserToAddRows = True
             My.Settings.ConString = GetConnectionString()
@@ -49,7 +49,7 @@ Public Class BillingExpenses
 
     Sub LoadVehicle()
         LVehicle.Clear()
-        Dim Dt = New DataTable
+        Dim Dt As DataTable
         Dt = Get_Datatable("Select Name from Product Order bY ID")
         For i = 0 To Dt.Rows.Count - 1
             LVehicle.Add(Dt.Rows(i).Item(0))
@@ -74,7 +74,7 @@ Public Class BillingExpenses
         Dim i%
 
         For i = 0 To Me.DGV.Columns.Count - 1
-            ' A ToolTipText of "1" marks a column as editable. Only MobileNo has it in the
+            ' A ToolTipText of "1" marks a column as editable. Only ExpenseHead has it in the
             ' designer.
             If Val(Me.DGV.Columns(i).ToolTipText) = 1 Then
                 Me.DGV.Columns(i).ReadOnly = False
@@ -87,10 +87,9 @@ Public Class BillingExpenses
         Try
 
             Me.DGV.Rows.Clear()
-            Dim Dt As New DataTable
+            Dim Dt As DataTable
             Dim sql$
 
-            sql$ = ""
             If Condition = "" Then
                 ' With no condition, the list shows the vouchers dated on the FDate selection.
                 sql = " (DATE='" & FDate.Tag & "' )  "
@@ -107,7 +106,7 @@ Public Class BillingExpenses
                 Me.DGV.Rows(i).Cells(NDate.Name).Value = Dt.Rows(i).Item("VDate") : Me.DGV.Rows(i).Cells(NDate.Name).Tag = Format(Dt.Rows(i).Item("Date"), "MM/dd/yyyy")
                 ' Tag keeps the expense head ID for editing. The column is aliased ExPID, and
                 ' DataTable name lookup ignores case here.
-                Me.DGV.Rows(i).Cells(MobileNo.Name).Value = Dt.Rows(i).Item("Expenses") : Me.DGV.Rows(i).Cells(MobileNo.Name).Tag = Dt.Rows(i).Item("ExpID")
+                Me.DGV.Rows(i).Cells(ExpenseHead.Name).Value = Dt.Rows(i).Item("Expenses") : Me.DGV.Rows(i).Cells(ExpenseHead.Name).Tag = Dt.Rows(i).Item("ExpID")
                 ' The row Tag is the Expenses ID that DGV_CellClick passes to TGetData.
                 Me.DGV.Rows(i).Tag = Dt.Rows(i).Item("ID")
                 Me.DGV.Rows(i).Cells(Amount.Name).Value = Dt.Rows(i).Item("Receipt")
@@ -126,7 +125,7 @@ Public Class BillingExpenses
 
     Sub TGetData(ByVal id%, Optional ByVal Condition As String = "")
         Try
-            Dim Dt As New DataTable
+            Dim Dt As DataTable
 
             Dt = Get_Datatable("Select ID,VNo,Date,IsNull(Narrations,'') as Note,Convert(NVarchar(20),Date,103) as VDate,IsNull(Amount,0) as Receipt,(Select Name from Product Where V.Vehicle=ID) as Motor,V.Vehicle,(Select Name from GroupInfo Where V.Expenses=ID) as Expenses,Expenses as ExPID from Expenses V  Where ID='" & id & "' Order By ID")
             For i = 0 To Dt.Rows.Count - 1
@@ -164,28 +163,26 @@ Public Class BillingExpenses
         End Try
     End Sub
     Private Sub DGV_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DGV.RowsAdded
-        ' NewRowIndex is -1 unless AllowUserToAddRows is True, which Form1_Load turns on. Without
+        ' NewRowIndex is -1 unless AllowUserToAddRows is True, which BillingExpenses_Load turns on. Without
         ' it this line throws.
         Me.DGV.Rows(Me.DGV.NewRowIndex).Cells(Me.Save.Name).Value = "Save"
 
 
     End Sub
 
-    Private Sub TDate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LDate.Click, FDate.Click
+    Private Sub LDate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LDate.Click, FDate.Click
         Dim cld As New DATESEARCH
-        Dim D As Object
-        D = sender.Tag
 
-        cld.MCalender.SetDate(Date.ParseExact(D, "MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture))
+        cld.MCalender.SetDate(Date.ParseExact(sender.Tag, "MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture))
         If cld.ShowDialog() = DialogResult.OK Then
-            ' The same two formats as Form1_Load, so searches use the chosen date.
+            ' The same two formats as BillingExpenses_Load, so searches use the chosen date.
             sender.Tag = Format(cld.MCalender.SelectionStart.Date, "MM/dd/yyyy")
             sender.Text = Format(cld.MCalender.SelectionStart.Date, "dd/MM/yyyy")
 
         End If
     End Sub
 
-    Private Sub Label2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddProduct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             Dim frmpro As New frmProduct()
             frmpro.Parent.Text = "Product"
@@ -194,10 +191,9 @@ Public Class BillingExpenses
                     MsgBox("Invalid Name") : Exit Sub
                 End If
 
-                Dim customerid% = SingleInteger("Select ID from Product Where Name='" & frmpro.TName.Text.Replace("'", "''") & "'")
-                If customerid = 0 Then
-                    Dim str$ = "Insert Into Product(Name,Amount)Values('" & frmpro.TName.Text.Replace("'", "''") & "','" & Val(frmpro.TRate.Text) & "')"
-                    If Cmd_Execute(str) = True Then
+                Dim productid% = SingleInteger("Select ID from Product Where Name='" & frmpro.TName.Text.Replace("'", "''") & "'")
+                If productid = 0 Then
+                    If Cmd_Execute("Insert Into Product(Name,Amount)Values('" & frmpro.TName.Text.Replace("'", "''") & "','" & Val(frmpro.TRate.Text) & "')") Then
                         MsgBox("Stored Successfully")
                     Else
                         MsgBox("Stored Failure")
@@ -225,19 +221,19 @@ Public Class BillingExpenses
             ' The next number strips the "E-" prefix and takes the numeric maximum, so E-7 and
             ' E-12 give E-13, not the text maximum. An empty table gives E-1. It is fetched again
             ' at save time, so the number shown before saving may change.
-            Dim Narration$ = SingleString("select 'E-'+Convert(NVarchar(20),ISNULL( Max(Convert(BigInt,Replace(VNo,'E-',''))),0)+1) from Expenses")
-            LVNo.Text = Narration$
+            Dim NextVNo$ = SingleString("select 'E-'+Convert(NVarchar(20),ISNULL( Max(Convert(BigInt,Replace(VNo,'E-',''))),0)+1) from Expenses")
+            LVNo.Text = NextVNo$
 
             result = False
             ' LVNo.Tag holds the ID of a voucher loaded through TGetData. TClear sets it to "" and
             ' Val gives 0, so a cleared form inserts and a loaded one updates. The Update writes
             ' no VNo, so an edited voucher keeps its stored number.
             If Val(LVNo.Tag) = 0 Then
-                result = Cmd_Execute("Insert Into Expenses(VNo,Amount,Expenses,Narrations,Date)Values('" & Narration$ & "','" & Val(Me.TReceipt.Text) & "','" & Val(TExpenses.Tag) & "','" & Me.TNotes.Text.Replace("'", "''") & "','" & Me.LDate.Tag & "')")
+                result = Cmd_Execute("Insert Into Expenses(VNo,Amount,Expenses,Narrations,Date)Values('" & NextVNo$ & "','" & Val(Me.TReceipt.Text) & "','" & Val(TExpenses.Tag) & "','" & Me.TNotes.Text.Replace("'", "''") & "','" & Me.LDate.Tag & "')")
             Else
                 result = Cmd_Execute("Update Expenses Set Amount='" & Val(Me.TReceipt.Text) & "',Expenses='" & Val(TExpenses.Tag) & "',Narrations='" & Me.TNotes.Text.Replace("'", "''") & "',Date='" & Me.LDate.Tag & "' Where ID='" & Val(LVNo.Tag) & "'")
             End If
-            If result = True Then
+            If result Then
                 ' The form is cleared and the list reloaded only on success, so the entered values
                 ' survive a failed save.
                 Call TClear() : Call GetData()
@@ -300,7 +296,7 @@ Public Class BillingExpenses
         End Try
     End Sub
 
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNRefresh.Click
+    Private Sub BTNRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNRefresh.Click
         Try
             FDate.Tag = Format(Now, "MM/dd/yyyy") : FDate.Text = Format(Now, "dd/MM/yyyy")
 
@@ -311,7 +307,7 @@ Public Class BillingExpenses
     End Sub
 
 
-    Private Sub TMotor_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TExpenses.TextChanged
+    Private Sub TExpenses_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TExpenses.TextChanged
         Select Case CType(sender, TextBox).Name
             Case TExpenses.Name
                 ' This is a prefix match capped at 20 rows, with quotes doubled for the SQL
@@ -320,7 +316,7 @@ Public Class BillingExpenses
                 Me.CGrid.DataSource = Get_Datatable("select Top(20) ID,Name from GroupInfo Where GroupInfo='EXPENSES' And Name Like '" & Me.TExpenses.Text.Replace("'", "''") & "%'")
         End Select
     End Sub
-    Private Sub TCustomer_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TExpenses.KeyDown
+    Private Sub TExpenses_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TExpenses.KeyDown
         Try
 
 
@@ -369,7 +365,7 @@ Public Class BillingExpenses
 
     End Sub
 
-    Private Sub TCustomer_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TExpenses.Enter
+    Private Sub TExpenses_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TExpenses.Enter
         Try
 
 

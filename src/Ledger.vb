@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class Ledger
     Dim ConStr As String = ""
-    Dim Str As String = ""
+    Dim LedgerQuery As String = ""
     Dim Dt As DataTable
     Public RefName As String = ""
     Public Types As String = ""
@@ -23,20 +23,20 @@ Public Class Ledger
     ''' Balance column.
     ''' </summary>
     Public Sub LoadData()
-        Dim Dt As New DataTable
+        Dim Dt As DataTable
         ' The opening row nets every entry before Fromdate, plus undated entries, into one amount.
         ' A positive amount shows as Debit and a negative one as Credit; with no entry before
         ' Fromdate the sum is Null and the balance 0. Its Date is Null, so the ascending sort puts
         ' it first.
-        Str = "With T as (SELECT Convert(NVarchar(20),Convert(Date,'" & Fromdate & "'),103) as VDate,Null " & _
+        LedgerQuery = "With T as (SELECT Convert(NVarchar(20),Convert(Date,'" & Fromdate & "'),103) as VDate,Null " & _
                " as Date,Null as [Customer],'Opening Balance' as Narrations,(Case When Amount>0 Then Amount Else 0 end) as Debit," & _
                "(Case When Amount<0 Then ABS(Amount) Else 0 end) as Credit,isnull(Amount,0) as Balance From ( Select Sum(isnull(debit,0))-Sum(isnull(credit,0))" & _
                " as Amount FROM [Ledger] Where (Date<'" & Fromdate & "' or Date Is Null)  and Customer='" & Replace(RefName, "'", "''") & "')K"
         ' Fromdate and Todate are spliced in as month-first text, so the server has to read them
         ' as MM/dd/yyyy. Style 103 turns VDate into dd/mm/yyyy for display only.
-        Str = Str & " Union All SELECT Convert(NVarchar(20),[Date],103) as VDate,Date,[Customer],Narrations,[Debit],[Credit],isnull(debit,0)-isnull(credit,0)" & _
+        LedgerQuery = LedgerQuery & " Union All SELECT Convert(NVarchar(20),[Date],103) as VDate,Date,[Customer],Narrations,[Debit],[Credit],isnull(debit,0)-isnull(credit,0)" & _
               " as balance FROM [Ledger] Where  Date Between '" & Fromdate & "' And '" & Todate & "' and Customer='" & Replace(RefName, "'", "''") & "')Select * from T Order By Date"
-        Dt = Get_Datatable(Str)
+        Dt = Get_Datatable(LedgerQuery)
         DGV.Rows.Clear()
         Dim I As Integer
         Dim Total As Decimal = 0
@@ -59,7 +59,7 @@ Public Class Ledger
     ''' Balance column is left empty.
     ''' </summary>
     Public Sub Daily()
-        Dim Dt As New DataTable
+        Dim Dt As DataTable
         Customer.Text = RefName
         Dt = Get_Datatable("Select VNo as Date,Particular as Description,Credit,Debit  from [Dash_Bunk_Sales_Detailed] Where Date='" & Replace(RefName, "'", "''") & "'")
         DGV.Rows.Clear()
@@ -144,7 +144,7 @@ Public Class Ledger
                             End If
                             ' Only columns whose tooltip mentions "number" are written as numbers.
                             ' The grid's columns set no tooltip, so every cell goes out as text.
-                            If DGV.Columns(J).ToolTipText.ToString.ToLower.Contains("number") Then
+                            If DGV.Columns(J).ToolTipText.ToLower.Contains("number") Then
                                 WCell = New CarlosAg.ExcelXmlWriter.WorksheetCell(DGV.Rows(R).Cells(J).Value, CarlosAg.ExcelXmlWriter.DataType.Number)
                             Else
                                 WCell = New CarlosAg.ExcelXmlWriter.WorksheetCell(DGV.Rows(R).Cells(J).Value)
@@ -173,22 +173,22 @@ Public Class Ledger
 
     Dim Da As Data.SqlClient.SqlDataAdapter
     Sub LoadREPORT()
-        Dim B As String = ""
+        Dim ReportQuery As String = ""
         For d As Integer = 0 To DGV.Rows.Count - 1
 
             ' Each grid row becomes a literal SELECT with no FROM, and quotes are doubled. Debit
             ' goes through Val, so non-numeric text becomes 0.
-            B = B & " Select '" & Replace(DGV.Rows(d).Cells(DDate.Name).Value & "", "'", "''") & "' as Date,'" & Replace(Customer.Text, "'", "''") & " Ledger From " & Format(tfromdate.Value, "MM/dd/yyyy") & " To " & Format(ttodate.Value, "MM/dd/yyyy") & "' as Customer,'" & Replace(DGV.Rows(d).Cells(Description.Name).Value & "", "'", "''") & "' as Narrations," & _
+            ReportQuery = ReportQuery & " Select '" & Replace(DGV.Rows(d).Cells(DDate.Name).Value & "", "'", "''") & "' as Date,'" & Replace(Customer.Text, "'", "''") & " Ledger From " & Format(tfromdate.Value, "MM/dd/yyyy") & " To " & Format(ttodate.Value, "MM/dd/yyyy") & "' as Customer,'" & Replace(DGV.Rows(d).Cells(Description.Name).Value & "", "'", "''") & "' as Narrations," & _
             "'" & Val(DGV.Rows(d).Cells(Debit.Name).Value) & "' as Debit,'" & Replace(DGV.Rows(d).Cells(Credit.Name).Value & "", "'", "''") & "' as Credit,'" & Replace(DGV.Rows(d).Cells(Balance.Name).Value & "", "'", "''") & "' as Balance,'" & Replace(Mainform.MCompanyname & "", "'", "''") & "' as CompanyName,'" & Replace(Mainform.MAddress & "", "'", "''") & "' as Address "
             If d <> DGV.Rows.Count - 1 Then
-                B = B & "  Union All "
+                ReportQuery = ReportQuery & "  Union All "
             End If
 
         Next
         Try
             ' With no grid rows the command text is empty, the fill fails, and the error is
             ' shown.
-            Da = New Data.SqlClient.SqlDataAdapter(B, Con_Open)
+            Da = New Data.SqlClient.SqlDataAdapter(ReportQuery, Con_Open)
             Dt = New DataTable
             Da.Fill(Dt)
             Dim DS1 As New DataSet

@@ -149,7 +149,7 @@ Partial Class LoadChart
         Me.Receipt = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Balance = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Note = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.Save = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Status = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.GroupBox2.SuspendLayout()
         Me.Panel1.SuspendLayout()
         Me.Panel6.SuspendLayout()
@@ -217,7 +217,7 @@ Partial Class LoadChart
         Me.D_Grid.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.D_Grid.BackgroundColor = System.Drawing.Color.PaleGoldenrod
         Me.D_Grid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.D_Grid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.VNo, Me.NDate, Me.Type, Me.Customer, Me.MobileNo, Me.From, Me.ToPlace, Me.Paid, Me.Credit, Me.ToPay, Me.Gross, Me.Tax, Me.LRC, Me.DD, Me.Amount, Me.Receipt, Me.Balance, Me.Note, Me.Save})
+        Me.D_Grid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.VNo, Me.NDate, Me.Type, Me.Customer, Me.MobileNo, Me.From, Me.ToPlace, Me.Paid, Me.Credit, Me.ToPay, Me.Gross, Me.Tax, Me.LRC, Me.DD, Me.Amount, Me.Receipt, Me.Balance, Me.Note, Me.Status})
         DataGridViewCellStyle10.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle10.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle10.Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -1051,12 +1051,12 @@ Partial Class LoadChart
         Me.Note.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.Note.Visible = False
         '
-        'Save
+        'Status
         '
-        Me.Save.HeaderText = "Status"
-        Me.Save.Name = "Save"
-        Me.Save.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.Save.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.Status.HeaderText = "Status"
+        Me.Status.Name = "Status"
+        Me.Status.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.Status.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         '
         'LoadChart
         '
@@ -1175,6 +1175,6 @@ Partial Class LoadChart
     Friend WithEvents Receipt As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Balance As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Note As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents Save As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Status As System.Windows.Forms.DataGridViewTextBoxColumn
 
 End Class

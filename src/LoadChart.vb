@@ -6,7 +6,7 @@ Public Class LoadChart
     Private LExpenses As New ArrayList
     Private DCList As New SortedList
 
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowNewBill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim F As New frmNewbill
         F.TopLevel = False
         Try
@@ -18,7 +18,7 @@ Public Class LoadChart
         Me.Panel1.Controls.Add(F)
         F.TopLevel = True
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub LoadChart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Try
             ' FDate keeps two forms of the same day. The Tag in MM/dd/yyyy is used in SQL, and the
@@ -31,8 +31,8 @@ Public Class LoadChart
     End Sub
     Sub Read_Only(ByVal k As Integer)
         Dim I As Integer
-        ' The loop stops one short of the last column, so the last column (Status, named Save)
-        ' stays editable and can be ticked.
+        ' The loop stops one short of the last column, so the last column (Status) stays
+        ' editable and can be ticked.
         For I = 0 To Me.D_Grid.Columns.Count - 2
             Me.D_Grid.Rows(k).Cells(I).ReadOnly = True
         Next
@@ -47,55 +47,50 @@ Public Class LoadChart
     Sub GetData(Optional ByVal Condition As String = "")
         Try
             Me.D_Grid.Rows.Clear()
-            Dim CustomerTable As New DataTable
-            Dim sqlstring As String = ""
-            If Condition = "" Then
-            Else
-                sqlstring = Condition
-            End If
+            Dim Consignments As DataTable
             ' Condition is placed straight after WHERE, so callers must pass a full SQL predicate.
             ' Gross lands in exactly one of Paid, Credit or TOPAY according to Type. For example,
             ' TOPAY with Gross 500 gives 0, 0, 500.
-            CustomerTable = General_Class.Get_Datatable("Select ID,VNo,iSnULL(dd,0) AS dd,Date,IsNull(Note,'') as Note,Convert(NVarchar(20),Date,103) as VDate,IsNull(Type,'') as Type,IsNull(Receipt,0) as Receipt,LocalCustomer,LocalMobileNo,(Select Phone from Customer Where V.Customer=ID) as MCustomer,(Select Name from Customer Where V.Customer=ID) as VCustomer,(Select Name from GroupInfo Where ID=V.FromPlace) as FromPlace,(Select Name from GroupInfo Where ID=V.ToPlace) as ToPlace,Case when Type='PAID' THEN Gross else 0 end as Paid,Case when Type='CREDIT' THEN Gross else 0 end as credit,Case when Type='TOPAY' THEN Gross else 0 end as TOPAY,Gross,Tax,Customer,Amount ,Balance ,LRC from Transaction_Header V  Where " & sqlstring & " Order By Date,id")
+            Consignments = General_Class.Get_Datatable("Select ID,VNo,iSnULL(dd,0) AS dd,Date,IsNull(Note,'') as Note,Convert(NVarchar(20),Date,103) as VDate,IsNull(Type,'') as Type,IsNull(Receipt,0) as Receipt,LocalCustomer,LocalMobileNo,(Select Phone from Customer Where V.Customer=ID) as MCustomer,(Select Name from Customer Where V.Customer=ID) as VCustomer,(Select Name from GroupInfo Where ID=V.FromPlace) as FromPlace,(Select Name from GroupInfo Where ID=V.ToPlace) as ToPlace,Case when Type='PAID' THEN Gross else 0 end as Paid,Case when Type='CREDIT' THEN Gross else 0 end as credit,Case when Type='TOPAY' THEN Gross else 0 end as TOPAY,Gross,Tax,Customer,Amount ,Balance ,LRC from Transaction_Header V  Where " & Condition & " Order By Date,id")
             Dim LK As Integer
-            For LK = 0 To CustomerTable.Rows.Count - 1
+            For LK = 0 To Consignments.Rows.Count - 1
                 Me.D_Grid.Rows.Add()
-                Me.D_Grid.Rows(LK).Cells(VNo.Name).Value = CustomerTable.Rows(LK).Item("VNo")
-                Me.D_Grid.Rows(LK).Cells(NDate.Name).Value = CustomerTable.Rows(LK).Item("VDate")
+                Me.D_Grid.Rows(LK).Cells(VNo.Name).Value = Consignments.Rows(LK).Item("VNo")
+                Me.D_Grid.Rows(LK).Cells(NDate.Name).Value = Consignments.Rows(LK).Item("VDate")
                 ' The date is kept in two forms: the Tag holds MM/dd/yyyy, while the Value shows
                 ' dd/MM/yyyy.
-                Me.D_Grid.Rows(LK).Cells(NDate.Name).Tag = Format(CustomerTable.Rows(LK).Item("Date"), "MM/dd/yyyy")
-                Me.D_Grid.Rows(LK).Cells([Type].Name).Value = CustomerTable.Rows(LK).Item("Type")
+                Me.D_Grid.Rows(LK).Cells(NDate.Name).Tag = Format(Consignments.Rows(LK).Item("Date"), "MM/dd/yyyy")
+                Me.D_Grid.Rows(LK).Cells([Type].Name).Value = Consignments.Rows(LK).Item("Type")
                 ' Only CREDIT consignments show the registered customer's name and phone, with its
                 ' ID in the cell Tag. Other types show the locally entered name and mobile number.
                 If Me.D_Grid.Rows(LK).Cells([Type].Name).Value.ToString.ToUpper = "CREDIT" Then
-                    Me.D_Grid.Rows(LK).Cells(Customer.Name).Tag = CustomerTable.Rows(LK).Item("Customer")
-                    Me.D_Grid.Rows(LK).Cells(Customer.Name).Value = CustomerTable.Rows(LK).Item("VCustomer")
-                    Me.D_Grid.Rows(LK).Cells(MobileNo.Name).Value = CustomerTable.Rows(LK).Item("MCustomer")
+                    Me.D_Grid.Rows(LK).Cells(Customer.Name).Tag = Consignments.Rows(LK).Item("Customer")
+                    Me.D_Grid.Rows(LK).Cells(Customer.Name).Value = Consignments.Rows(LK).Item("VCustomer")
+                    Me.D_Grid.Rows(LK).Cells(MobileNo.Name).Value = Consignments.Rows(LK).Item("MCustomer")
                 Else
-                    Me.D_Grid.Rows(LK).Cells(Customer.Name).Value = CustomerTable.Rows(LK).Item("LocalCustomer")
-                    Me.D_Grid.Rows(LK).Cells(MobileNo.Name).Value = CustomerTable.Rows(LK).Item("LocalMobileNo")
+                    Me.D_Grid.Rows(LK).Cells(Customer.Name).Value = Consignments.Rows(LK).Item("LocalCustomer")
+                    Me.D_Grid.Rows(LK).Cells(MobileNo.Name).Value = Consignments.Rows(LK).Item("LocalMobileNo")
                 End If
                 ' The row Tag holds the Transaction_Header ID that the save step updates.
-                Me.D_Grid.Rows(LK).Tag = CustomerTable.Rows(LK).Item("ID")
-                Me.D_Grid.Rows(LK).Cells(Receipt.Name).Value = CustomerTable.Rows(LK).Item("Receipt")
-                Me.D_Grid.Rows(LK).Cells([From].Name).Value = CustomerTable.Rows(LK).Item("fromplace")
-                Me.D_Grid.Rows(LK).Cells(ToPlace.Name).Value = CustomerTable.Rows(LK).Item("toplace")
-                Me.D_Grid.Rows(LK).Cells(Amount.Name).Value = Val(CustomerTable.Rows(LK).Item("Amount"))
-                Me.D_Grid.Rows(LK).Cells(Paid.Name).Value = Val(CustomerTable.Rows(LK).Item("Paid"))
-                Me.D_Grid.Rows(LK).Cells(Credit.Name).Value = Val(CustomerTable.Rows(LK).Item("Credit"))
-                Me.D_Grid.Rows(LK).Cells(ToPay.Name).Value = Val(CustomerTable.Rows(LK).Item("ToPay"))
+                Me.D_Grid.Rows(LK).Tag = Consignments.Rows(LK).Item("ID")
+                Me.D_Grid.Rows(LK).Cells(Receipt.Name).Value = Consignments.Rows(LK).Item("Receipt")
+                Me.D_Grid.Rows(LK).Cells([From].Name).Value = Consignments.Rows(LK).Item("fromplace")
+                Me.D_Grid.Rows(LK).Cells(ToPlace.Name).Value = Consignments.Rows(LK).Item("toplace")
+                Me.D_Grid.Rows(LK).Cells(Amount.Name).Value = Val(Consignments.Rows(LK).Item("Amount"))
+                Me.D_Grid.Rows(LK).Cells(Paid.Name).Value = Val(Consignments.Rows(LK).Item("Paid"))
+                Me.D_Grid.Rows(LK).Cells(Credit.Name).Value = Val(Consignments.Rows(LK).Item("Credit"))
+                Me.D_Grid.Rows(LK).Cells(ToPay.Name).Value = Val(Consignments.Rows(LK).Item("ToPay"))
 
-                Me.D_Grid.Rows(LK).Cells(Gross.Name).Value = Val(CustomerTable.Rows(LK).Item("Gross"))
-                Me.D_Grid.Rows(LK).Cells(LRC.Name).Value = Val(CustomerTable.Rows(LK).Item("LRC"))
-                Me.D_Grid.Rows(LK).Cells(DD.Name).Value = Val(CustomerTable.Rows(LK).Item("DD"))
-                Me.D_Grid.Rows(LK).Cells(Tax.Name).Value = Val(CustomerTable.Rows(LK).Item("Tax"))
-                Me.D_Grid.Rows(LK).Cells(Balance.Name).Value = Val(CustomerTable.Rows(LK).Item("Balance"))
+                Me.D_Grid.Rows(LK).Cells(Gross.Name).Value = Val(Consignments.Rows(LK).Item("Gross"))
+                Me.D_Grid.Rows(LK).Cells(LRC.Name).Value = Val(Consignments.Rows(LK).Item("LRC"))
+                Me.D_Grid.Rows(LK).Cells(DD.Name).Value = Val(Consignments.Rows(LK).Item("DD"))
+                Me.D_Grid.Rows(LK).Cells(Tax.Name).Value = Val(Consignments.Rows(LK).Item("Tax"))
+                Me.D_Grid.Rows(LK).Cells(Balance.Name).Value = Val(Consignments.Rows(LK).Item("Balance"))
                 ' A Status of 1 marks the row for the next load, and 0 leaves it out. Label1_Click
                 ' attaches only rows whose value is 1.
-                Me.D_Grid.Rows(LK).Cells(Save.Name).Value = 0
-                Me.D_Grid.Rows(LK).Cells(Note.Name).Value = CustomerTable.Rows(LK).Item("Note")
-                Me.D_Grid.Rows(LK).Cells(Save.Name).ToolTipText = ""
+                Me.D_Grid.Rows(LK).Cells(Status.Name).Value = 0
+                Me.D_Grid.Rows(LK).Cells(Note.Name).Value = Consignments.Rows(LK).Item("Note")
+                Me.D_Grid.Rows(LK).Cells(Status.Name).ToolTipText = ""
                 Call Read_Only(LK)
             Next
         Catch ex As Exception
@@ -124,7 +119,7 @@ Public Class LoadChart
             CVNo = General_Class.SingleInteger("Select Id from Loadchart where vno='" & VNo & "'")
             Dim LK As Integer
             For LK = 0 To Me.D_Grid.Rows.Count - 1
-                If ST And Val(Me.D_Grid.Rows(LK).Cells(Save.Name).Value) = 1 Then
+                If ST And Val(Me.D_Grid.Rows(LK).Cells(Status.Name).Value) = 1 Then
                     Call General_Class.Cmd_Execute("Update Transaction_Header Set LCVNo='" & CVNo & "' Where ID='" & Val(Me.D_Grid.Rows(LK).Tag) & "'")
                 End If
             Next
@@ -136,7 +131,7 @@ Public Class LoadChart
         End If
     End Sub
 
-    Private Sub Label2_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
+    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
         Try
             ' Non-numeric input becomes 0 through Val.
             M_BNo.Text = Val(InputBox("Enter BillNo"))
@@ -169,7 +164,7 @@ Public Class LoadChart
         End If
     End Sub
 
-    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles labe.Click, LLorry.Click
+    Private Sub LLorry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles labe.Click, LLorry.Click
         Call Vis("d")
         Dim D As New frmSEARCH
         D.Query = " Select Top(50) ID,Name From GroupInfo where GroupInfo='LORRY' and Name Like '#values#%'   "
@@ -186,7 +181,7 @@ Public Class LoadChart
         Try
             Dim PrimaryReportQuery As String
             Dim CrDs As DataSet
-            Dim Suffix As String = General_Class.SingleString("select prefix from Login where id=1")
+            Dim Prefix As String = General_Class.SingleString("select prefix from Login where id=1")
             ' The three LRC sums, split by consignment type, are joined into one text line. The
             ' main query then copies that line onto every report row.
             Dim LRCMessage As String = "LRC:ToPay:" & General_Class.SingleInteger("Select SUM(LRC) from Transaction_Header L Where LCVNO='" & Val(ID) & "' And Type ='TOPAY'") & ", Paid:" & General_Class.SingleInteger("Select SUM(LRC) from Transaction_Header L Where LCVNO='" & Val(ID) & "' And Type ='PAID'") & ", Credit:" & General_Class.SingleInteger("Select SUM(LRC) from Transaction_Header L Where LCVNO='" & Val(ID) & "' And Type ='CREDIT'")
@@ -194,7 +189,7 @@ Public Class LoadChart
             ' "yy.mm" and its dots become slashes, then the Login prefix and a dash are appended.
             ' For example, with prefix X, "yy/mmX-42" prints as "42". Quotes in the prefix are
             ' doubled so they stay inside the SQL literal.
-            PrimaryReportQuery = "Select ROW_NUMBER ()Over(Order By ID) as SNo,(Select CompanyName from Login Where ID=1) as CompanyName,(Select Address1  from Login Where ID=1) as Address1,(Select Address2  from Login Where ID=1) as Address2,(Select Address3 from Login Where ID=1) as Address3,replace(VNo,Replace(Left(Convert(Nvarchar(20),Date,2),5),'.','/')+'" & Replace(Suffix, "'", "''") & "'+'-','') as LRVNO,Convert(NVarchar(20),Date,3) as LRDate,(select Tamil from GroupInfo Where L.FromPlace=ID) as FromPlace,(select Tamil from GroupInfo Where L.ToPlace=ID) as TOPlace,Qty as Items,LRC,Case when Type='PAID' THEN Gross else 0 end as Cash,Case when Type='CREDIT' THEN Gross else 0 end as credit,Case when Type='TOPAY' THEN Gross else 0 end as TOPAY,Gross,Tax,amount,(Select Name from GroupInfo Where ID=(Select Lorry from Loadchart Where ID=L.LCVNO)) as LorryNo,(Select Tamil from GroupInfo Where ID=(Select Place from Loadchart Where ID=L.LCVNO)) as Route,(Select Name from GroupInfo Where ID=(Select Driver from Loadchart Where ID=L.LCVNO)) as Driver ,(Select VNo from Loadchart Where ID=L.LCVNO) as VNo  ,(Select Convert(NVarchar(20),Date,103) as Date from Loadchart Where ID=L.LCVNO) as Date,'" & LRCMessage & "' AS LRCMesage from Transaction_Header L Where LCVNO='" & Val(ID) & "' "
+            PrimaryReportQuery = "Select ROW_NUMBER ()Over(Order By ID) as SNo,(Select CompanyName from Login Where ID=1) as CompanyName,(Select Address1  from Login Where ID=1) as Address1,(Select Address2  from Login Where ID=1) as Address2,(Select Address3 from Login Where ID=1) as Address3,replace(VNo,Replace(Left(Convert(Nvarchar(20),Date,2),5),'.','/')+'" & Replace(Prefix, "'", "''") & "'+'-','') as LRVNO,Convert(NVarchar(20),Date,3) as LRDate,(select Tamil from GroupInfo Where L.FromPlace=ID) as FromPlace,(select Tamil from GroupInfo Where L.ToPlace=ID) as TOPlace,Qty as Items,LRC,Case when Type='PAID' THEN Gross else 0 end as Cash,Case when Type='CREDIT' THEN Gross else 0 end as credit,Case when Type='TOPAY' THEN Gross else 0 end as TOPAY,Gross,Tax,amount,(Select Name from GroupInfo Where ID=(Select Lorry from Loadchart Where ID=L.LCVNO)) as LorryNo,(Select Tamil from GroupInfo Where ID=(Select Place from Loadchart Where ID=L.LCVNO)) as Route,(Select Name from GroupInfo Where ID=(Select Driver from Loadchart Where ID=L.LCVNO)) as Driver ,(Select VNo from Loadchart Where ID=L.LCVNO) as VNo  ,(Select Convert(NVarchar(20),Date,103) as Date from Loadchart Where ID=L.LCVNO) as Date,'" & LRCMessage & "' AS LRCMesage from Transaction_Header L Where LCVNO='" & Val(ID) & "' "
 
             Da = New SqlClient.SqlDataAdapter(PrimaryReportQuery, General_Class.Con_Open)
             DT = New DataTable
@@ -247,21 +242,21 @@ Public Class LoadChart
 
         Me.LLorry.Text = ""
         Me.LLorry.Tag = 0
-        Dim CustomerTable As New DataTable
+        Dim Loads As DataTable
         Me.CGV.Rows.Clear()
-        CustomerTable = General_Class.Get_Datatable("Select id,VNo,convert(nvarchar(20),date,103) as date,Lorry,(Select Name from groupinfo where l.lorry=id) as LLorry,Driver,(Select Name from groupinfo where l.Driver=id) as LDriver,Place,(Select Name from groupinfo where l.Place=id) as LPlace,(Select Sum(amount) from Transaction_Header where l.id=lcvno) as Amount,(Select Sum(qty) from Transaction_Header where l.id=lcvno) as qty from LoadChart l Where DAte='" & FDate.Tag & "'")
+        Loads = General_Class.Get_Datatable("Select id,VNo,convert(nvarchar(20),date,103) as date,Lorry,(Select Name from groupinfo where l.lorry=id) as LLorry,Driver,(Select Name from groupinfo where l.Driver=id) as LDriver,Place,(Select Name from groupinfo where l.Place=id) as LPlace,(Select Sum(amount) from Transaction_Header where l.id=lcvno) as Amount,(Select Sum(qty) from Transaction_Header where l.id=lcvno) as qty from LoadChart l Where DAte='" & FDate.Tag & "'")
         Dim LK As Integer
 
-        For LK = 0 To CustomerTable.Rows.Count - 1
+        For LK = 0 To Loads.Rows.Count - 1
             Me.CGV.Rows.Add()
-            Me.CGV.Rows(LK).Tag = Val(CustomerTable.Rows(LK).Item("id"))
-            Me.CGV.Rows(LK).Cells(LCVNo.Name).Value = CustomerTable.Rows(LK).Item("vno")
-            Me.CGV.Rows(LK).Cells(Driver.Name).Value = CustomerTable.Rows(LK).Item("ldriver")
-            Me.CGV.Rows(LK).Cells(Place.Name).Value = CustomerTable.Rows(LK).Item("lplace")
-            Me.CGV.Rows(LK).Cells(Lorry.Name).Value = CustomerTable.Rows(LK).Item("llorry")
-            Me.CGV.Rows(LK).Cells(LDate.Name).Value = CustomerTable.Rows(LK).Item("date")
-            Me.CGV.Rows(LK).Cells(Article.Name).Value = CustomerTable.Rows(LK).Item("qty")
-            Me.CGV.Rows(LK).Cells(NetAmount.Name).Value = CustomerTable.Rows(LK).Item("amount")
+            Me.CGV.Rows(LK).Tag = Val(Loads.Rows(LK).Item("id"))
+            Me.CGV.Rows(LK).Cells(LCVNo.Name).Value = Loads.Rows(LK).Item("vno")
+            Me.CGV.Rows(LK).Cells(Driver.Name).Value = Loads.Rows(LK).Item("ldriver")
+            Me.CGV.Rows(LK).Cells(Place.Name).Value = Loads.Rows(LK).Item("lplace")
+            Me.CGV.Rows(LK).Cells(Lorry.Name).Value = Loads.Rows(LK).Item("llorry")
+            Me.CGV.Rows(LK).Cells(LDate.Name).Value = Loads.Rows(LK).Item("date")
+            Me.CGV.Rows(LK).Cells(Article.Name).Value = Loads.Rows(LK).Item("qty")
+            Me.CGV.Rows(LK).Cells(NetAmount.Name).Value = Loads.Rows(LK).Item("amount")
             Me.CGV.Rows(LK).Cells(Print.Name).Value = "Print"
             Me.CGV.Rows(LK).Cells(Delete.Name).Value = "REM"
         Next
@@ -297,11 +292,9 @@ Public Class LoadChart
         End Try
     End Sub
 
-    Private Sub TDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FDate.Click
+    Private Sub FDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FDate.Click
         Dim D As New DATESEARCH
-        Dim DITE As Object
-        DITE = sender.Tag
-        D.MCalender.SetDate(Date.ParseExact(DITE, "MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture))
+        D.MCalender.SetDate(Date.ParseExact(sender.Tag, "MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture))
         If D.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Both forms of the date are rewritten together so SQL and display stay in step.
             sender.Tag = Format(D.MCalender.SelectionStart.Date, "MM/dd/yyyy")

@@ -2,18 +2,18 @@ Imports System.Data
 Imports System.Data.SqlClient
 Imports Microsoft.VisualBasic
 Public Class billingreceipt
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim Stu As New frmNewbill
-        Stu.TopLevel = False
+    Private Sub ShowNewBill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim frm As New frmNewbill
+        frm.TopLevel = False
         Try
-            Stu.Show()
+            frm.Show()
         Catch ex As Exception
         End Try
 
-        Stu.Width = Panel1.Width - 3
-        Stu.Height = Panel1.Height
-        Panel1.Controls.Add(Stu)
-        Stu.TopLevel = True
+        frm.Width = Panel1.Width - 3
+        frm.Height = Panel1.Height
+        Panel1.Controls.Add(frm)
+        frm.TopLevel = True
     End Sub
     Dim LVehicle As New ArrayList, LExpenses As New ArrayList
     Dim DCList As New SortedList
@@ -21,7 +21,7 @@ Public Class billingreceipt
         GetData()
         LoadVehicle()
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub billingreceipt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' This must run before Reload, because DGV_RowsAdded reads NewRowIndex, which is -1
             ' without the placeholder row; Rows.Add then inserts above that row, so index i still
@@ -45,7 +45,7 @@ Public Class billingreceipt
     End Sub
     Public Sub LoadVehicle()
         LVehicle.Clear()
-        Dim DT As New DataTable
+        Dim DT As DataTable
         DT = General_Class.Get_Datatable("Select Name from Product Order bY ID")
         For i As Integer = 0 To DT.Rows.Count - 1
             LVehicle.Add(DT.Rows(i).Item(0))
@@ -60,22 +60,22 @@ Public Class billingreceipt
     ''' Locks every cell of row k, so loaded receipts change only through the entry panel.
     ''' </summary>
     Public Sub Read_Only(ByVal k As Integer)
-        Dim Dice As Integer
-        For Dice = 0 To DGV.Columns.Count - 1
-            DGV.Rows.Item(k).Cells(Dice).ReadOnly = True
-        Next Dice
+        Dim Col As Integer
+        For Col = 0 To DGV.Columns.Count - 1
+            DGV.Rows.Item(k).Cells(Col).ReadOnly = True
+        Next Col
     End Sub
     ''' <summary>
     ''' Reopens only columns whose ToolTipText is "1", which the designer gives to Customer and
     ''' MobileNo.
     ''' </summary>
     Public Sub Write_Only(ByVal k As Integer)
-        Dim Dice As Integer
-        For Dice = 0 To DGV.Columns.Count - 1
-            If Val(DGV.Columns.Item(Dice).ToolTipText) = 1 Then
-                DGV.Columns.Item(Dice).ReadOnly = False
+        Dim Col As Integer
+        For Col = 0 To DGV.Columns.Count - 1
+            If Val(DGV.Columns.Item(Col).ToolTipText) = 1 Then
+                DGV.Columns.Item(Col).ReadOnly = False
             End If
-        Next Dice
+        Next Col
     End Sub
     ''' <summary>
     ''' With no Condition the range comes from the FDate and TDate tags; a given Condition is used
@@ -84,7 +84,7 @@ Public Class billingreceipt
     Public Sub GetData(Optional ByVal Condition As String = "")
         Try
             DGV.Rows.Clear()
-            Dim DT As New DataTable
+            Dim DT As DataTable
             Dim WCondition As String = ""
             If Condition = "" Then
                 WCondition = " (DATE Between '" & FDate.Tag & "' and '" & TDate.Tag & "'  )  "
@@ -119,7 +119,7 @@ Public Class billingreceipt
     ''' </summary>
     Public Sub TGetData(ByVal id As Integer, Optional ByVal Condition As String = "")
         Try
-            Dim DT As New DataTable
+            Dim DT As DataTable
             DT = General_Class.Get_Datatable("Select ID,VNo,Date,IsNull(Notes,'') as Note,Convert(NVarchar(20),Date,103) as VDate,IsNull(Receipt,0) as Receipt,(Select Phone from Customer Where V.Customer=ID) as MCustomer,(Select Name from Customer Where V.Customer=ID) as VCustomer,Customer from Cash V  Where ID='" & id & "' Order By ID")
             For i As Integer = 0 To DT.Rows.Count - 1
                 LVNo.Text = DT.Rows(i)("VNo")
@@ -158,26 +158,24 @@ Public Class billingreceipt
     ''' One handler serves all three date labels; sender.Tag must already hold a MM/dd/yyyy date.
     ''' </summary>
     Private Sub TDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TDate.Click, LDate.Click, FDate.Click
-        Dim Value As Object
-        Value = sender.Tag
-        Dim Stu As New DATESEARCH
-        Stu.MCalender.SetDate(Date.ParseExact(Value, "MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture))
-        If Stu.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            sender.Tag = Format(Stu.MCalender.SelectionStart.Date, "MM/dd/yyyy")
-            sender.Text = Format(Stu.MCalender.SelectionStart.Date, "dd/MM/yyyy")
+        Dim cld As New DATESEARCH
+        cld.MCalender.SetDate(Date.ParseExact(sender.Tag, "MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture))
+        If cld.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            sender.Tag = Format(cld.MCalender.SelectionStart.Date, "MM/dd/yyyy")
+            sender.Text = Format(cld.MCalender.SelectionStart.Date, "dd/MM/yyyy")
         End If
     End Sub
-    Private Sub Label2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AddProduct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            Dim FStu As New frmProduct
-            FStu.Parent.Text = "Product"
-            If FStu.ShowDialog = Windows.Forms.DialogResult.OK Then
-                If FStu.TName.Text.Replace(" ", "") = "" Then
+            Dim FrmP As New frmProduct
+            FrmP.Parent.Text = "Product"
+            If FrmP.ShowDialog = Windows.Forms.DialogResult.OK Then
+                If FrmP.TName.Text.Replace(" ", "") = "" Then
                     MsgBox("Invalid Name")
                 Else
-                    Dim ID As Integer = General_Class.SingleInteger("Select ID from Product Where Name='" & FStu.TName.Text.Replace("'", "''") & "'")
+                    Dim ID As Integer = General_Class.SingleInteger("Select ID from Product Where Name='" & FrmP.TName.Text.Replace("'", "''") & "'")
                     If ID = 0 Then
-                        If General_Class.Cmd_Execute("Insert Into Product(Name,Amount)Values('" & FStu.TName.Text.Replace("'", "''") & "','" & Val(FStu.TRate.Text) & "')") Then
+                        If General_Class.Cmd_Execute("Insert Into Product(Name,Amount)Values('" & FrmP.TName.Text.Replace("'", "''") & "','" & Val(FrmP.TRate.Text) & "')") Then
                             MsgBox("Stored Successfully")
                         Else
                             MsgBox("Stored Failure")
@@ -197,16 +195,16 @@ Public Class billingreceipt
             End If
             ' Numbers are compared as BigInt after stripping "C-", so C-12 beats C-7 and gives
             ' C-13; an empty table gives C-1.
-            Dim page As String = General_Class.SingleString("select 'C-'+Convert(NVarchar(20),ISNULL( Max(Convert(BigInt,Replace(VNo,'C-',''))),0)+1) from Cash")
-            If Val(LVNo.Tag) = 0 Then LVNo.Text = page
-            Dim Invok As Boolean = False
+            Dim NextVNo As String = General_Class.SingleString("select 'C-'+Convert(NVarchar(20),ISNULL( Max(Convert(BigInt,Replace(VNo,'C-',''))),0)+1) from Cash")
+            If Val(LVNo.Tag) = 0 Then LVNo.Text = NextVNo
+            Dim Saved As Boolean = False
             ' Val of "" or 0 is 0, so a cleared form inserts and a loaded one updates by ID.
             If Val(LVNo.Tag) = 0 Then
-                Invok = General_Class.Cmd_Execute("Insert Into Cash(VNo,Receipt,Customer,Notes,Date)Values('" & page & "','" & Val(TReceipt.Text) & "','" & Val(TCustomer.Tag) & "','" & TNotes.Text.Replace("'", "''") & "','" & LDate.Tag & "')")
+                Saved = General_Class.Cmd_Execute("Insert Into Cash(VNo,Receipt,Customer,Notes,Date)Values('" & NextVNo & "','" & Val(TReceipt.Text) & "','" & Val(TCustomer.Tag) & "','" & TNotes.Text.Replace("'", "''") & "','" & LDate.Tag & "')")
             Else
-                Invok = General_Class.Cmd_Execute("Update Cash Set Receipt='" & Val(TReceipt.Text) & "',Customer='" & Val(TCustomer.Tag) & "',Notes='" & TNotes.Text.Replace("'", "''") & "',Date='" & LDate.Tag & "' Where ID='" & Val(LVNo.Tag) & "'")
+                Saved = General_Class.Cmd_Execute("Update Cash Set Receipt='" & Val(TReceipt.Text) & "',Customer='" & Val(TCustomer.Tag) & "',Notes='" & TNotes.Text.Replace("'", "''") & "',Date='" & LDate.Tag & "' Where ID='" & Val(LVNo.Tag) & "'")
             End If
-            If Invok Then
+            If Saved Then
                 ' True keeps the chosen date, so several receipts can be entered for the same day
                 ' in a row.
                 Call TClear(True)
@@ -249,10 +247,10 @@ Public Class billingreceipt
     End Sub
     Private Sub BTN_Search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            Dim stu As New frmSEARCH
-            stu.Query = "Select ID,VNo,Convert(NVarchar(20),Date,103) as Date,Type, (Case When B.Customer =0 Then B.LocalCustomer  Else (Select Name  from Customer Where B.Customer=ID) End) as Customer,Balance from Transaction_Body B Where (Case When B.Customer =0 Then B.LocalCustomer  Else (Select Name  from Customer Where B.Customer=ID) End) Like '%#values#%' And Date='" & LDate.Tag & "'"
-            If stu.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Call TGetData(stu.QuotaID)
+            Dim FS As New frmSEARCH
+            FS.Query = "Select ID,VNo,Convert(NVarchar(20),Date,103) as Date,Type, (Case When B.Customer =0 Then B.LocalCustomer  Else (Select Name  from Customer Where B.Customer=ID) End) as Customer,Balance from Transaction_Body B Where (Case When B.Customer =0 Then B.LocalCustomer  Else (Select Name  from Customer Where B.Customer=ID) End) Like '%#values#%' And Date='" & LDate.Tag & "'"
+            If FS.ShowDialog = Windows.Forms.DialogResult.OK Then
+                Call TGetData(FS.QuotaID)
             End If
         Catch ex As Exception
         End Try
@@ -263,7 +261,7 @@ Public Class billingreceipt
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNRefresh.Click
+    Private Sub BTNRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNRefresh.Click
         Try
             ' Refresh resets both ends of the range to today before reloading.
             FDate.Tag = Format(Now, "MM/dd/yyyy")
@@ -274,7 +272,7 @@ Public Class billingreceipt
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub TMotor_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TCustomer.TextChanged
+    Private Sub TCustomer_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TCustomer.TextChanged
         Select Case CType(sender, TextBox).Name
             Case TCustomer.Name
                 ' Prefix match on Name, limited to 20 rows; the ID column feeds TCustomer.Tag on

@@ -4,13 +4,13 @@ Public Class frmCash
     End Sub
 
 
-    Private Sub TCity_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TName.KeyDown, TPhone.KeyDown, TAmount.KeyDown
+    Private Sub Field_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TName.KeyDown, TPhone.KeyDown, TAmount.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Tab order decides the next field.
             SendKeys.Send("{TAB}")
         End If
     End Sub
-    Private Sub TCity_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TName.Enter, TPhone.Enter, TAmount.Enter
+    Private Sub Field_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TName.Enter, TPhone.Enter, TAmount.Enter
         Try
 
             ' sender is Object, so these calls are late-bound and need Option Strict Off.
@@ -18,30 +18,27 @@ Public Class frmCash
             sender.Forecolor = Color.White
 
 
-            Exit Sub
         Catch ex As Exception
 
         End Try
     End Sub
 
-    Private Sub TCity_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TName.Leave, TPhone.Leave, TAmount.Leave
+    Private Sub Field_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TName.Leave, TPhone.Leave, TAmount.Leave
         Try
 
             sender.ForeColor = Color.Black
             sender.Backcolor = Color.White
 
 
-            Exit Sub
         Catch ex As Exception
 
         End Try
     End Sub
 
-    Private Sub frmCustomer_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmCash_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Try
             ' Focus is set in Shown because controls cannot take focus before the form is visible.
             TAmount.Focus()
-            Exit Sub
         Catch ex As Exception
 
         End Try
@@ -53,7 +50,6 @@ Public Class frmCash
             ' this line is what makes Store return OK.
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
-            Exit Sub
         Catch ex As Exception
 
         End Try

@@ -5,11 +5,11 @@ Public Class frmExpenses
 
     End Sub
 
-    Private Sub TCity_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Narrations.KeyDown, TAmount.KeyDown
+    Private Sub Field_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Narrations.KeyDown, TAmount.KeyDown
         If e.KeyCode = Keys.Enter Then SendKeys.Send("{TAB}")
     End Sub
 
-    Private Sub TCity_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TAmount.Enter, Narrations.Enter
+    Private Sub Field_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TAmount.Enter, Narrations.Enter
         Try
             ' sender is an Object, so these property calls bind at run time; the empty Catch drops
             ' any failure.
@@ -19,7 +19,7 @@ Public Class frmExpenses
         End Try
     End Sub
 
-    Private Sub TCity_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TAmount.Leave, Narrations.Leave
+    Private Sub Field_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TAmount.Leave, Narrations.Leave
 
         Try
             ' Restores the colours set on Enter.
@@ -28,7 +28,7 @@ Public Class frmExpenses
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub frmCustomer_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmExpenses_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Try
             ' Focus only takes effect once the form is visible, hence Shown rather than Load.
             Vehicle.Focus()

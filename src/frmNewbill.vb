@@ -5,8 +5,8 @@ Public Class frmNewbill
             ' NewRowIndex is -1 when there is no new-row placeholder; the index error is then
             ' caught and ignored.
             I = DGV.NewRowIndex
-            DGV.Rows(I).Cells("Save").Style.BackColor = Color.Green
-            DGV.Rows(I).Cells("Save").Value = "Save"
+            DGV.Rows(I).Cells(Save.Name).Style.BackColor = Color.Green
+            DGV.Rows(I).Cells(Save.Name).Value = "Save"
         Catch ex As Exception
         End Try
     End Sub

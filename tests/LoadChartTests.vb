@@ -84,8 +84,8 @@ Public Class LoadChartTests
         Assert.That({Form.LPlace.Text, Form.LDriver.Text, Form.LLorry.Text}, [Is].EqualTo({Name & "R", Name & "D", Name & "L"}))
         Assert.That(Form.D_Grid.Rows.Cast(Of DataGridViewRow).Select(Function(R) R.Cells(Form.Type.Name).Value & ":" & R.Cells(Form.Paid.Name).Value & "/" & R.Cells(Form.Credit.Name).Value & "/" & R.Cells(Form.ToPay.Name).Value),
                     [Is].EqualTo({"PAID:100/0/0", "CREDIT:0/200/0", "TOPAY:0/0/500"}))
-        Form.D_Grid.Rows(0).Cells(Form.Save.Name).Value = "1"
-        Form.D_Grid.Rows(2).Cells(Form.Save.Name).Value = "1"
+        Form.D_Grid.Rows(0).Cells(Form.Status.Name).Value = "1"
+        Form.D_Grid.Rows(2).Cells(Form.Status.Name).Value = "1"
         Dim NextNo As Integer = CInt(Sql("Select IsNull(Max(VNo),0)+1 From LoadChart"))
         Using Answers As New Ui(DialogResult.Yes)
             Ui.Click(Form.Label1)
@@ -125,7 +125,7 @@ Public Class LoadChartTests
         Using Answers As New Ui(DialogResult.OK, Pick(Name & "R"), DialogResult.OK, Pick(Name & "D"), DialogResult.OK)
             Ui.Click(Form.Label1)
             Ui.Click(Form.LPlace)
-            Form.D_Grid.Rows(0).Cells(Form.Save.Name).Value = "1"
+            Form.D_Grid.Rows(0).Cells(Form.Status.Name).Value = "1"
             Ui.Click(Form.Label1)
             Ui.Click(Form.LDriver)
             Ui.Click(Form.Label1)

@@ -93,8 +93,8 @@ Partial Public Class Billingform
         FS.Query = " Select Top(50) ID,Name From Customer where Name Like '#values#%' And Parent='Expenses'  "
         If FS.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim FrmC As New frmCustomer
-            FrmC.TName.Text = FS.Quota
-            FrmC.TName.Tag = FS.QuotaID
+            FrmC.TName.Text = FS.SelectedName
+            FrmC.TName.Tag = FS.SelectedID
             FrmC.Parent.Text = "Expenses"
 
             ' Expense heads keep only a name, so the phone, city and balance inputs are hidden.
@@ -106,7 +106,7 @@ Partial Public Class Billingform
             FrmC.LBalance.Visible = False
             If FrmC.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' The rename is applied to the row picked in the search, identified by its ID.
-                If Cmd_Execute("Update Customer Set Name='" & FrmC.TName.Text.Replace("'", "''") & "' Where ID='" & Replace(FS.QuotaID, "'", "''") & "'") Then
+                If Cmd_Execute("Update Customer Set Name='" & FrmC.TName.Text.Replace("'", "''") & "' Where ID='" & Replace(FS.SelectedID, "'", "''") & "'") Then
 
                 End If
             End If

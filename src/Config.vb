@@ -41,7 +41,7 @@ Public Class Config
     ''' This handler is wired to Label2, the "Places" entry. The state box is prefilled and the
     ''' route field is shown.
     ''' </summary>
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
+    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
         Try
             Dim frm As New frmExpensesHead
             frm.Tag = "PLACES"
@@ -83,7 +83,7 @@ Public Class Config
         End Try
     End Sub
 
-    Private Sub Label1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
+    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
         Try
             Dim frm As New frmExpensesHead
             frm.Tag = "DRIVER"
@@ -112,7 +112,7 @@ Public Class Config
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
         Dim DateFrom As String = "", DateTo As String = ""
 
-        Dim DD As String = ""
+        Dim ReportTitle As String = ""
         Try
             Using frm As New frmMonthSearch
             If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -121,7 +121,7 @@ Public Class Config
                 DateFrom = Format(frm.MCalender.Value, "MM/01/yyyy")
                 ' The trailing space in the format gives a heading like "March-2024 Annexure
                 ' Report".
-                DD = Format(frm.MCalender.Value, "MMMM-yyyy ") & "Annexure Report"
+                ReportTitle = Format(frm.MCalender.Value, "MMMM-yyyy ") & "Annexure Report"
                 DateTo = Format(frm.MCalender.Value, "MM/" & DateTime.DaysInMonth(frm.MCalender.Value.Year, frm.MCalender.Value.Month) & "/yyyy")
             Else
                 ' If the month dialog is cancelled, no report is opened.
@@ -138,15 +138,15 @@ Public Class Config
             frm.Tag = "GSTR 1 B"
             frm.Text = "GSTR 1 B"
             frm.TopLevel = False
-            frm.Customer = DD
+            frm.ReportTitle = ReportTitle
             ' The total row's VDate is set far in the future so that "Order By VDate" puts it
             ' after every invoice row. It has ID 0 and blank text columns so it can join the
             ' Union.
-            Dim ToatalFilter As String = " Union All Select 0 as ID, 'Total ' as  GSTIN,'' as VNo,'' as  Date,'01/07/2090' as VDate,SUM(Netamount) as  InvoiceValue,'' as  Supply,'' as  ReverseCharge,'' as  InvoiceType,'' as ECommerceGSTIN,0 as Rate,Sum(Gross) as Taxable,0 as Cess  from Transaction_Body M Where (Select Date  from Transaction_Header Where M.VNo=VNo) Between '" & DateFrom & "' and '" & DateTo & "' AND vno not like 'KR%' "
+            Dim TotalRow As String = " Union All Select 0 as ID, 'Total ' as  GSTIN,'' as VNo,'' as  Date,'01/07/2090' as VDate,SUM(Netamount) as  InvoiceValue,'' as  Supply,'' as  ReverseCharge,'' as  InvoiceType,'' as ECommerceGSTIN,0 as Rate,Sum(Gross) as Taxable,0 as Cess  from Transaction_Body M Where (Select Date  from Transaction_Header Where M.VNo=VNo) Between '" & DateFrom & "' and '" & DateTo & "' AND vno not like 'KR%' "
             ' Rows are grouped by VNo and STax+ITax, so an invoice with two tax rates gives two
             ' rows. A GSTIN starting with '34' is reported as Pondicherry supply; anything else is
             ' reported as Tamil Nadu.
-            frm.DGV.DataSource = General_Class.Get_Datatable(" Select   GSTIN, VNo,  Date, InvoiceValue,Supply,ReverseCharge,InvoiceType,ECommerceGSTIN, Rate, Taxable,Cess   from (Select (Select ID from Transaction_Header Where M.VNo=VNo) as ID, (Select GSTIn from Transaction_Header Where M.VNo=VNo) as GSTIN,VNo,(Select Replace(Convert(NVarchar(20),Date,6),' ','-')  from Transaction_Header Where M.VNo=VNo) as Date,(Select Date  from Transaction_Header Where M.VNo=VNo) as VDate,Sum(NetAmount) as InvoiceValue,(Select CASE WHEN LEFT(GSTIN,2)='34' THEN '34.PONDICHERY' ELSE '33.TAMILNADU' END  from Transaction_Header WHERE M.VNO=VNO) as Supply,'N' as ReverseCharge,'Regular' as InvoiceType,'' as ECommerceGSTIN,STax+ITax as Rate,Sum(Gross) as Taxable,0 as Cess  from Transaction_Body M Where (Select Date  from Transaction_Header Where M.VNo=VNo) Between '" & DateFrom & "' and '" & DateTo & "' AND vno not like 'KR%' Group By VNo ,sTax+itax " & ToatalFilter & " )T   Order By VDate,ID,VNo")
+            frm.DGV.DataSource = General_Class.Get_Datatable(" Select   GSTIN, VNo,  Date, InvoiceValue,Supply,ReverseCharge,InvoiceType,ECommerceGSTIN, Rate, Taxable,Cess   from (Select (Select ID from Transaction_Header Where M.VNo=VNo) as ID, (Select GSTIn from Transaction_Header Where M.VNo=VNo) as GSTIN,VNo,(Select Replace(Convert(NVarchar(20),Date,6),' ','-')  from Transaction_Header Where M.VNo=VNo) as Date,(Select Date  from Transaction_Header Where M.VNo=VNo) as VDate,Sum(NetAmount) as InvoiceValue,(Select CASE WHEN LEFT(GSTIN,2)='34' THEN '34.PONDICHERY' ELSE '33.TAMILNADU' END  from Transaction_Header WHERE M.VNO=VNO) as Supply,'N' as ReverseCharge,'Regular' as InvoiceType,'' as ECommerceGSTIN,STax+ITax as Rate,Sum(Gross) as Taxable,0 as Cess  from Transaction_Body M Where (Select Date  from Transaction_Header Where M.VNo=VNo) Between '" & DateFrom & "' and '" & DateTo & "' AND vno not like 'KR%' Group By VNo ,sTax+itax " & TotalRow & " )T   Order By VDate,ID,VNo")
             For VCount As Integer = 0 To frm.DGV.Columns.Count - 1
                 frm.DGV.Columns(VCount).SortMode = DataGridViewColumnSortMode.NotSortable
                 Select Case frm.DGV.Columns(VCount).Name

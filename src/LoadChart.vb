@@ -146,8 +146,8 @@ Public Class LoadChart
         ' are offered.
         D.Query = " Select Top(50) ID,Name From GroupInfo where GroupInfo='ROUTE' and Name Like '#values#%' And ID In (Select RouteID From GroupInfo Where ID In (Select ToPlace from Transaction_Header Where IsNull(LCVNo,0)=0) And GroupInfo='PLACES' )  "
         If D.ShowDialog = Windows.Forms.DialogResult.OK Then
-            LPlace.Text = D.Quota
-            LPlace.Tag = D.QuotaID
+            LPlace.Text = D.SelectedName
+            LPlace.Tag = D.SelectedID
             ' This lists consignments bound for any place on the chosen route that are not yet on
             ' a load.
             Call GetData(" toPlace iN (Select Id from GroupInfo Where Routeid='" & Val(LPlace.Tag) & "') And LCVNo Is Null ")
@@ -159,8 +159,8 @@ Public Class LoadChart
         Dim D As New frmSEARCH
         D.Query = " Select Top(50) ID,Name From GroupInfo where GroupInfo='DRIVER' and Name Like '#values#%'   "
         If D.ShowDialog = Windows.Forms.DialogResult.OK Then
-            LDriver.Text = D.Quota
-            LDriver.Tag = D.QuotaID
+            LDriver.Text = D.SelectedName
+            LDriver.Tag = D.SelectedID
         End If
     End Sub
 
@@ -169,8 +169,8 @@ Public Class LoadChart
         Dim D As New frmSEARCH
         D.Query = " Select Top(50) ID,Name From GroupInfo where GroupInfo='LORRY' and Name Like '#values#%'   "
         If D.ShowDialog = Windows.Forms.DialogResult.OK Then
-            LLorry.Text = D.Quota
-            LLorry.Tag = D.QuotaID
+            LLorry.Text = D.SelectedName
+            LLorry.Tag = D.SelectedID
         End If
     End Sub
     Private Da As SqlClient.SqlDataAdapter

@@ -5,7 +5,7 @@ Public Class Punkdashboard
             ' Clearing first keeps Rows(i) in step with i and stops reloads from appending
             ' duplicates.
             SDGV.Rows.Clear()
-            Dim dt_dash_Sale As New DataTable
+            Dim dt_dash_Sale As DataTable
             ' Newest five days first.
             dt_dash_Sale = General_Class.Get_Datatable("SELECT Top(5) [Date],VDate,[MS],[HSD],[Sales],[CreditRec] ,[Exp],[Payment],[Credit],MSDiff,HSDiff ,[Netamount],MSDSt,HSDSt FROM [dbo].[Dash_Bunk_Sales] Order By VDate Desc")
             For i As Integer = 0 To dt_dash_Sale.Rows.Count - 1
@@ -43,7 +43,7 @@ Public Class Punkdashboard
     Sub Dash_CreditRec()
         Try
             DGV.Rows.Clear()
-            Dim dt_dash_CreditRec As New DataTable
+            Dim dt_dash_CreditRec As DataTable
             ' The ledger's Debit is shown as Credit and its Credit as CreditRec.
             dt_dash_CreditRec = General_Class.Get_Datatable("Select Parent, Name as  CName,Phone as  Contact, Balance, Debit as Credit, Credit as CreditRec,PreMonth From View_Ledger Order By Parent,Balance Desc")
             Dim pname As String = ""
@@ -61,21 +61,20 @@ Public Class Punkdashboard
                     ' below. The header then sits at p and the customer at p+1. For the first
                     ' group this gives header row 0 and customer row 1, leaving p at 2.
                     Call DGV.Rows.Add()
-                    Dim pfield As String = "Parent"
 
                     ' A header row is written whenever Parent changes. This relies on the query
                     ' ordering by Parent; otherwise one parent would get several headers.
-                    If pname <> dt_dash_CreditRec.Rows(i)(pfield) & "" Or i = 0 Then
+                    If pname <> dt_dash_CreditRec.Rows(i)("Parent") & "" Or i = 0 Then
                         Call DGV.Rows.Add()
                         DGV.Rows(p).DefaultCellStyle.BackColor = Color.Green
                         DGV.Rows(p).DefaultCellStyle.ForeColor = Color.Orange
-                        DGV.Rows(p).Cells(CustomerName.Name).Value = dt_dash_CreditRec.Rows(i)(pfield)
+                        DGV.Rows(p).Cells(CustomerName.Name).Value = dt_dash_CreditRec.Rows(i)("Parent")
 
                         DGV.Rows(p).Cells(CustomerName.Name).Style.Alignment = DataGridViewContentAlignment.MiddleRight
 
                         p += 1
                     End If
-                    pname = dt_dash_CreditRec.Rows(i)(pfield) & ""
+                    pname = dt_dash_CreditRec.Rows(i)("Parent") & ""
 
                     DGV.Rows(p).Cells(CustomerName.Name).Value = dt_dash_CreditRec.Rows(i)("CName")
                     DGV.Rows(p).Cells(Contact.Name).Value = dt_dash_CreditRec.Rows(i)("Contact")

@@ -89,7 +89,7 @@ Partial Class Summaryform
         Me.BTNReminder = New System.Windows.Forms.Label()
         Me.CreditPanel = New System.Windows.Forms.Panel()
         Me.RDGV = New System.Windows.Forms.DataGridView()
-        Me.BTN_Addreceipt = New System.Windows.Forms.Label()
+        Me.BTNRefresh = New System.Windows.Forms.Label()
         Me.CMS_EditExpenses = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.EditExpensesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -459,7 +459,7 @@ Partial Class Summaryform
         'CreditPanel
         '
         Me.CreditPanel.Controls.Add(Me.RDGV)
-        Me.CreditPanel.Controls.Add(Me.BTN_Addreceipt)
+        Me.CreditPanel.Controls.Add(Me.BTNRefresh)
         Me.CreditPanel.Dock = System.Windows.Forms.DockStyle.Right
         Me.CreditPanel.Location = New System.Drawing.Point(800, 0)
         Me.CreditPanel.Name = "CreditPanel"
@@ -504,18 +504,18 @@ Partial Class Summaryform
         Me.RDGV.Size = New System.Drawing.Size(231, 614)
         Me.RDGV.TabIndex = 7
         '
-        'BTN_Addreceipt
+        'BTNRefresh
         '
-        Me.BTN_Addreceipt.BackColor = System.Drawing.Color.DarkGreen
-        Me.BTN_Addreceipt.Dock = System.Windows.Forms.DockStyle.Top
-        Me.BTN_Addreceipt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BTN_Addreceipt.ForeColor = System.Drawing.Color.White
-        Me.BTN_Addreceipt.Location = New System.Drawing.Point(0, 0)
-        Me.BTN_Addreceipt.Name = "BTN_Addreceipt"
-        Me.BTN_Addreceipt.Size = New System.Drawing.Size(231, 33)
-        Me.BTN_Addreceipt.TabIndex = 3
-        Me.BTN_Addreceipt.Text = "Refresh"
-        Me.BTN_Addreceipt.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.BTNRefresh.BackColor = System.Drawing.Color.DarkGreen
+        Me.BTNRefresh.Dock = System.Windows.Forms.DockStyle.Top
+        Me.BTNRefresh.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BTNRefresh.ForeColor = System.Drawing.Color.White
+        Me.BTNRefresh.Location = New System.Drawing.Point(0, 0)
+        Me.BTNRefresh.Name = "BTNRefresh"
+        Me.BTNRefresh.Size = New System.Drawing.Size(231, 33)
+        Me.BTNRefresh.TabIndex = 3
+        Me.BTNRefresh.Text = "Refresh"
+        Me.BTNRefresh.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'CMS_EditExpenses
         '
@@ -723,7 +723,7 @@ Partial Class Summaryform
     Friend WithEvents BTN_EditReceipt As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CreditPanel As System.Windows.Forms.Panel
     Friend WithEvents RDGV As System.Windows.Forms.DataGridView
-    Private WithEvents BTN_Addreceipt As System.Windows.Forms.Label
+    Private WithEvents BTNRefresh As System.Windows.Forms.Label
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents DGV As System.Windows.Forms.DataGridView
     Private WithEvents BTNReminder As System.Windows.Forms.Label

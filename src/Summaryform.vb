@@ -23,43 +23,42 @@ Public Class Summaryform
         Try
             PGV.Rows.Clear()
             DCList.Clear()
-            Dim Datatable As New DataTable
+            Dim Customers As DataTable
             ' Parent rows depend on this ORDER BY Parent, since a header is written only when
             ' Parent changes from the previous row shown.
-            Datatable = Get_Datatable("Select ID,Parent, Name as  CName,Phone as  Contact, Balance, Debit as Credit, Credit as CreditRec,PreMonth From View_Ledger Order By Parent,Balance Desc")
+            Customers = Get_Datatable("Select ID,Parent, Name as  CName,Phone as  Contact, Balance, Debit as Credit, Credit as CreditRec,PreMonth From View_Ledger Order By Parent,Balance Desc")
             Dim GVIndex As Int16
             Dim tempP As String = ""
             GVIndex = 0
             ' Example: parent A with two customers and parent B with one gives rows 0 header A, 1,
             ' 2, 3 header B, 4.
-            For i As Integer = 0 To Datatable.Rows.Count - 1
+            For i As Integer = 0 To Customers.Rows.Count - 1
                 ' Each row has its own Try, so a bad row does not stop the rest of the list.
                 Try
                     ' Customers with a zero balance are left out, and they do not count as a
                     ' change of parent.
-                    If Val(Datatable.Rows(i).Item("Balance")) = 0 Then Continue For
+                    If Val(Customers.Rows(i).Item("Balance")) = 0 Then Continue For
                     ' One row is added for every customer. A header row is added before it, so
                     ' GVIndex points at the header first and then at the customer.
                     PGV.Rows.Add()
-                    Dim st As String = "Parent"
-                    If tempP <> Datatable.Rows(i).Item(st) & "" Or i = 0 Then
+                    If tempP <> Customers.Rows(i).Item("Parent") & "" Or i = 0 Then
                         PGV.Rows.Add()
                         PGV.Rows(GVIndex).DefaultCellStyle.BackColor = Drawing.Color.Green
                         PGV.Rows(GVIndex).DefaultCellStyle.ForeColor = Drawing.Color.Orange
-                        PGV.Rows(GVIndex).Cells(CustomerName.Name).Value = Datatable.Rows(i).Item(st)
+                        PGV.Rows(GVIndex).Cells(CustomerName.Name).Value = Customers.Rows(i).Item("Parent")
                         PGV.Rows(GVIndex).Cells(CustomerName.Name).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                         GVIndex += 1
                     End If
-                    tempP = Datatable.Rows(i).Item(st) & ""
-                    PGV.Rows(GVIndex).Tag = Datatable.Rows(i).Item("ID")
+                    tempP = Customers.Rows(i).Item("Parent") & ""
+                    PGV.Rows(GVIndex).Tag = Customers.Rows(i).Item("ID")
                     Dim temp As Integer = PGV.Rows(GVIndex).Tag
                     DCList.Add(temp, GVIndex)
-                    PGV.Rows(GVIndex).Cells(CustomerName.Name).Value = Datatable.Rows(i).Item("CName")
-                    PGV.Rows(GVIndex).Cells(Contact.Name).Value = Datatable.Rows(i).Item("Contact")
-                    PGV.Rows(GVIndex).Cells(PBalance.Name).Value = Datatable.Rows(i).Item("Balance")
-                    PGV.Rows(GVIndex).Cells(Credit.Name).Value = Datatable.Rows(i).Item("Credit")
-                    PGV.Rows(GVIndex).Cells(CreditRec.Name).Value = Datatable.Rows(i).Item("CreditRec")
-                    PGV.Rows(GVIndex).Cells(PreMonth.Name).Value = Datatable.Rows(i).Item("PreMonth")
+                    PGV.Rows(GVIndex).Cells(CustomerName.Name).Value = Customers.Rows(i).Item("CName")
+                    PGV.Rows(GVIndex).Cells(Contact.Name).Value = Customers.Rows(i).Item("Contact")
+                    PGV.Rows(GVIndex).Cells(PBalance.Name).Value = Customers.Rows(i).Item("Balance")
+                    PGV.Rows(GVIndex).Cells(Credit.Name).Value = Customers.Rows(i).Item("Credit")
+                    PGV.Rows(GVIndex).Cells(CreditRec.Name).Value = Customers.Rows(i).Item("CreditRec")
+                    PGV.Rows(GVIndex).Cells(PreMonth.Name).Value = Customers.Rows(i).Item("PreMonth")
                     PGV.Rows(GVIndex).Cells(View.Name).Value = "Ok"
 
                     GVIndex += 1
@@ -71,7 +70,7 @@ Public Class Summaryform
         End Try
 
         Try
-            Dim Dc_Table As New DataTable
+            Dim Dc_Table As DataTable
             ' Only PAID transactions with an outstanding balance are shown. Style 103 formats the
             ' date as dd/mm/yyyy, and Decimal(15,0) drops the fraction.
             Dc_Table = Get_Datatable("Select Convert(NVarchar(20),Date,103) as VDate,(Select Phone from Customer Where V.Customer=ID) as MCustomer,LocalCustomer as VCustomer,convert(Decimal(15,0),Amount) as Amount ,convert(Decimal(15,0),Balance) as Balance from Transaction_Body V  Where (Type='PAID' And Balance>0)")
@@ -89,7 +88,7 @@ Public Class Summaryform
     End Sub
 
 
-    Public Sub Alert_VIew()
+    Public Sub Alert_View()
 
         Try
             Dim sqlWhere As String = ""
@@ -110,16 +109,16 @@ Public Class Summaryform
         Try
             LoadInform()
             Dash_CreditRec()
-            Alert_VIew()
-            DataView()
+            Alert_View()
+            LoadReminders()
         Catch ex As Exception
 
         End Try
     End Sub
-    Public Sub DataView()
+    Public Sub LoadReminders()
         Try
             DGV.Rows.Clear()
-            Dim DT As New DataTable
+            Dim DT As DataTable
             ' The raw date is selected as well as the formatted text, so editing does not have to
             ' parse the dd/mm/yyyy string.
             DT = Get_Datatable("Select ID,Convert(Nvarchar(20),Date,103) as VDate,Particular,date from Reminder Order By Date ")
@@ -138,7 +137,7 @@ Public Class Summaryform
 
 
     End Sub
-    Private Sub BTN_Addreceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_Addreceipt.Click
+    Private Sub BTNRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNRefresh.Click
         Summaryform_Load(sender, e)
     End Sub
 
@@ -150,7 +149,7 @@ Public Class Summaryform
             If obj.ShowDialog() = Windows.Forms.DialogResult.OK Then
             End If
             ' The list is reloaded whatever the dialog returns.
-            DataView()
+            LoadReminders()
         Catch ex As Exception
 
         End Try
@@ -158,7 +157,7 @@ Public Class Summaryform
     Public Sub LoadInform()
         Try
             LCustomer.AutoCompleteCustomSource.Clear()
-            Dim Dt As New DataTable
+            Dim Dt As DataTable
             Dt = Get_Datatable("Select Name from Customer")
             For i As Integer = 0 To Dt.Rows.Count - 1
                 LCustomer.AutoCompleteCustomSource.Add(Dt.Rows(i).Item(0))
@@ -180,7 +179,7 @@ Public Class Summaryform
 
                 If obj.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 End If
-                DataView()
+                LoadReminders()
 
             End If
         Catch ex As Exception

@@ -250,7 +250,7 @@ Public Class billingreceipt
             Dim FS As New frmSEARCH
             FS.Query = "Select ID,VNo,Convert(NVarchar(20),Date,103) as Date,Type, (Case When B.Customer =0 Then B.LocalCustomer  Else (Select Name  from Customer Where B.Customer=ID) End) as Customer,Balance from Transaction_Body B Where (Case When B.Customer =0 Then B.LocalCustomer  Else (Select Name  from Customer Where B.Customer=ID) End) Like '%#values#%' And Date='" & LDate.Tag & "'"
             If FS.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Call TGetData(FS.QuotaID)
+                Call TGetData(FS.SelectedID)
             End If
         Catch ex As Exception
         End Try

@@ -15,14 +15,14 @@ Public Class frmMonthSearch
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
-    Private Sub DATESEARCH_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMonthSearch_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
 
-    Private Sub DATESEARCH_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmMonthSearch_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         MCalender.Enabled = True
         ' Focus is set here rather than in Load, because the form is not yet visible there and
         ' Focus has no effect.

@@ -4,7 +4,7 @@ Imports CarlosAg.ExcelXmlWriter
 ''' Excel export.
 ''' </summary>
 Public Class frmREPORTForm
-    Public Customer As String = ""
+    Public ReportTitle As String = ""
     Private Filter As String = ""
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
@@ -17,7 +17,7 @@ Public Class frmREPORTForm
                 Dim book As Workbook = New Workbook
                 Dim sheet As Worksheet = book.Worksheets.Add("ELRETRO")
                 Dim row As WorksheetRow = sheet.Table.Rows.Add()
-                Dim cell As WorksheetCell = New WorksheetCell(Customer)
+                Dim cell As WorksheetCell = New WorksheetCell(ReportTitle)
                 ' MergeAcross = 3 spans the title over four cells.
                 cell.MergeAcross = 3
 
@@ -49,7 +49,7 @@ Public Class frmREPORTForm
                             End If
                             ' A column is exported as numeric when its tooltip contains "number"
                             ' in any letter case.
-                            If DGV.Columns(j).ToolTipText.ToString.ToLower.Contains("number") = True Then
+                            If DGV.Columns(j).ToolTipText.ToLower.Contains("number") = True Then
                                 cell = New WorksheetCell(Value, DataType.Number)
                             Else
                                 cell = New WorksheetCell(Value)
@@ -74,9 +74,9 @@ Public Class frmREPORTForm
         Dim S As New frmSEARCH
         S.Query = "Select Top(50) ID,Name from Customer Where name like '%#values#%'"
         If S.ShowDialog = Windows.Forms.DialogResult.OK Then
-            BTN_Filter_Customer.Text = S.Quota
-            ' A QuotaID that Val cannot parse becomes 0, which Showdetails treats as no filter.
-            BTN_Filter_Customer.Tag = Val(S.QuotaID)
+            BTN_Filter_Customer.Text = S.SelectedName
+            ' A SelectedID that Val cannot parse becomes 0, which Showdetails treats as no filter.
+            BTN_Filter_Customer.Tag = Val(S.SelectedID)
         End If
     End Sub
 
@@ -86,12 +86,12 @@ Public Class frmREPORTForm
 
     Sub Showdetails()
         Dim FilterFromDate As String = ""
-        Dim [CDate] As String = ""
+        Dim MonthTitle As String = ""
         Dim LastDate As String = ""
         Try
             ' Date strings use MM/dd/yyyy to match how they are written into the query literals.
             FilterFromDate = Format(MCalender.Value, "MM/dd/yyyy")
-            [CDate] = Format(MCalender.Value, "MMMM-yyyy ") & "Annexure Report"
+            MonthTitle = Format(MCalender.Value, "MMMM-yyyy ") & "Annexure Report"
             ' DaysInMonth gives the month's last day, so February gets 28 or 29 depending on the
             ' year.
             LastDate = Format(MCalender.Value, "MM/" & Date.DaysInMonth(MCalender.Value.Year, MCalender.Value.Month) & "/yyyy")
@@ -103,8 +103,8 @@ Public Class frmREPORTForm
         Try
             Me.Tag = "Daily Report"
             Me.Text = "Daily Report"
-            ' Customer doubles as the report title that the export writes in its first row.
-            Customer = [CDate]
+            ' The export writes the report title in its first row.
+            ReportTitle = MonthTitle
             Dim CQ As String = ""
             Dim Q As String = " Date ='" & FilterFromDate & "' "
             ' After a reset the Tag is "", which Val reads as 0, so no customer filter is applied.
@@ -126,11 +126,9 @@ Public Class frmREPORTForm
             ' whose ID is below that.
             Query &= " Select 2000000000,'' as VNo,null as Date,'' as  Note,'' as VDate,'' as Type,sum(Receipt) as Receipt,null as LocalCustomer,null as LocalMobileNo,null as  MCustomer,null as  VCustomer,null as  FromPlace,null as  ToPlace,( Select sum(Gross) from Transaction_Header WHERE  Type='PAID' and " & Q & ") as Paid,( Select sum(Gross) from Transaction_Header WHERE  Type='CREDIT' and " & Q & " ) as credit,( Select sum(Gross) from Transaction_Header WHERE  Type='TOPAY' and " & Q & " ),sum(Gross),(Select convert(decimaL(15,2),Sum(Case When STax<>0 then Tax/2 else 0 end)) from Transaction_Body Where vno In (Select VNo from Transaction_Header V  Where " & Q & ")) as SGST,(Select convert(decimaL(15,2),Sum(Case When STax<>0 then Tax/2 else 0 end)) from Transaction_Body Where vno In (Select VNo from Transaction_Header V  Where " & Q & ")) as CGST,(Select convert(decimaL(15,2),Sum(Case When ITax<>0 then Tax else 0 end)) from Transaction_Body Where vno In (Select VNo from Transaction_Header V  Where " & Q & ")) as ITax,null as Customer,sum(Amount) ,null as Balance ,sum(LRC),SUM(PAIDLRC) AS PAIDLRC,SUM(TOPAYLRC) AS TOPAYLRC,SUM(CREDITLRC) AS CREDITLRC from Transaction_Header V  Where " & Q & "   )T Order By id"
             Me.DGV.DataSource = General_Class.Get_Datatable(Query)
-            Dim ii As String
             For i As Integer = 0 To Me.DGV.Columns.Count - 1
                 ' With sorting off, the totals row stays at the bottom.
                 Me.DGV.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
-                ii = DGV.Columns(i).Name
                 ' Indexes 3 to 6 are the text columns, which get a wider share of the width.
                 If i >= 3 And i <= 6 Then
                     DGV.Columns(i).FillWeight = 200

@@ -2,8 +2,8 @@ Public Class frmSEARCH
     ' Set by the caller: SQL text whose #values# is replaced by the typed text.
     Public Query As String = ""
     ' Columns 0 and 1 of the chosen row, read by the caller after OK.
-    Public QuotaID As String = ""
-    Public Quota As String = ""
+    Public SelectedID As String = ""
+    Public SelectedName As String = ""
 
     Private Sub frmSEARCH_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The grid is filled once with the empty text before anything is typed.
@@ -37,8 +37,8 @@ Public Class frmSEARCH
 
     Private Sub Choose()
         If DGV.CurrentRow Is Nothing Then Exit Sub
-        QuotaID = DGV.CurrentRow.Cells(0).Value & ""
-        Quota = DGV.CurrentRow.Cells(1).Value & ""
+        SelectedID = DGV.CurrentRow.Cells(0).Value & ""
+        SelectedName = DGV.CurrentRow.Cells(1).Value & ""
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 9: the backup dialog (BACKUP_DB), the Tamil typing pad (Tamil, Tamiltxt) and the licence
+''' The backup dialog (BACKUP_DB), the Tamil typing pad (Tamil, Tamiltxt) and the licence
 ''' dialog (LICENSE), opened from Mainform as a user opens them.
 ''' </summary>
 <TestFixture>

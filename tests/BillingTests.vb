@@ -1,5 +1,5 @@
 
-''' <summary>Billing (issue #4): bills entered on Billingform as Mainform opens it.</summary>
+''' <summary>Billing: bills entered on Billingform as Mainform opens it.</summary>
 <TestFixture>
 Public Class BillingTests
     Private Shared Counter As Integer = CInt(Now.Ticks \ 10000000 Mod 800000) + 100000
@@ -132,7 +132,7 @@ Public Class BillingTests
     End Sub
 
     ''' <summary>
-    ''' Issue 12: Ctrl alone switches the customer box to Latin typing, so a CREDIT customer whose
+    ''' Ctrl alone switches the customer box to Latin typing, so a CREDIT customer whose
     ''' name starts with Tamil keys is found; Ctrl with another key does not switch, and Ctrl again
     ''' types Tamil, starting a new word.
     ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 8: the Home tab (Summaryform): balances by parent from View_Ledger, alerts from
+''' The Home tab (Summaryform): balances by parent from View_Ledger, alerts from
 ''' Alert_List, reminders (frmREMINDER) and a customer's ledger (Ledger: dates, Excel, print).
 ''' </summary>
 <TestFixture>
@@ -25,7 +25,7 @@ Public Class HomeTests
     ''' <summary>The Home tab, reloaded with its Refresh button.</summary>
     Private Shared Function Home() As Summaryform
         Dim H As Summaryform = Main.MDITab.TabPages(0).Form
-        Ui.Click(H.Controls.Find("BTN_Addreceipt", True)(0))
+        Ui.Click(H.Controls.Find("BTNRefresh", True)(0))
         Return H
     End Function
 

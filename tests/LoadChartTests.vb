@@ -1,5 +1,5 @@
 ''' <summary>
-''' Load chart (issue #7): a route's unloaded consignments are loaded on a lorry with a driver,
+''' Load chart: a route's unloaded consignments are loaded on a lorry with a driver,
 ''' the loads of a day are listed, printed and removed.
 ''' </summary>
 <TestFixture>

@@ -1,6 +1,6 @@
 
 ''' <summary>
-''' Issue 5: receipts (billingreceipt, Cash table, C-n) and expenses (BillingExpenses, Expenses
+''' Receipts (billingreceipt, Cash table, C-n) and expenses (BillingExpenses, Expenses
 ''' table, E-n), opened from Mainform as a user opens them.
 ''' </summary>
 <TestFixture>
@@ -213,7 +213,7 @@ Public Class ReceiptExpenseTests
         Next
     End Sub
 
-    ''' <summary>Delete, answered No, keeps the voucher loaded with Edit; answered Yes, deletes it and clears the form (issue 13 for expenses).</summary>
+    ''' <summary>Delete, answered No, keeps the voucher loaded with Edit; answered Yes, deletes it and clears the form.</summary>
     <Test>
     Public Sub DeleteRemovesTheVoucherLoadedForEditWhenConfirmed()
         Dim Name As String = Unique("Del")

@@ -17,7 +17,7 @@ Public Class BillingExpenses
         frmbill.Width = Panel1.Width - 3
         frmbill.Height = Panel1.Height
         Panel1.Controls.Add(frmbill)
-        frmbill.TopLevel = True
+        frmbill.BringToFront()
 
     End Sub
     Public Sub Reload()

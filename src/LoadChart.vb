@@ -16,7 +16,7 @@ Public Class LoadChart
         F.Width = Me.Panel1.Width - 3
         F.Height = Me.Panel1.Height
         Me.Panel1.Controls.Add(F)
-        F.TopLevel = True
+        F.BringToFront()
     End Sub
     Private Sub LoadChart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 

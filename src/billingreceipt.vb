@@ -13,7 +13,7 @@ Public Class billingreceipt
         frm.Width = Panel1.Width - 3
         frm.Height = Panel1.Height
         Panel1.Controls.Add(frm)
-        frm.TopLevel = True
+        frm.BringToFront()
     End Sub
     Dim LVehicle As New ArrayList, LExpenses As New ArrayList
     Dim DCList As New SortedList
